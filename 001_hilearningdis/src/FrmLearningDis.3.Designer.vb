@@ -1,0 +1,54 @@
+Partial Class FrmLearningDis
+    Inherits EscroDC.FrmBlank
+
+    Friend WithEvents RCShelter As EscroDC.RCvalue
+    Friend WithEvents RCRough As EscroDC.RCvalue
+    Friend WithEvents RCBedsitter As EscroDC.RCvalue
+    Friend WithEvents RCHostel As EscroDC.RCvalue
+    Friend WithEvents RCHospital As EscroDC.RCvalue
+    Friend WithEvents RCNursing As EscroDC.RCvalue
+    Friend WithEvents RCSheltered As EscroDC.RCvalue
+    Friend WithEvents RCLodgings As EscroDC.RCvalue
+    Friend WithEvents RCNoHelp As EscroDC.RCvalue
+    Friend WithEvents RCBnB As EscroDC.RCvalue
+    Friend WithEvents RCHelp As EscroDC.RCvalue
+    Friend WithEvents BtnBack As System.Windows.Forms.Button
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCAutism As EscroDC.RCvalue
+    Friend WithEvents RCRetardation As EscroDC.RCvalue
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCLead As EscroDC.RCvalue
+    Friend WithEvents RCEncephalitis As EscroDC.RCvalue
+    Friend WithEvents RCPerinatal As EscroDC.RCvalue
+    Friend WithEvents RCBacterialMen As EscroDC.RCvalue
+    Friend WithEvents RCMeningitis As EscroDC.RCvalue
+    Friend WithEvents RCBatteredBaby As EscroDC.RCvalue
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblCarerDet As System.Windows.Forms.Label
+    Friend WithEvents TxtCarer As System.Windows.Forms.TextBox
+    Friend WithEvents RCCarerDetails As EscroDC.RCvalue
+    Friend WithEvents RCSupport As EscroDC.RCvalue
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCIncapacity As EscroDC.RCvalue
+    Friend WithEvents HistGrid1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RCIntracranial As EscroDC.RCvalue
+    Friend WithEvents RCCarer As EscroDC.RCvalue
+    Friend WithEvents RCSeverity As EscroDC.RCvalue
+    Friend WithEvents LblDiagnosis As System.Windows.Forms.Label
+    Friend WithEvents RCDiagnosis As EscroDC.RCvalue
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCLowWeight As EscroDC.RCvalue
+    Friend WithEvents RCCerebral As EscroDC.RCvalue
+    Friend WithEvents RCAsphyxia As EscroDC.RCvalue
+    Friend WithEvents RCLiving As EscroDC.RCvalue
+    Friend WithEvents LblLiving As System.Windows.Forms.Label
+    Friend WithEvents LblSeverity As System.Windows.Forms.Label
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupCervical As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents RCCervDone As EscroDC.RCvalue
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class FrmNPT
+    Inherits EscroDC.FrmBlank
+End Class
