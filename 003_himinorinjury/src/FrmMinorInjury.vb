@@ -9,7 +9,7 @@ Partial Public Class FrmMinorInjury
     ''' VB array bounds are upper indexes, so this is 41 rows (0 to 40) by 3 columns (0 to 2).
     ''' </summary>
     Dim FullHist(40, 2) As String
-    Public HistArray As New ArrayList
+    Public HistArray As ArrayList = FrmNPT.HistArray
     Dim exiting As Boolean = False
     Dim saved As Boolean = False
     Dim History As EscroDC.History = New EscroDC.History

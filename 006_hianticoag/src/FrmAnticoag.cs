@@ -54,7 +54,7 @@ namespace hi_anticoag
 		/// Static, so it is shared by every instance. BtnINR_Click puts INRHist here only while
 		/// FrmHistGrid is shown modally, then empties it.
 		/// </summary>
-		public static System.Collections.ArrayList HistArray = new System.Collections.ArrayList();
+		public static System.Collections.ArrayList HistArray = FrmNPT.HistArray;
 		
 		[AccessedThroughProperty("HistGridX")]
 		private DataGridView _HistGridX;

@@ -1614,7 +1614,7 @@ namespace garbevia
 				_Histgrid = value;
 			}
 		}
-		public static System.Collections.ArrayList HistArray = new System.Collections.ArrayList();
+		public static System.Collections.ArrayList HistArray = FrmNPT.HistArray;
 		private System.Windows.Forms.DataGridViewTextBoxColumn _StartDate;
 		internal virtual System.Windows.Forms.DataGridViewTextBoxColumn StartDate
 		{

@@ -1,0 +1,8 @@
+namespace garbevia
+{
+	static class Program
+	{
+		[System.STAThread]
+		static void Main() => System.Windows.Forms.Application.Run(new FrmMS());
+	}
+}
