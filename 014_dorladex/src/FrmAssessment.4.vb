@@ -14,7 +14,7 @@ Partial Public Class FrmAssessment
         ' A code must pass this filter before any list below can match it. The "startdate desc"
         ' order only sets the loop and console order. The grid order comes from the sort at the
         ' end.
-        ro = Main.ClinicalHistory.Select("readcode in('8BAn.','E2F02','918F.','918G.','F59z.','8D94.','8D92.','6689.','6688.','398A.','3981.','1PA..','2469.','246A.','2464.','2466.','2431.','2433.','12CM.','12CL.','12C5.','12C4.','1252.','1FZ..','912M.','3165.','912J.','2543.','68B5.','8CAy.','9O8Z.','8CAz.','8IA7.','9k16.','9k1A.','8IAF.','6896.','388f.','Z4A7.','38D6.','8CE..','8CA47','8CE4.','8GC..','6743.','6744.','8IAj.','138S.','Z7A3.','67N0.','6743.','ZL633') or readcode like '9S%' or readcode like '9i%' or readcode like '13%' or readcode like '9N%' or readcode like '22%' or readcode like '8H%'", "startdate desc")
+        ro = Main.ClinicalHistory.Select("readcode in('8BAn.','E2F02','918F.','918G.','F59z.','8D94.','8D92.','6689.','6688.','398A.','3981.','1PA..','2469.','246A.','2464.','2466.','2431.','2433.','12CM.','12CL.','12C5.','12C4.','1252.','1FZ..','912M.','3165.','912J.','2543.','68B5.','8CAy.','9O8Z.','8CAz.','8IA7.','9k16.','9k1A.','8IAF.','6896.','388f.','Z4A7.','38D6.','8CE..','8CA47','8CE4.','8GC..','6743.','6744.','8IAj.','138S.','Z7A3.','67N0.','6743.','ZL633','9T2..','1T...') or readcode like '9S%' or readcode like '9i%' or readcode like '13%' or readcode like '9N%' or readcode like '22%' or readcode like '8H%'", "startdate desc")
         Dim rce As New ReadCodeEvent
 
         ' An empty result gives an upper bound of -1, so the loop body never runs.
@@ -175,7 +175,6 @@ Partial Public Class FrmAssessment
             rce.ReadCode.Substring(0, 5) = "38D6." Then
                 Histgrid.Rows.Add(rce.StartDate, rce.ReadCodeDescription, rce.ReadCodeMeaningExtension)
             End If
-            ' "6743." is also in the list at 174, so a matching row is added twice.
             If rce.ReadCode.Substring(0, 5) = "8CE.." Or _
             rce.ReadCode.Substring(0, 5) = "8CA47" Or _
             rce.ReadCode.Substring(0, 5) = "8CE4." Or _
@@ -205,7 +204,6 @@ Partial Public Class FrmAssessment
             rce.ReadCode.Substring(0, 5) = "67N0." Or _
             rce.ReadCode.Substring(0, 5) = "8HAZ." Or _
             rce.ReadCode.Substring(0, 5) = "8Hk7." Or _
-            rce.ReadCode.Substring(0, 5) = "6743." Or _
             rce.ReadCode.Substring(0, 5) = "8Hk.." Or _
             rce.ReadCode.Substring(0, 5) = "ZL633" Then
                 Histgrid.Rows.Add(rce.StartDate, rce.ReadCodeDescription, rce.ReadCodeMeaningExtension)

@@ -17,7 +17,7 @@ Partial Public Class FrmAssessment
     Dim Q1Flag As Boolean = False
     Dim Q2Flag As Boolean = False
 
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs)
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
 
         Dim p As New Process
         Dim psi As New ProcessStartInfo(GetDefaultBrowser())
@@ -85,6 +85,26 @@ Partial Public Class FrmAssessment
 
         End Select
 
+    End Sub
+
+    ''' <summary>
+    ''' BMI is the weight (kg) over the square of the height (metres). It is kept for the weight
+    ''' entry's text on save, and the matching band of the BMI group is ticked, the others not.
+    ''' </summary>
+    Private Sub BtnBMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBMI.Click
+        Dim weight As Double = Val(RCWeight.vTextBox.Text)
+        Dim height As Double = Val(RCHeight.vTextBox.Text)
+        If weight <= 0 Or height <= 0 Then
+            MessageBox.Show("To calculate BMI you must record the weight (kg) and the height (metres)." & vbCrLf & vbCrLf & _
+                            "Please add both values before calculating BMI.")
+            Exit Sub
+        End If
+        BMI = weight / (height * height)
+        RCBMI20.Value = IIf(BMI < 20, 1, 0)
+        RCBMINorm.Value = IIf(BMI >= 20 And BMI < 25, 1, 0)
+        RCBMIOver.Value = IIf(BMI >= 25 And BMI < 30, 1, 0)
+        RCBMIObese.Value = IIf(BMI >= 30 And BMI < 40, 1, 0)
+        RCBMISevObese.Value = IIf(BMI >= 40, 1, 0)
     End Sub
 
     Public Function version() As String
