@@ -92,6 +92,7 @@ Public Class FrmBlank
         TabPage3 = New TabPage
         TabPage1.Controls.Add(LblDefault)
         TabPage3.Controls.Add(GroupBox6)
+        AddHandler TabControl1.ControlAdded, AddressOf TabControl1_ControlAdded
         TabControl1.TabPages.AddRange({TabPage1, TabPage2, TabPage3})
         SplitContainer1 = New SplitContainer With {.Dock = DockStyle.Fill, .FixedPanel = FixedPanel.Panel1}
         SplitContainer1.Panel1.Controls.AddRange({TreeView1, RTFnotes, GroupBox17, GroupBox18})
@@ -119,7 +120,6 @@ Public Class FrmBlank
         Label23 = New PictureBox
         Picture5 = New PictureBox
         Picture6 = New PictureBox
-        AddHandler TabControl1.ControlAdded, AddressOf TabControl1_ControlAdded
         AddHandler ToolStripButton6.Click, AddressOf ToolStripButton6_Click
         AddHandler ToolStripButton7.Click, AddressOf ToolStripButton7_Click
         AddHandler FormClosing, AddressOf FrmBlank_FormClosing

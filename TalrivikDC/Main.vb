@@ -64,6 +64,7 @@ Public Module Main
         End Try
         AbortFlag = False
         ClinicalSystem = Clinical.GPASS
+        DateConsult = Today
         FrmBlank.p = Record.Patient(LoadDemographics)
         PatientName = FrmBlank.p.FullName() & " - " & FrmBlank.p.CHINumber
         PatientAge = FrmBlank.p.DateOfBirth
