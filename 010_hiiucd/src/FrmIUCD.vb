@@ -183,7 +183,7 @@ Public Class FrmIUCD
 
         ' Rows come newest first. Each code listed here must also appear in one of the Substring
         ' tests below, or in a PopArray3 call, to be shown.
-        Dim DvRec As DataRow() = ClinicalHistory.Select("readcode in('677B.','61A..','615..','8I3T.','43U..','43U8.','43U6.','9kA0.','6151.','6153.','8D75.','615L.','615F.','6156.','6154.','6155.','615E.','615D.','615C.','615B.','K40z.','SP032','TJ22A','L03..','K5920','6152.','K596.','15D..','1512.','6125.','6159.','61Z..','62...','27C..')", "startdate desc")
+        Dim DvRec As DataRow() = ClinicalHistory.Select("readcode in('677B.','61A..','615..','8I3T.','43U..','43U8.','43U6.','8I6h.','9kA0.','6151.','6153.','8D75.','615L.','615F.','6156.','6154.','6155.','615E.','615D.','615C.','615B.','K40z.','SP032','TJ22A','L03..','K5920','6152.','K596.','15D..','1512.','6125.','6159.','61Z..','62...','27C..')", "startdate desc")
         Dim RecRead As New ReadCodeEvent
 
         ' An empty result has upper bound -1, so the loop body never runs.
@@ -340,12 +340,6 @@ Public Class FrmIUCD
 
         If Not saved Then
 
-            ' Type and batch are appended only when Type is filled; an empty batch still gives " /
-            ' Batch: )". Example: "IUCD fitted - Other Practice (Type: T / Batch: )". The saved
-            ' flag stops a second append on a later save or on close.
-            If RCFitted.Value = 1 And TxtType.Text <> "" Then RCFitted.Extension = RCFitted.Extension & " (Type: " & TxtType.Text & " / Batch: " & TxtBatch.Text & ")"
-            If RCReFitted.Value = 1 And TxtType.Text <> "" Then RCReFitted.Extension = RCReFitted.Extension & " (Type: " & TxtType.Text & " / Batch: " & TxtBatch.Text & ")"
-
             ' When another provider is chosen, every claim check is skipped and the save goes
             ' straight through.
             If CmboOther.Text = "" Then
@@ -390,6 +384,13 @@ Public Class FrmIUCD
 
                 End If
             End If
+
+            ' Type and batch are appended only when Type is filled; an empty batch still gives " /
+            ' Batch: )". Example: "IUCD fitted - Other Practice (Type: T / Batch: )". The saved
+            ' flag stops a second append on a later save or on close; a Yes to amend above leaves
+            ' before this, so nothing is appended twice.
+            If RCFitted.Value = 1 And TxtType.Text <> "" Then RCFitted.Extension = RCFitted.Extension & " (Type: " & TxtType.Text & " / Batch: " & TxtBatch.Text & ")"
+            If RCReFitted.Value = 1 And TxtType.Text <> "" Then RCReFitted.Extension = RCReFitted.Extension & " (Type: " & TxtType.Text & " / Batch: " & TxtBatch.Text & ")"
             saved = True
         End If
 
