@@ -79,3 +79,34 @@ Public Module Support
     End Function
 
 End Module
+
+''' <summary>Clicks the templates' trees and grids as a user's click does, and reads the status marks.</summary>
+Public Module Clicks
+
+    ''' <summary>Clicks the tree node with the key, raising NodeMouseClick as the tree does.</summary>
+    Public Sub ClickNode(ByVal tree As TreeView, ByVal key As String)
+        Dim node As TreeNode = tree.Nodes.Find(key, True)(0)
+        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+    End Sub
+
+    ''' <summary>Clicks a cell's content, raising CellContentClick as the grid does.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal col As Integer = 1)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ''' <summary>The item's status mark: "Pass", "Fail", "Unknown", or "" for none.</summary>
+    Public Function Mark(ByVal rc As RCvalue) As String
+        If rc.LblStatus.Image Is Nothing Then Return ""
+        Select Case CType(rc.LblStatus.Image, Drawing.Bitmap).GetPixel(6, 6).ToArgb()
+            Case Drawing.Color.Green.ToArgb() : Return "Pass"
+            Case Drawing.Color.Red.ToArgb() : Return "Fail"
+            Case Else : Return "Unknown"
+        End Select
+    End Function
+
+    ''' <summary>Chooses the combo's entry with the key's index, as the user picks it.</summary>
+    Public Sub Choose(ByVal combo As RcCombo, ByVal index As Integer)
+        combo.Controls.OfType(Of ComboBox)().First().SelectedIndex = index
+    End Sub
+
+End Module
