@@ -73,19 +73,6 @@ Public Module Support
         Return shown
     End Function
 
-    ''' <summary>Clicks the tree's node at this full path, as the mouse does.</summary>
-    Public Sub ClickNode(ByVal tree As TreeView, ByVal path As String)
-        Dim found As TreeNode = Nothing
-        Dim look As Action(Of TreeNodeCollection) = Sub(nodes)
-                                                         For Each n As TreeNode In nodes
-                                                             If n.FullPath = path Then found = n
-                                                             look(n.Nodes)
-                                                         Next
-                                                     End Sub
-        look(tree.Nodes)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(found, MouseButtons.Left, 1, 0, 0)})
-    End Sub
-
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()
         Return Reread(r).History.Select("ReadCode = '" & code & "'")

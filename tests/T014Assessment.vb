@@ -12,12 +12,12 @@ Public Class T014Assessment
         NewRecord()
         Using f = Open(New FrmAssessment)
             Assert.That(f.Text, [Is].EqualTo("(Keep Well Assessment) Alex Sample - 0101701234"))
-            ClickNode(f.TreeView1, "History\Social Wellbeing")
+            ClickNode(f.TreeView1, "Social")
             f.BtnNxtSocial.PerformClick()
             Assert.That(Page(f), [Is].SameAs(f.TabPage4))
             f.BtnBackExam.PerformClick()
             Assert.That(Page(f), [Is].SameAs(f.TabPage2))
-            ClickNode(f.TreeView1, "History\Risk")
+            ClickNode(f.TreeView1, "Risk")
             Assert.That(Page(f), [Is].SameAs(f.TabPage9))
         End Using
     End Sub
@@ -47,7 +47,7 @@ Public Class T014Assessment
         f.RCBMIObese.Value = 1
         f.RCWeight.Value = 1
         f.RCWeight.vTextBox.Text = "82"
-        ClickNode(f.TreeView1, "History\Examination")
+        ClickNode(f.TreeView1, "Exam")
         f.BtnBMI.PerformClick()
         Assert.That({f.RCBMI20.Value, f.RCBMINorm.Value, f.RCBMIOver.Value, f.RCBMIObese.Value, f.RCBMISevObese.Value}, [Is].EqualTo({0S, 0S, 1S, 0S, 0S}))
         Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.No)
@@ -60,7 +60,7 @@ Public Class T014Assessment
         NewRecord()
         Using f = Open(New FrmAssessment)
             f.RCWeight.vTextBox.Text = "82"
-            ClickNode(f.TreeView1, "History\Examination")
+            ClickNode(f.TreeView1, "Exam")
             Dim told = Answering(Sub() f.BtnBMI.PerformClick(), DialogResult.OK)
             Assert.That(told.Single(), Does.StartWith("To calculate BMI you must record the weight"))
             Assert.That(f.RCBMI20.Value + f.RCBMINorm.Value + f.RCBMIOver.Value + f.RCBMIObese.Value + f.RCBMISevObese.Value, [Is].EqualTo(0))

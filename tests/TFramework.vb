@@ -4,10 +4,6 @@ Imports hi_drugmisuse
 <TestFixture>
 Public Class TFramework
 
-    Private Shared Function Colour(ByVal rc As RCvalue) As Color
-        Return CType(rc.LblStatus.Image, Bitmap).GetPixel(6, 6)
-    End Function
-
     <Test>
     Public Sub TheRecordLoadsIntoTheHistoryAndItsTooltips()
         Dim r = NewRecord()
@@ -17,7 +13,7 @@ Public Class TFramework
             Assert.That(Main.ClinicalHistory.Select("ReadCode = '136..'").Length, [Is].EqualTo(1))
             Assert.That(Main.PrescribingHistory.Rows(0)("DrugName"), [Is].EqualTo("Methadone 1mg/ml oral solution"))
             Assert.That(f.RCWeekly.SetToolTip, [Is].EqualTo("Alcohol consumption 30 was last recorded 02/03/2026"))
-            Assert.That(Colour(f.RCWeekly).G, [Is].GreaterThan(100))
+            Assert.That(Mark(f.RCWeekly), [Is].EqualTo("Pass"))
             Assert.That(f.RCOpiate.SetToolTip, [Is].EqualTo(f.RCOpiate.Caption & " has not been recorded"))
         End Using
     End Sub
@@ -65,7 +61,7 @@ Public Class TFramework
             f.RCSafeSex.Extension = "leaflet given"
             f.RCHIVTest.Value = 1
             f.RCHIVTest.Value = 0
-            DirectCast(f.RcCHepB.Controls(0), ComboBox).SelectedIndex = 1
+            Choose(f.RcCHepB, 1)
             f.ToolStripButton6.PerformClick()
             Assert.That(f.IsDisposed)
         End Using
@@ -101,11 +97,11 @@ Public Class TFramework
         Using f = Open(New FrmDrugMisuse)
             f.GetStatus(f.RCOpiate, f.LblDefault)
             f.ChangeStatus("pass", f.RCOpiate, f.LblDefault)
-            Assert.That(Colour(f.RCOpiate), [Is].EqualTo(Color.FromArgb(255, Color.Green)))
+            Assert.That(Mark(f.RCOpiate), [Is].EqualTo("Pass"))
             f.ChangeStatus("FAIL", f.RCOpiate, f.LblDefault)
-            Assert.That(Colour(f.RCOpiate), [Is].EqualTo(Color.FromArgb(255, Color.Red)))
+            Assert.That(Mark(f.RCOpiate), [Is].EqualTo("Fail"))
             f.ChangeStatus("Unknown", f.RCOpiate, f.LblDefault)
-            Assert.That(Colour(f.RCOpiate), [Is].EqualTo(Color.FromArgb(255, Color.Gold)))
+            Assert.That(Mark(f.RCOpiate), [Is].EqualTo("Unknown"))
             f.GetStatus(f.RCOpiate, f.LblDefault)
             f.ChangeStatus("Back", f.RCOpiate, f.LblDefault)
             Assert.That(f.RCOpiate.LblStatus.Image, [Is].Null)
