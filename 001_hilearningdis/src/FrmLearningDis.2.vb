@@ -69,7 +69,7 @@ Partial Public Class FrmLearningDis
             'cause of learning disability
             If HistoryLine.ReadCode.Substring(0, 5) = "PJ0.." Or _
             HistoryLine.ReadCode.Substring(0, 5) = "PK5.." Or _
-            HistoryLine.ReadCode.Substring(0, 5) = "PJ63z." Or _
+            HistoryLine.ReadCode.Substring(0, 5) = "PJ63z" Or _
             HistoryLine.ReadCode.Substring(0, 5) = "B927." Or _
             HistoryLine.ReadCode.Substring(0, 5) = "C375z" Or _
             HistoryLine.ReadCode.Substring(0, 5) = "C30z." Or _
@@ -210,7 +210,7 @@ Partial Public Class FrmLearningDis
                         HistoryLine.ReadCodeDescription, _
                         "PJ0..", _
                         "PK5..", _
-                        "PJ63z.", _
+                        "PJ63z", _
                         "B927.", _
                         "C375z", _
                         "C30z.", _
@@ -526,6 +526,10 @@ Partial Public Class FrmLearningDis
         ' This returns to TabPage3 the same way, replacing whichever page is showing.
         TabControl1.TabPages.Clear()
         TabControl1.Controls.Add(TabPage3)
+    End Sub
+    Public Overrides Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        Show_History()
+        History.Dispose()
     End Sub
 
 
