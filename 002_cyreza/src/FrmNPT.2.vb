@@ -157,6 +157,7 @@ Partial Public Class FrmNPT
                   RCEvent.ReadCode.Substring(0, 5) = "2B6B." Or _
                   RCEvent.ReadCode.Substring(0, 5) = "2B7B." Then
                 Histgrid.Rows.Add(RCEvent.StartDate, RCEvent.ReadCodeDescription, RCEvent.ReadCodeMeaningExtension)
+                PopHist(MonitoringHist, RCEvent.StartDate, RCEvent.ReadCodeDescription, RCEvent.ReadCodeMeaningExtension)
             End If
 
             If RCEvent.ReadCode.Substring(0, 5) = "8HZ.." Or _
@@ -423,6 +424,37 @@ Partial Public Class FrmNPT
 
         ' The extensions are amended before handing over to the base click handler.
         MyBase.ToolStripButton6_Click(sender, e)
+    End Sub
+
+    Public Overrides Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        Show_History()
+        History.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' FrmHistGrid reads MonitoringHist through the shared HistArray while it is shown modally. The
+    ''' list is cleared afterwards so the next opening starts empty.
+    ''' </summary>
+    Private Sub BtnMonitoring_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMonitoring.Click
+        Dim HistForm As New FrmHistGrid
+        HistArray.Add(MonitoringHist)
+        HistForm.ShowDialog()
+        HistArray.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Enable sets the NPTFlag popup and Disable clears it; the buttons swap once the flag is stored.
+    ''' </summary>
+    Private Sub BtnPopup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnable.Click, BtnDisable.Click
+        Dim Enable As Boolean = sender Is BtnEnable
+        Try
+            If gpasscode.SetPatientFlag(p, "NPTFlag", If(Enable, "1", "0")) Then
+                BtnEnable.Visible = Not Enable
+                BtnDisable.Visible = Enable
+            End If
+        Catch ex As Exception
+            MsgBox("Unable to set popup")
+        End Try
     End Sub
 
 End Class

@@ -13,10 +13,10 @@ Partial Public Class FrmNPT
     Dim DiagnosisGroup As Boolean
     Dim StartedGroup As Boolean
     Dim dates As Boolean
-    Dim MonitoringHist(,) As String
+    Dim MonitoringHist(40, 2) As String
     Dim saved As Boolean
     Dim Started As DateTime
-    Dim History As TalrivikDC.History
+    Dim History As New TalrivikDC.History
     ''' <summary>
     ''' Shared, so one list serves every open instance of this form.
     ''' </summary>
@@ -214,7 +214,7 @@ Partial Public Class FrmNPT
 #Region "Summary Click"
 
 
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs)
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
         Dim Process As New Process
         ' The default browser executable is started with the URL as its argument.
         Dim StartInfo = New ProcessStartInfo(GetDefaultBrowser)
