@@ -100,6 +100,8 @@ Partial Public Class FrmNPT
     Private Sub FrmNPT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' When AbortFlag is set, the form closes before any list, tree or grid label is filled.
         If AbortFlag = True Then Me.Close() : Exit Sub
+        ' Show_History reads the DMARD prescriptions, which load only when asked for.
+        Prescriptions = True
         Me.Text = "(NPT) " + PatientName
         ' Key "0" is a blank entry with 0 instead of 2 as its third argument, so the combo can
         ' show no result. The other entries are keyed "1" upward in the order added.

@@ -1,0 +1,143 @@
+Imports cyreza
+
+<TestFixture>
+Public Class T002NPT
+
+    <Test>
+    Public Sub OpensWithListsTreeAndPopupFlag()
+        Dim r = NewRecord()
+        r.SetFlag("NPTFlag", "1")
+        Using f = Open(New FrmNPT)
+            Assert.That(f.Text, Does.StartWith("(NPT) Alex Sample"))
+            Assert.That(f.RcCProtein.rclist, Has.Count.EqualTo(6))
+            Assert.That(f.RcCLeft.rclist, Has.Count.EqualTo(14))
+            Assert.That(f.TreeView1.Nodes(0).Nodes, Has.Count.EqualTo(3))
+            Assert.That(f.BtnDisable.Visible And Not f.BtnEnable.Visible)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ShowsHistorySummaryAndPrescription()
+        Dim r = NewRecord()
+        AddHistory(r, "9kD..", "NPT - enhanced service", "", #6/1/2025#)
+        AddHistory(r, "66P5.", "High risk drug treatment started", "[Methotrexate]", #6/2/2025#)
+        AddHistory(r, "N040.", "Rheumatoid arthritis", "", #5/1/2025#)
+        AddHistory(r, "H33..", "Asthma", "", #7/1/2025#)
+        AddPrescription(r, "10010300", "Methotrexate 2.5mg tablets", #6/3/2025#)
+        Main.Prescriptions = False
+        Using f = Open(New FrmNPT)
+            Assert.That(f.Histgrid.Rows.Count, [Is].EqualTo(3))
+            Assert.That(f.Histgrid.Rows(0).Cells(1).Value, [Is].EqualTo("High risk drug treatment started"))
+            Assert.That(f.HistGridX.Rows(2).Cells(3).Value, [Is].EqualTo("[Methotrexate]"))
+            Assert.That(f.HistGridX.Rows(3).Cells(3).Value, [Is].EqualTo("Rheumatoid arthritis"))
+            Assert.That(f.HistGridX.Rows(4).Cells(3).Value, [Is].EqualTo("Methotrexate 2.5mg tablets"))
+            Raise(f.HistGridX, "OnCellContentClick", New DataGridViewCellEventArgs(1, 3))
+            Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub NavigatesByTheTree()
+        Dim log As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+        NewRecord()
+        Using f = Open(New FrmNPT)
+            Dim summary As TreeNode = f.TreeView1.Nodes(0)
+            Click(f, summary.Nodes("ES"))
+            Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
+            Click(f, summary.Nodes("Monitoring"))
+            Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage3))
+            Click(f, summary.Nodes("CKS"))
+        End Using
+        Dim until As Date = Now.AddSeconds(10)
+        Do While IO.File.ReadAllText(log) = "" AndAlso Now < until
+            Threading.Thread.Sleep(50)
+        Loop
+        Assert.That(IO.File.ReadAllText(log), Does.Contain("http://www.cks.nhs.uk/dmards"))
+    End Sub
+
+    <Test>
+    Public Sub RefusesATreatmentStartWithoutADrug()
+        Dim r = NewRecord()
+        Using f = Open(New FrmNPT)
+            f.RCStarted.Value = 1
+            Dim shown = Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.OK)
+            Assert.That(shown(0), Does.Contain("without indicating a drug name"))
+            Assert.That(f.IsDisposed, [Is].False)
+            Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
+        End Using
+        Assert.That(Filed(r, "66P5."), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub FilesTheDrugBloodsAndAppointments()
+        Dim r = NewRecord()
+        Using f = Open(New FrmNPT)
+            f.RCStarted.Value = 1
+            f.CmboDrug.SelectedItem = "Methotrexate"
+            f.TxtDuration.Text = "6 months"
+            f.RCBloods.Value = 1
+            f.ListBloods.SetItemChecked(0, True)
+            f.ListBloods.SetItemChecked(2, True)
+            f.RCApp.Value = 1
+            f.DTPickerApp.Value = #3/4/2026#
+            f.RCNextBloods.Value = 1
+            f.DTPickerNextBloods.Value = #5/6/2026#
+            f.ToolStripButton6.PerformClick()
+        End Using
+        Assert.That(Filed(r, "66P5.")(0)("ReadCodeMeaningExtension"), [Is].EqualTo("[Methotrexate] Duration - 6 months"))
+        Assert.That(Filed(r, "414..")(0)("ReadCodeMeaningExtension"), [Is].EqualTo("FBC, LFT's"))
+        Assert.That(Filed(r, "6612.")(0)("ReadCodeMeaningExtension"), [Is].EqualTo("04/03/2026"))
+        Assert.That(Filed(r, "41B1.")(0)("ReadCodeMeaningExtension"), [Is].EqualTo("Next blood tests due - 06/05/2026"))
+    End Sub
+
+    <Test>
+    Public Sub ShowsTheMonitoringHistory()
+        Dim r = NewRecord()
+        AddHistory(r, "4692.", "Urine blood test negative", "", #9/1/2025#)
+        AddHistory(r, "414..", "Blood sent to lab", "FBC", #9/2/2025#)
+        AddHistory(r, "2B72.", "O/E - Visual acuity L-eye =6/6", "", #9/3/2025#)
+        AddHistory(r, "N040.", "Rheumatoid arthritis", "", #5/1/2025#)
+        Dim shown As New List(Of String)
+        Using f = Open(New FrmNPT), closer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each g In Application.OpenForms.OfType(Of FrmHistGrid).ToList()
+                                            For Each row As DataGridViewRow In g.DataGridView1.Rows
+                                                shown.Add(CStr(row.Cells(1).Value))
+                                            Next
+                                            g.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Click(f, f.TreeView1.Nodes(0).Nodes("Monitoring"))
+            f.BtnMonitoring.PerformClick()
+        End Using
+        Assert.That(shown, [Is].EqualTo({"O/E - Visual acuity L-eye =6/6", "Blood sent to lab", "Urine blood test negative"}))
+        Assert.That(FrmNPT.HistArray, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub SetsAndClearsThePopupFlag()
+        Dim r = NewRecord()
+        Using f = Open(New FrmNPT)
+            Assert.That(f.BtnEnable.Visible And Not f.BtnDisable.Visible)
+            f.BtnEnable.PerformClick()
+            Assert.That(Reread(r).GetFlag("NPTFlag"), [Is].EqualTo("1"))
+            Assert.That(f.BtnDisable.Visible And Not f.BtnEnable.Visible)
+            f.BtnDisable.PerformClick()
+            Assert.That(Reread(r).GetFlag("NPTFlag"), [Is].EqualTo("0"))
+            Assert.That(f.BtnEnable.Visible And Not f.BtnDisable.Visible)
+        End Using
+    End Sub
+
+    ''' <summary>Clicks a tree node as the tree does.</summary>
+    Private Shared Sub Click(ByVal f As FrmNPT, ByVal node As TreeNode)
+        Raise(f.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))
+    End Sub
+
+    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+End Class
