@@ -13,10 +13,10 @@ Partial Public Class FrmNPT
     Dim DiagnosisGroup As Boolean
     Dim StartedGroup As Boolean
     Dim dates As Boolean
-    Dim MonitoringHist(,) As String
+    Dim MonitoringHist(40, 2) As String
     Dim saved As Boolean
     Dim Started As DateTime
-    Dim History As TalrivikDC.History
+    Dim History As New TalrivikDC.History
     ''' <summary>
     ''' Shared, so one list serves every open instance of this form.
     ''' </summary>
@@ -100,6 +100,8 @@ Partial Public Class FrmNPT
     Private Sub FrmNPT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' When AbortFlag is set, the form closes before any list, tree or grid label is filled.
         If AbortFlag = True Then Me.Close() : Exit Sub
+        ' Show_History reads the DMARD prescriptions, which load only when asked for.
+        Prescriptions = True
         Me.Text = "(NPT) " + PatientName
         ' Key "0" is a blank entry with 0 instead of 2 as its third argument, so the combo can
         ' show no result. The other entries are keyed "1" upward in the order added.
@@ -214,7 +216,7 @@ Partial Public Class FrmNPT
 #Region "Summary Click"
 
 
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs)
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
         Dim Process As New Process
         ' The default browser executable is started with the URL as its argument.
         Dim StartInfo = New ProcessStartInfo(GetDefaultBrowser)
