@@ -73,6 +73,20 @@ Public Module Support
         Return shown
     End Function
 
+    ''' <summary>Points the default browser at the stand-in, runs the action and returns the
+    ''' addresses the browser was asked to open.</summary>
+    Public Function Browsed(ByVal action As Action) As String
+        Dim log As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+        action()
+        Dim until As Date = Now.AddSeconds(10)
+        Do While IO.File.ReadAllText(log) = "" AndAlso Now < until
+            Thread.Sleep(50)
+        Loop
+        Return IO.File.ReadAllText(log)
+    End Function
+
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()
         Return Reread(r).History.Select("ReadCode = '" & code & "'")

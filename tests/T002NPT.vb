@@ -31,30 +31,21 @@ Public Class T002NPT
             Assert.That(f.HistGridX.Rows(2).Cells(3).Value, [Is].EqualTo("[Methotrexate]"))
             Assert.That(f.HistGridX.Rows(3).Cells(3).Value, [Is].EqualTo("Rheumatoid arthritis"))
             Assert.That(f.HistGridX.Rows(4).Cells(3).Value, [Is].EqualTo("Methotrexate 2.5mg tablets"))
-            Raise(f.HistGridX, "OnCellContentClick", New DataGridViewCellEventArgs(1, 3))
+            ClickCell(f.HistGridX, 3)
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
         End Using
     End Sub
 
     <Test>
     Public Sub NavigatesByTheTree()
-        Dim log As String = IO.Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
-        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
         NewRecord()
         Using f = Open(New FrmNPT)
-            Dim summary As TreeNode = f.TreeView1.Nodes(0)
-            Click(f, summary.Nodes("ES"))
+            ClickNode(f.TreeView1, "ES")
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
-            Click(f, summary.Nodes("Monitoring"))
+            ClickNode(f.TreeView1, "Monitoring")
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage3))
-            Click(f, summary.Nodes("CKS"))
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "CKS")), Does.Contain("http://www.cks.nhs.uk/dmards"))
         End Using
-        Dim until As Date = Now.AddSeconds(10)
-        Do While IO.File.ReadAllText(log) = "" AndAlso Now < until
-            Threading.Thread.Sleep(50)
-        Loop
-        Assert.That(IO.File.ReadAllText(log), Does.Contain("http://www.cks.nhs.uk/dmards"))
     End Sub
 
     <Test>
@@ -110,7 +101,7 @@ Public Class T002NPT
                                         Next
                                     End Sub
             closer.Start()
-            Click(f, f.TreeView1.Nodes(0).Nodes("Monitoring"))
+            ClickNode(f.TreeView1, "Monitoring")
             f.BtnMonitoring.PerformClick()
         End Using
         Assert.That(shown, [Is].EqualTo({"O/E - Visual acuity L-eye =6/6", "Blood sent to lab", "Urine blood test negative"}))
@@ -129,15 +120,6 @@ Public Class T002NPT
             Assert.That(Reread(r).GetFlag("NPTFlag"), [Is].EqualTo("0"))
             Assert.That(f.BtnEnable.Visible And Not f.BtnDisable.Visible)
         End Using
-    End Sub
-
-    ''' <summary>Clicks a tree node as the tree does.</summary>
-    Private Shared Sub Click(ByVal f As FrmNPT, ByVal node As TreeNode)
-        Raise(f.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))
-    End Sub
-
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
 End Class

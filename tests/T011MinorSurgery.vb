@@ -28,9 +28,6 @@ Public Class T011MinorSurgery
     <Test>
     Public Sub TreeAndSummaryRowsOpenTheirPagesAndTheConsentDocument()
         NewRecord()
-        Dim log As String = IO.Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
-        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
         Using f = Open(New FrmMinorSurgery)
             ClickNode(f.TreeView1, "Injections")
             Assert.That(f.TabControl1.TabPages.Cast(Of TabPage).Single(), [Is].SameAs(f.TabPage4))
@@ -39,9 +36,8 @@ Public Class T011MinorSurgery
             Assert.That(f.RTFnotes.Text, Does.Contain("Consent"))
             ClickCell(f.HistGridX, 4)
             Assert.That(f.TabControl1.TabPages.Cast(Of TabPage).Single(), [Is].SameAs(f.TabPage5))
-            ClickNode(f.TreeView1, "Consent")
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "Consent")), Does.Contain("consent.pdf"))
         End Using
-        Assert.That(New Constraints.ActualValueDelegate(Of String)(Function() IO.File.ReadAllText(log)), Does.Contain("consent.pdf").After(5000, 100))
     End Sub
 
     <Test>
