@@ -1446,8 +1446,8 @@ namespace hi_anticoag
 					BtnDisable.Visible = false;
 				}
 			}
-			// Row 0 is the header. Rows 1 to 9 are labelled here, and Show_History fills column 1
-			// (date) and column 2 (comments). HistGridX shows rows 0 to 9, and the indices checked
+			// Row 0 is the header. Rows 1 to 10 are labelled here, and Show_History fills column 1
+			// (date) and column 2 (comments). HistGridX shows rows 0 to 10, and the indices checked
 			// in RCES_ValueChange refer to these rows.
 			GridArray3[0, 0] = "Data";
 			GridArray3[0, 1] = "Date";
@@ -1460,8 +1460,8 @@ namespace hi_anticoag
 			GridArray3[6, 0] = "Target INR";
 			GridArray3[7, 0] = "Anticoag therapy discussed";
 			GridArray3[8, 0] = "Locus of care";
-			GridArray3[8, 0] = "Warfarin therapy stopped";
-			GridArray3[9, 0] = "Anticoag - enhanced service complete";
+			GridArray3[9, 0] = "Warfarin therapy stopped";
+			GridArray3[10, 0] = "Anticoag - enhanced service complete";
 			// History stays visible while the background work runs. It is disposed in
 			// BackgroundWorker1_RunWorkerCompleted.
 			History.Show();
@@ -1950,13 +1950,13 @@ namespace hi_anticoag
 				GridArray3[3, 2] = warfEvent;
 			}
 			
-			// Ten rows, one for each GridArray3 row 0 to 9. The header row 0 is shaded
+			// Eleven rows, one for each GridArray3 row 0 to 10. The header row 0 is shaded
 			// LightSteelBlue.
-			for (indexer = 0; indexer <= 9; indexer++)
+			for (indexer = 0; indexer <= 10; indexer++)
 			{
 				HistGridX.Rows.Add();
 			}
-			for (indexer = 0; indexer <= 9; indexer++)
+			for (indexer = 0; indexer <= 10; indexer++)
 			{
 				HistGridX.CurrentCell = HistGridX.Rows[0].Cells[0];
 				HistGridX.CurrentCell.Style.BackColor = Color.LightSteelBlue;
