@@ -17,8 +17,9 @@ namespace garbevia
 		DateTime MedReview;
 		DateTime Diagnosis;
 		/// <summary>
-		/// Set only while setdateslocal moves the picker. DTPickerHosp_ValueChanged reads it so
-		/// that a date pushed in by code does not tick RCHosp as if the user had picked it.
+		/// Set only while setdateslocal or RCHosp_ValueChange moves the picker.
+		/// DTPickerHosp_ValueChanged reads it so that a date pushed in by code does not tick RCHosp
+		/// as if the user had picked it.
 		/// </summary>
 		bool dates;
 		/// <summary>
@@ -767,10 +768,13 @@ namespace garbevia
 
 		private void RCHosp_ValueChange()
 		{
-			// Unticking the hospital item puts the picker back to the consultation date.
+			// Unticking the hospital item puts the picker back to the consultation date, under the
+			// same dates guard as setdateslocal so the move does not tick RCHosp again.
 			if (FormLoaded & RCHosp.Value == 0)
 			{
+				dates = true;
 				DTPickerHosp.Value = TalrivikDC.Main.DateConsult;
+				dates = false;
 			}
 		}
 
