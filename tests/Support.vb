@@ -73,6 +73,74 @@ Public Module Support
         Return shown
     End Function
 
+    ''' <summary>Raises a control's event as the control itself does on a user's click, through its
+    ''' protected On... method (e.g. "OnNodeMouseClick", "OnCellContentClick", "OnLinkClicked").</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Clicks the tree node at the path (node texts joined by "\").</summary>
+    Public Sub ClickNode(ByVal tree As TreeView, ByVal path As String)
+        Dim nodes As TreeNodeCollection = tree.Nodes
+        Dim node As TreeNode = Nothing
+        For Each text As String In path.Split("\"c)
+            node = nodes.Cast(Of TreeNode)().First(Function(n) n.Text = text)
+            nodes = node.Nodes
+        Next
+        Raise(tree, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))
+    End Sub
+
+    ''' <summary>Runs the action; when it shows a form of type T (a dialog), reads it with read and closes
+    ''' it. Returns what was read, or Nothing when no such form showed.</summary>
+    Public Function Shown(Of T As Form, R)(ByVal action As Action, ByVal read As Func(Of T, R)) As R
+        Dim result As R = Nothing
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso f.Visible Then
+                                           timer.Stop()
+                                           result = read(DirectCast(f, T))
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return result
+    End Function
+
+    ''' <summary>Runs the action with the stand-in browser as this machine's browser and returns the
+    ''' addresses it was asked to open ("" when none within a few seconds).</summary>
+    Public Function Browsed(ByVal action As Action) As String
+        Dim log As String = IO.Path.GetTempFileName()
+        IO.File.Delete(log)
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+        action()
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until IO.File.Exists(log) OrElse Now > until
+            Thread.Sleep(50)
+        Loop
+        Thread.Sleep(100)
+        Return If(IO.File.Exists(log), IO.File.ReadAllText(log).Trim(), "")
+    End Function
+
+    ''' <summary>An item's status mark, by its colour: "Pass" green, "Fail" red, "Unknown" gold; "" when none.</summary>
+    Public Function MarkOf(ByVal rc As RCvalue) As String
+        If rc.LblStatus.Image Is Nothing Then Return ""
+        Select Case DirectCast(rc.LblStatus.Image, Drawing.Bitmap).GetPixel(6, 6).ToArgb()
+            Case Drawing.Color.Green.ToArgb() : Return "Pass"
+            Case Drawing.Color.Red.ToArgb() : Return "Fail"
+            Case Drawing.Color.Gold.ToArgb() : Return "Unknown"
+        End Select
+        Return "?"
+    End Function
+
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()
         Return Reread(r).History.Select("ReadCode = '" & code & "'")
