@@ -94,23 +94,17 @@ Public Module Support
     ''' it. Returns what was read, or Nothing when no such form showed.</summary>
     Public Function Shown(Of T As Form, R)(ByVal action As Action, ByVal read As Func(Of T, R)) As R
         Dim result As R = Nothing
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
-                                           timer.Stop()
-                                           result = read(DirectCast(f, T))
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                       If f Is Nothing Then Return
+                                       timer.Stop()
+                                       result = read(f)
+                                       f.Close()
+                                   End Sub
+            timer.Start()
             action()
-        Finally
-            timer.Dispose()
-        End Try
+        End Using
         Return result
     End Function
 
