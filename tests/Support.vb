@@ -73,18 +73,44 @@ Public Module Support
         Return shown
     End Function
 
-    ''' <summary>Points the default browser at the stand-in, runs the action and returns the
-    ''' addresses the browser was asked to open.</summary>
+    ''' <summary>Raises a control's event as the control itself does on a user's click, through its
+    ''' protected On... method (e.g. "OnNodeMouseClick", "OnCellContentClick", "OnLinkClicked").</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Runs the action; when it shows a form of type T (a dialog), reads it with read and closes
+    ''' it. Returns what was read, or Nothing when no such form showed.</summary>
+    Public Function Shown(Of T As Form, R)(ByVal action As Action, ByVal read As Func(Of T, R)) As R
+        Dim result As R = Nothing
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                       If f Is Nothing Then Return
+                                       timer.Stop()
+                                       result = read(f)
+                                       f.Close()
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return result
+    End Function
+
+    ''' <summary>Runs the action with the stand-in browser as this machine's browser and returns the
+    ''' addresses it was asked to open ("" when none within a few seconds).</summary>
     Public Function Browsed(ByVal action As Action) As String
         Dim log As String = IO.Path.GetTempFileName()
+        IO.File.Delete(log)
         Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
         Environment.SetEnvironmentVariable("BROWSER_LOG", log)
         action()
-        Dim until As Date = Now.AddSeconds(10)
-        Do While IO.File.ReadAllText(log) = "" AndAlso Now < until
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until IO.File.Exists(log) OrElse Now > until
             Thread.Sleep(50)
         Loop
-        Return IO.File.ReadAllText(log)
+        Thread.Sleep(100)
+        Return If(IO.File.Exists(log), IO.File.ReadAllText(log).Trim(), "")
     End Function
 
     ''' <summary>The record's history rows of one code, as filed.</summary>
@@ -100,12 +126,12 @@ Public Module Clicks
     ''' <summary>Clicks the tree node with the key, raising NodeMouseClick as the tree does.</summary>
     Public Sub ClickNode(ByVal tree As TreeView, ByVal key As String)
         Dim node As TreeNode = tree.Nodes.Find(key, True)(0)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+        Raise(tree, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))
     End Sub
 
     ''' <summary>Clicks a cell's content, raising CellContentClick as the grid does.</summary>
     Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal col As Integer = 1)
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(col, row))
     End Sub
 
     ''' <summary>The item's status mark: "Pass", "Fail", "Unknown", or "" for none.</summary>
