@@ -435,8 +435,8 @@ Public Class AlcUsers
         Loop Until x > 11
     End Sub
     Private Sub HistGridx_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HistGridX.CellContentClick
-        ' Row 0 is the header row of HistGridX. Rows 1 and 2 open the commencing tab, and rows 3
-        ' to 5 open the management tab.
+        ' Row 0 is the header row of HistGridX. Rows 1, 2 and 5 open the commencing tab, and rows 3
+        ' and 4 open the management tab.
         Select Case e.RowIndex
             Case 0
                 TabControl1.TabPages.Clear()
@@ -463,7 +463,7 @@ Public Class AlcUsers
                 Me.RTFnotes.Rtf = ""
             Case 5
                 TabControl1.TabPages.Clear()
-                TabControl1.Controls.Add(TabPage4)
+                TabControl1.Controls.Add(TabPage2)
                 Me.RTFnotes.Rtf = ""
             Case Else
         End Select
@@ -768,7 +768,7 @@ Public Class AlcUsers
         End If
     End Sub
 
-    Private Sub RCUnits_ValueChange()
+    Private Sub RCUnits_ValueChange() Handles RCUnits.ValueChange
         If FormLoaded Then
             If RCUnits.Value = 1 Then
                 Call GetStatus(RCUnits, LblDefault) 'set status if has never been set
