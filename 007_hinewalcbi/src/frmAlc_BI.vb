@@ -306,7 +306,8 @@ Public Class FrmAlc_BI
     End Sub
 
     ''' <summary>
-    ''' Sums the Tag of every checked radio button inside a GroupBox placed directly on TabPage1.
+    ''' Sums the Tag of every checked and enabled radio button inside a GroupBox placed directly on
+    ''' TabPage1, so answers left on questions 2 to 4 after question 1 disables them do not count.
     ''' Tags are strings "0" to "4" and are converted implicitly under Option Strict Off. For
     ''' example, Q1 Monthly (2) plus Q2 Less than monthly (1) gives 3, shown as "3 - Positive".
     ''' </summary>
@@ -318,7 +319,7 @@ Public Class FrmAlc_BI
                 For Each rbtn As Control In ctl.Controls
                     If TypeOf rbtn Is RadioButton Then
                         Dim rb As RadioButton = rbtn
-                        If rb.Checked = True Then
+                        If rb.Checked = True And rb.Enabled = True Then
                             Alcresult += rb.Tag
                         End If
                     End If
