@@ -78,4 +78,54 @@ Public Module Support
         Return Reread(r).History.Select("ReadCode = '" & code & "'")
     End Function
 
+    ''' <summary>The status mark an item shows: "Pass" (green), "Fail" (red), "Unknown" (gold), "" for
+    ''' none, "?" for any other image.</summary>
+    Public Function Mark(ByVal rc As RCvalue) As String
+        Dim img As Drawing.Bitmap = TryCast(rc.LblStatus.Image, Drawing.Bitmap)
+        If img Is Nothing Then Return ""
+        Select Case img.GetPixel(img.Width \ 2, img.Height \ 2).ToArgb()
+            Case Drawing.Color.Green.ToArgb() : Return "Pass"
+            Case Drawing.Color.Red.ToArgb() : Return "Fail"
+            Case Drawing.Color.Gold.ToArgb() : Return "Unknown"
+        End Select
+        Return "?"
+    End Function
+
+    ''' <summary>Raises a control's event as the control itself does, through its protected On... method
+    ''' (tree node clicks, link clicks, grid cell clicks).</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Runs the action; the modal form of type T that it opens is handed to use, which closes it.</summary>
+    Public Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal use As Action(Of T))
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   If dialog Is Nothing Then Return
+                                   timer.Stop()
+                                   use(dialog)
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Runs the action with the stand-in browser as this machine's browser and returns the
+    ''' addresses it was asked to open.</summary>
+    Public Function Browsed(ByVal action As Action) As String
+        Dim log As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+        action()
+        Dim until As Date = Now.AddSeconds(10)
+        Do While New IO.FileInfo(log).Length = 0 AndAlso Now < until
+            Thread.Sleep(50)
+        Loop
+        Return IO.File.ReadAllText(log)
+    End Function
+
 End Module
