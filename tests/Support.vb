@@ -83,17 +83,10 @@ Public Module Support
     ''' it. Returns what was read, or Nothing when no such form showed.</summary>
     Public Function Shown(Of T As Form, R)(ByVal action As Action, ByVal read As Func(Of T, R)) As R
         Dim result As R = Nothing
-        Using timer As New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                       If f Is Nothing Then Return
-                                       timer.Stop()
-                                       result = read(f)
-                                       f.Close()
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
+        WithDialog(Of T)(action, Sub(f)
+                                     result = read(f)
+                                     f.Close()
+                                 End Sub)
         Return result
     End Function
 
@@ -118,6 +111,36 @@ Public Module Support
         Return Reread(r).History.Select("ReadCode = '" & code & "'")
     End Function
 
+    ''' <summary>The status mark an item shows: "Pass" (green), "Fail" (red), "Unknown" (gold), "" for
+    ''' none, "?" for any other image.</summary>
+    Public Function Mark(ByVal rc As RCvalue) As String
+        Dim img As Drawing.Bitmap = TryCast(rc.LblStatus.Image, Drawing.Bitmap)
+        If img Is Nothing Then Return ""
+        Select Case img.GetPixel(img.Width \ 2, img.Height \ 2).ToArgb()
+            Case Drawing.Color.Green.ToArgb() : Return "Pass"
+            Case Drawing.Color.Red.ToArgb() : Return "Fail"
+            Case Drawing.Color.Gold.ToArgb() : Return "Unknown"
+        End Select
+        Return "?"
+    End Function
+
+    ''' <summary>Runs the action; the modal form of type T that it opens is handed to use, which closes it.</summary>
+    Public Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal use As Action(Of T))
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   If dialog Is Nothing Then Return
+                                   timer.Stop()
+                                   use(dialog)
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
 End Module
 
 ''' <summary>Clicks the templates' trees and grids as a user's click does, and reads the status marks.</summary>
@@ -133,16 +156,6 @@ Public Module Clicks
     Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal col As Integer = 1)
         Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(col, row))
     End Sub
-
-    ''' <summary>The item's status mark: "Pass", "Fail", "Unknown", or "" for none.</summary>
-    Public Function Mark(ByVal rc As RCvalue) As String
-        If rc.LblStatus.Image Is Nothing Then Return ""
-        Select Case CType(rc.LblStatus.Image, Drawing.Bitmap).GetPixel(6, 6).ToArgb()
-            Case Drawing.Color.Green.ToArgb() : Return "Pass"
-            Case Drawing.Color.Red.ToArgb() : Return "Fail"
-            Case Else : Return "Unknown"
-        End Select
-    End Function
 
     ''' <summary>Chooses the combo's entry with the key's index, as the user picks it.</summary>
     Public Sub Choose(ByVal combo As RcCombo, ByVal index As Integer)
