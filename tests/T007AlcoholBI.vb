@@ -104,8 +104,7 @@ Public Class T007AlcoholBI
     Public Sub GuidanceLinksOpenInTheBrowser()
         NewRecord()
         Using f = Open(New FrmAlc_BI)
-            Dim node = f.TreeView1.Nodes.Find("FAST", True)(0)
-            Assert.That(Browsed(Sub() Raise(f.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))), Does.Contain("gen_fast_units.pdf"))
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "FAST")), Does.Contain("gen_fast_units.pdf"))
             Assert.That(Browsed(Sub() f.BtnSign74.PerformClick()), Does.Contain("74/annex2.html"))
         End Using
     End Sub

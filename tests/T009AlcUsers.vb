@@ -102,15 +102,9 @@ Public Class T009AlcUsers
     Public Sub InformationBoxesAndLinks()
         NewRecord()
         Using f = Open(New AlcUsers)
-            Dim heading As String = ""
-            WithDialog(Of InformationBox)(Sub() Raise(f.LblTrigger, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LblTrigger.Links(0))),
-                                          Sub(d)
-                                              heading = d.Text
-                                              d.Close()
-                                          End Sub)
+            Dim heading = Shown(Of InformationBox, String)(Sub() Raise(f.LblTrigger, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LblTrigger.Links(0))), Function(d) d.Text)
             Assert.That(heading, [Is].EqualTo("Enhanced Service claims?"))
-            Dim node = f.TreeView1.Nodes.Find("Detox", True)(0)
-            Assert.That(Browsed(Sub() Raise(f.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0))), Does.Contain("detox_regime.pdf"))
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "Detox")), Does.Contain("detox_regime.pdf"))
         End Using
     End Sub
 
@@ -118,7 +112,7 @@ Public Class T009AlcUsers
     Public Sub CompletedRowOpensThePageWithESCompleted()
         NewRecord()
         Using f = Open(New AlcUsers)
-            Raise(f.HistGridX, "OnCellContentClick", New DataGridViewCellEventArgs(1, 5))
+            ClickCell(f.HistGridX, 5)
             Assert.That(f.TabControl1.TabPages(0).Contains(f.RCOffES))
         End Using
     End Sub
