@@ -54,7 +54,7 @@ Public Module Main
     End Function
 
     ''' <summary>Opens the record the clinical system names and sets the patient context.</summary>
-    Friend Sub OpenRecord()
+    Public Sub OpenRecord()
         Try
             Record = New NewGpass.Record(NewGpass.Record.RecordFile)
         Catch ex As Exception
