@@ -93,8 +93,8 @@ Public Class FrmReferral
         ' The Tag, not the Text, is what Calc_Wells adds up. Both must be set together, or the
         ' shown answer and the total disagree.
         LblA1.Tag = FrmDVT.A1
-        ' The highlight and the A flag are set only when the text is exactly "1". The flag decides
-        ' which way the next click toggles.
+        ' The highlight and the A flag are set only when the text is the ticked value ("1", or "-2"
+        ' for A10). The flag decides which way the next click toggles.
         If LblA1.Text = "1" Then
             LblA1.BackColor = Color.LightSteelBlue
             A1 = True
@@ -149,7 +149,7 @@ Public Class FrmReferral
         End If
         LblA10.Text = FrmDVT.A10
         LblA10.Tag = FrmDVT.A10
-        If LblA10.Text = "1" Then
+        If LblA10.Text = "-2" Then
             LblA10.BackColor = Color.LightSteelBlue
             A10 = True
         End If
@@ -160,10 +160,10 @@ Public Class FrmReferral
         ' The address parts are joined with commas and blank parts are skipped. Example: Address1
         ' "a", Address2 "b" and Postcode "p" give "a, b, p".
         If p.Address1 <> "" Then
-            TxtAddress.Text = p.Address1 & ", "
+            TxtAddress.Text = p.Address1
         End If
         If p.Address2 <> "" Then
-            TxtAddress.Text = TxtAddress.Text & p.Address2
+            TxtAddress.Text = TxtAddress.Text & ", " & p.Address2
         End If
         If p.Address3 <> "" Then
             TxtAddress.Text = TxtAddress.Text & ", " & p.Address3

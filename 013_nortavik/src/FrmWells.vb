@@ -25,6 +25,8 @@ Public Class FrmWells
             FrmDVT.RCWells.Value = 1
             FrmDVT.RCWells.vText = TxtScore.Text
             FrmDVT.Score = TxtScore.Text
+            ' A new recording replaces the answers of an earlier one.
+            FrmDVT.A1 = 0 : FrmDVT.A2 = 0 : FrmDVT.A3 = 0 : FrmDVT.A4 = 0 : FrmDVT.A5 = 0 : FrmDVT.A6 = 0 : FrmDVT.A7 = 0 : FrmDVT.A8 = 0 : FrmDVT.A9 = 0 : FrmDVT.A10 = 0
             If ChkQ1.Checked = True Then FrmDVT.A1 = 1
             If ChkQ2.Checked = True Then FrmDVT.A2 = 1
             If ChkQ3.Checked = True Then FrmDVT.A3 = 1

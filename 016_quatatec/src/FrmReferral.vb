@@ -122,12 +122,13 @@ Public Class FrmReferral
         Me.TxtName.Text = p.FullName()
         ' A CHI number of zero or less is treated as missing, and the box is left empty.
         If p.CHINumber > 0 Then Me.TxtCHI.Text = p.CHINumber
-        ' DateTime.MinValue means no date of birth, so the picker keeps its initial value.
-        If p.DateOfBirth <> System.DateTime.MinValue Then Me.DTPickerDOB.Value = p.DateOfBirth
-        ' Address1 carries its own trailing separator, so Address2 is appended bare. For example,
-        ' "1 High St", "Flat 2", "Town" gives "1 High St, Flat 2, Town".
-        If p.Address1 <> "" Then Me.TxtAddress.Text = (p.Address1 & ", ")
-        If p.Address2 <> "" Then Me.TxtAddress.Text = (Me.TxtAddress.Text & p.Address2)
+        ' DateTime.MinValue means no date of birth: the picker is shown unticked, and an unticked
+        ' date of birth is left out of the letters.
+        If p.DateOfBirth <> System.DateTime.MinValue Then Me.DTPickerDOB.Value = p.DateOfBirth Else Me.DTPickerDOB.ShowCheckBox = True : Me.DTPickerDOB.Checked = False
+        ' Each part after Address1 is appended with its separator, and blank parts are skipped. For
+        ' example, "1 High St", "Flat 2", "Town" gives "1 High St, Flat 2, Town".
+        If p.Address1 <> "" Then Me.TxtAddress.Text = p.Address1
+        If p.Address2 <> "" Then Me.TxtAddress.Text = (Me.TxtAddress.Text & ", " & p.Address2)
         If p.Address3 <> "" Then Me.TxtAddress.Text = (Me.TxtAddress.Text & ", " & p.Address3)
         If p.Address4 <> "" Then Me.TxtAddress.Text = (Me.TxtAddress.Text & ", " & p.Address4)
         If p.Address5 <> "" Then Me.TxtAddress.Text = (Me.TxtAddress.Text & ", " & p.Address5)
@@ -167,7 +168,7 @@ Public Class FrmReferral
         Me.rCHI = Me.TxtCHI.Text
         ' The Date is turned into text by Visual Basic's conversion for the current culture. The
         ' time part appears only when it is not midnight.
-        Me.rDOB = Me.DTPickerDOB.Value
+        Me.rDOB = If(Me.DTPickerDOB.Checked, CStr(Me.DTPickerDOB.Value), "")
         Me.rHomeTel = Me.TxtTel.Text
         Me.rMob = Me.TxtMob.Text
         Me.rGPName = Me.TxtGPName.Text
