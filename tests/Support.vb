@@ -73,6 +73,32 @@ Public Module Support
         Return shown
     End Function
 
+    ''' <summary>Answers each save dialog the action shows as its user does: types the next of the
+    ''' paths as the file name and presses Save (Cancel once the paths run out). Returns the names the
+    ''' dialogs offered.</summary>
+    Public Function SavingAs(ByVal action As Action, ByVal ParamArray paths() As String) As List(Of String)
+        Dim offered As New List(Of String)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "DialogForm" AndAlso f.DialogResult = DialogResult.None Then
+                                           Dim name As ComboBox = f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                           offered.Add(name.Text)
+                                           If offered.Count <= paths.Length Then name.Text = paths(offered.Count - 1)
+                                           f.Controls.OfType(Of Button).First(Function(b) b.Text = If(offered.Count <= paths.Length, "Save", "Cancel")).PerformClick()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return offered
+    End Function
+
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()
         Return Reread(r).History.Select("ReadCode = '" & code & "'")
