@@ -54,22 +54,15 @@ Public Module Support
     ''' and returns the texts the boxes showed.</summary>
     Public Function Answering(ByVal action As Action, ByVal ParamArray answers() As DialogResult) As List(Of String)
         Dim shown As New List(Of String)
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
-                                           shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                           f.DialogResult = If(shown.Count <= answers.Length, answers(shown.Count - 1), DialogResult.Cancel)
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Dispose()
-        End Try
+        Watching(action, Sub()
+                             For Each f As Form In Application.OpenForms
+                                 If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
+                                     shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                     f.DialogResult = If(shown.Count <= answers.Length, answers(shown.Count - 1), DialogResult.Cancel)
+                                     Exit For
+                                 End If
+                             Next
+                         End Sub)
         Return shown
     End Function
 
@@ -78,26 +71,31 @@ Public Module Support
     ''' dialogs offered.</summary>
     Public Function SavingAs(ByVal action As Action, ByVal ParamArray paths() As String) As List(Of String)
         Dim offered As New List(Of String)
+        Watching(action, Sub()
+                             For Each f As Form In Application.OpenForms
+                                 If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "DialogForm" AndAlso f.DialogResult = DialogResult.None Then
+                                     Dim name As ComboBox = f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                     offered.Add(name.Text)
+                                     If offered.Count <= paths.Length Then name.Text = paths(offered.Count - 1)
+                                     f.Controls.OfType(Of Button).First(Function(b) b.Text = If(offered.Count <= paths.Length, "Save", "Cancel")).PerformClick()
+                                     Exit For
+                                 End If
+                             Next
+                         End Sub)
+        Return offered
+    End Function
+
+    ''' <summary>Runs the action while the look, every 50 ms, sees to the windows it opens.</summary>
+    Public Sub Watching(ByVal action As Action, ByVal look As Action)
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "DialogForm" AndAlso f.DialogResult = DialogResult.None Then
-                                           Dim name As ComboBox = f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                           offered.Add(name.Text)
-                                           If offered.Count <= paths.Length Then name.Text = paths(offered.Count - 1)
-                                           f.Controls.OfType(Of Button).First(Function(b) b.Text = If(offered.Count <= paths.Length, "Save", "Cancel")).PerformClick()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
+        AddHandler timer.Tick, Sub() look()
         timer.Start()
         Try
             action()
         Finally
             timer.Dispose()
         End Try
-        Return offered
-    End Function
+    End Sub
 
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()

@@ -18,25 +18,18 @@ Public Class T013Nortavik
     ''' <summary>Presses the button that opens a dialog of type T and, once it shows, acts in it as its
     ''' user does; the dialog is closed after, and a failure inside it is raised here.</summary>
     Private Shared Sub InDialog(Of T As Form)(ByVal button As Button, ByVal act As Action(Of T))
-        Dim failure As Exception = Nothing
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                   If d Is Nothing Then Return
-                                   timer.Stop()
-                                   Try
-                                       act(d)
-                                   Catch ex As Exception
-                                       failure = ex
-                                   End Try
-                                   If Not d.IsDisposed Then d.Close()
-                               End Sub
-        timer.Start()
-        Try
-            button.PerformClick()
-        Finally
-            timer.Dispose()
-        End Try
+        Dim failure As Exception = Nothing, done As Boolean
+        Watching(AddressOf button.PerformClick, Sub()
+                                                    Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                                    If done OrElse d Is Nothing Then Return
+                                                    done = True
+                                                    Try
+                                                        act(d)
+                                                    Catch ex As Exception
+                                                        failure = ex
+                                                    End Try
+                                                    If Not d.IsDisposed Then d.Close()
+                                                End Sub)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
