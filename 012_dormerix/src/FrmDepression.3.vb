@@ -212,7 +212,7 @@ Partial Public Class FrmDepression
                 GetStatus(RCOnES, LblDefault)
                 ChangeStatus("Pass", RCOnES, LblDefault)
                 'RcCSingle and RcCRecurring combination
-                If RcCSingle.CText = "" And RcCRecurring.CText = "" And (GridArray3(3, 1) = "" Or Diagnosisdate < onregdate) Then
+                If RcCSingle.CText = "" And RcCRecurring.CText = "" And (GridArray3(4, 1) = "" Or Diagnosisdate < onregdate) Then
                     'if the diagnosis hasnt been obtained for this ES or it is this ES and there are no aborted diagnoses
                     GetStatus(RCDiagnosis, LblDefault)
                     ChangeStatus("Fail", RCDiagnosis, LblDefault)
@@ -342,7 +342,7 @@ Partial Public Class FrmDepression
             End If
         End If
     End Sub
-    Private Sub RCBPA_ValueChange()
+    Private Sub RCBPA_ValueChange() Handles RCBPA.ValueChange
 
         'B0580 has been recorded or every 5 years is fulfilled
         If FormLoaded Then
@@ -357,7 +357,7 @@ Partial Public Class FrmDepression
             End If
         End If
     End Sub
-    Private Sub RcCSingle_SelectedIndexChanged()
+    Private Sub RcCSingle_SelectedIndexChanged() Handles RcCSingle.SelectedIndexChanged
 
         If FormLoaded Then
             ' The pathway follows whichever combo changed last, not the more severe of the two.
@@ -376,7 +376,7 @@ Partial Public Class FrmDepression
             End If
         End If
     End Sub
-    Private Sub RcCRecurring_SelectedIndexChanged()
+    Private Sub RcCRecurring_SelectedIndexChanged() Handles RcCRecurring.SelectedIndexChanged
 
         If FormLoaded Then
             ' As with RcCSingle, the image now reflects this combo's code even if RcCSingle holds

@@ -138,7 +138,7 @@ Partial Public Class FrmDepression
 
     End Sub
 
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs)
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
 
         Dim Process1 As New Process
         Dim ProcessInfo As New ProcessStartInfo(GetDefaultBrowser())
