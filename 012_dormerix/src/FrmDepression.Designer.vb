@@ -156,17 +156,17 @@ Partial Class FrmDepression
         Me.HistGridX.Columns(0).Width = 20
         Me.HistGridX.Columns(1).Width = 170
         Me.HistGridX.Columns(2).Width = 75
-        Me.HistGridX.Columns(3).Width = 400
+        Me.HistGridX.Columns(3).Width = 290
         Me.HistGridX.Location = New System.Drawing.Point(16, 28)
         Me.HistGridX.Name = "HistGridX"
         Me.HistGridX.ReadOnly = True
         Me.HistGridX.RowHeadersVisible = False
         Me.HistGridX.RowTemplate.Height = 18
-        Me.HistGridX.Size = New System.Drawing.Size(570, 112)
+        Me.HistGridX.Size = New System.Drawing.Size(570, 130)
         '
         'LblEpisodes
         '
-        Me.LblEpisodes.Location = New System.Drawing.Point(16, 146)
+        Me.LblEpisodes.Location = New System.Drawing.Point(16, 164)
         Me.LblEpisodes.Name = "LblEpisodes"
         Me.LblEpisodes.Size = New System.Drawing.Size(570, 44)
         '
@@ -174,7 +174,7 @@ Partial Class FrmDepression
         '
         Me.Label4.AutoSize = True
         Me.Label4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label4.Location = New System.Drawing.Point(16, 196)
+        Me.Label4.Location = New System.Drawing.Point(16, 212)
         Me.Label4.Name = "Label4"
         Me.Label4.Text = "Depression reviews in this episode (last 6 months):"
         '
@@ -188,13 +188,13 @@ Partial Class FrmDepression
         Me.DataGridView1.Columns.Add("three", "Management plan comments")
         Me.DataGridView1.Columns(0).Width = 20
         Me.DataGridView1.Columns(1).Width = 75
-        Me.DataGridView1.Columns(2).Width = 470
-        Me.DataGridView1.Location = New System.Drawing.Point(16, 214)
+        Me.DataGridView1.Columns(2).Width = 450
+        Me.DataGridView1.Location = New System.Drawing.Point(16, 230)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.RowTemplate.Height = 18
-        Me.DataGridView1.Size = New System.Drawing.Size(570, 222)
+        Me.DataGridView1.Size = New System.Drawing.Size(570, 240)
         '
         'TabPage2
         '
