@@ -84,7 +84,7 @@ Public Class FrmBlank
         GroupBox17 = New GroupBox With {.Dock = DockStyle.Bottom, .Height = 40, .Visible = False}
         TreeView1 = New TreeView With {.Dock = DockStyle.Fill}
         RTFnotes = New RichTextBox With {.Dock = DockStyle.Bottom, .Height = 220, .ReadOnly = True}
-        TabControl1 = New TabControl With {.Dock = DockStyle.Fill}
+        TabControl1 = New Pages With {.Dock = DockStyle.Fill}
         LblDefault = New Label With {.AutoSize = True, .Location = New Point(4, 4)}
         GroupBox6 = New GroupBox With {.Location = New Point(6, 6), .Size = New Size(200, 60)}
         TabPage1 = New TabPage("Summary")
@@ -374,4 +374,17 @@ Public Class FrmBlank
         Return ""
     End Function
 
+End Class
+
+''' <summary>
+''' The tab control of FrmBlank. Clearing its pages while the focus is on one of them (a template's
+''' button that opens another page) moves the focus onto the tab control itself; Mono's TabControl
+''' then looks up a selected page that is already gone and throws. With no page there is nothing to enter.
+''' </summary>
+Public Class Pages
+    Inherits TabControl
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If TabCount > 0 Then MyBase.OnEnter(e)
+    End Sub
 End Class
