@@ -1,0 +1,195 @@
+Imports System.Drawing
+Imports System.Reflection
+Imports dormerix
+
+<TestFixture>
+Public Class T012Depression
+
+    ''' <summary>Raises a control's protected On… method, as the control does when the user clicks it.</summary>
+    Private Shared Sub Raise(ByVal c As Object, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Private Shared Sub ClickNode(ByVal f As FrmDepression, ByVal key As String)
+        Raise(f.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes.Find(key, True)(0), MouseButtons.Left, 1, 0, 0))
+    End Sub
+
+    ''' <summary>The colour of an item's status mark; Empty when it has none.</summary>
+    Private Shared Function Mark(ByVal rc As RCvalue) As Color
+        If rc.LblStatus.Image Is Nothing Then Return Color.Empty
+        Return CType(rc.LblStatus.Image, Bitmap).GetPixel(6, 6)
+    End Function
+
+    Private Shared Sub Choose(ByVal combo As RcCombo, ByVal index As Integer)
+        combo.Controls.OfType(Of ComboBox)().First().SelectedIndex = index
+    End Sub
+
+    ''' <summary>The addresses the stand-in browser was asked to open, waiting for the last one.</summary>
+    Private Shared Function Opened(ByVal log As String, ByVal count As Integer) As String()
+        Dim until As Date = Now.AddSeconds(10)
+        Do While (Not IO.File.Exists(log) OrElse IO.File.ReadAllLines(log).Length < count) AndAlso Now < until
+            Threading.Thread.Sleep(50)
+        Loop
+        Return IO.File.ReadAllLines(log)
+    End Function
+
+    <Test>
+    Public Sub OpensWithTreeCombosPrintersAndPopupButtons()
+        Dim r = NewRecord()
+        r.Data.Tables("Flag").Rows.Add("DepressionFlag", "1")
+        r.Data.WriteXml(r.File)
+        Using f = Open(New FrmDepression)
+            Assert.That(f.Text, Does.StartWith("(Depression) Alex Sample"))
+            Assert.That(f.TreeView1.Nodes.Find("Edinburgh", True), Has.Length.EqualTo(1))
+            Assert.That(f.RcCSingle.rclist.Select(Function(i) i.ReadCode), [Is].EqualTo({"", "E1121", "E1122", "E1123", "E1124"}))
+            Assert.That(f.RcCRecurring.rclist.Last.ReadCode, [Is].EqualTo("E1160"))
+            Assert.That(f.CmboPrinters.Items(f.CmboPrinters.Items.Count - 1), [Is].EqualTo("None"))
+            Assert.That(f.BtnDisable.Visible And Not f.BtnEnable.Visible)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ShowsHistoryPrescriptionsSummaryAndPathway()
+        Dim r = NewRecord()
+        AddHistory(r, "9k4..", "Depression - enhanced service commenced", "", Today.AddDays(-500))
+        AddHistory(r, "9k4..", "Depression - enhanced service commenced", "", Today.AddDays(-400))
+        AddHistory(r, "E1132", "Recurr.major depress.-moderate", "", Today.AddDays(-400))
+        AddHistory(r, "9H91.", "Depression medication review", "Dose up", Today.AddDays(-20))
+        AddPrescription(r, "04030300", "Sertraline 50mg tablets", Today.AddDays(-20))
+        AddPrescription(r, "04070100", "Paracetamol 500mg tablets", Today.AddDays(-20))
+        Using f = Open(New FrmDepression)
+            Assert.That(f.Histgrid.Rows.Count, [Is].EqualTo(4))
+            Assert.That(f.HistGrid2.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value), [Is].EqualTo({"Sertraline 50mg tablets"}))
+            Assert.That(f.HistGridX.Rows(1).Cells(2).Value, [Is].EqualTo(Today.AddDays(-500).ToShortDateString()))
+            Assert.That(f.HistGridX.Rows(1).Cells(3).Value, [Is].EqualTo("Episode of care was extended " & Today.AddDays(-400).ToShortDateString()))
+            Assert.That(f.HistGridX.Rows(4).Cells(3).Value, [Is].EqualTo("Recurr.major depress.-moderate"))
+            Assert.That(f.LblEpisodes.Text, Does.Contain("more than 12 months old"))
+            Assert.That(f.RCOnES.Caption, Does.StartWith("Re-enter"))
+            ' The first review of the episode is the plan grid's first row, under the header.
+            Assert.That(f.DataGridView1.Rows(1).Cells(2).Value, [Is].EqualTo("Dose up"))
+            Assert.That(f.PBoxPathways.Image, [Is].Not.Null)
+            Dim log As String = IO.Path.GetTempFileName()
+            Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+            Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+            Raise(f.PBoxPathways, "OnClick", EventArgs.Empty)
+            Assert.That(Opened(log, 1), [Is].EqualTo({"http://www.pathways.example/gen_docs/region/n_moderate.htm"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ShowsElevenReviewsInThePlanGrid()
+        Dim r = NewRecord()
+        AddHistory(r, "9k4..", "Depression - enhanced service commenced", "", Today.AddDays(-100))
+        For i As Integer = 1 To 11
+            AddHistory(r, "8BK0.", "Depression management programme", "Review " & i, Today.AddDays(-i))
+        Next
+        Using f = Open(New FrmDepression)
+            Assert.That(f.DataGridView1.Rows(1).Cells(2).Value, [Is].EqualTo("Review 1"))
+            Assert.That(f.DataGridView1.Rows(11).Cells(2).Value, [Is].EqualTo("Review 11"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub TickingTheServiceMarksItsRequirementsAndSetsThePopup()
+        Dim r = NewRecord()
+        ' A diagnosis made today counts for the episode ticked today; the BPA is not on record.
+        AddHistory(r, "E1121", "Single major depression-mild", "", Today)
+        Using f = Open(New FrmDepression)
+            f.RCOnES.Value = 1
+            Assert.That(Mark(f.RCDiagnosis).ToArgb(), [Is].EqualTo(Color.Green.ToArgb()))
+            Assert.That(Mark(f.RCPHQ).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
+            Assert.That(Mark(f.RCBPA).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
+            Assert.That(Mark(f.RCManPlan).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
+            Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("1"))
+            Assert.That(f.BtnDisable.Visible And Not f.BtnEnable.Visible)
+            f.RCBPA.Value = 1
+            Assert.That(Mark(f.RCBPA).ToArgb(), [Is].EqualTo(Color.Green.ToArgb()))
+            Choose(f.RcCSingle, 0)
+            Assert.That(Mark(f.RCDiagnosis), [Is].EqualTo(Color.Empty))
+            f.RCOnES.Value = 0
+            Assert.That(Mark(f.RCManPlan), [Is].EqualTo(Color.Empty))
+            Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("0"))
+            f.BtnEnable.PerformClick()
+            Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("1"))
+            f.BtnDisable.PerformClick()
+            Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("0"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ScoresRecordsAndResetsThePHQ9()
+        NewRecord()
+        Using f = Open(New FrmDepression)
+            ClickNode(f, "ES")
+            f.BtnPHQ9.PerformClick()
+            Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage4))
+            f.RadioButton4.Checked = True  ' question 1: nearly every day
+            f.RadioButton6.Checked = True  ' question 2: more than half the days
+            f.RadioButton36.Checked = True ' question 9: not at all
+            Assert.That(f.LblResult.Text, [Is].EqualTo("5 (5-9 Mild)"))
+            f.BtnResult.PerformClick()
+            Assert.That(f.RCPHQ.Value, [Is].EqualTo(1))
+            Assert.That(f.RCPHQ.vText, [Is].EqualTo("5"))
+            f.BtnPHQ9.PerformClick()
+            f.BtnReset.PerformClick()
+            ' Clearing the answers scores them again.
+            Assert.That(f.LblResult.Text, [Is].EqualTo("0 (1-4 Normal)"))
+            Assert.That(f.RadioButton4.Checked Or f.RadioButton6.Checked Or f.RadioButton36.Checked, [Is].False)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub PrintsThePHQ9ThroughWord()
+        NewRecord()
+        Using f = Open(New FrmDepression)
+            f.RadioButton3.Checked = True
+            f.RadioButton33.Checked = True
+            ' As Load sets it up on a machine with this printer installed.
+            f.CmboPrinters.Items.Add("PHQ printer")
+            f.CmboPrinters.SelectedItem = "PHQ printer"
+            f.BtnPrint.Enabled = True
+            Dim shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)
+            Assert.That(shown, [Is].Empty)
+            Assert.That(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "PHQ9.doc")), [Is].False)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub OpensDocumentsAndTellsWhatTheCodesDo()
+        NewRecord()
+        Using f = Open(New FrmDepression)
+            Dim log As String = IO.Path.GetTempFileName()
+            Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+            Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+            ClickNode(f, "PHQ9")
+            ClickNode(f, "SelfHelp")
+            Assert.That(Opened(log, 2), [Is].EqualTo({"http://docs.example/gen_docs/region/PHQ.pdf", "http://docs.example/Trusts/Region/documentation/hi_self_help.pdf"}))
+            Dim heading As String = ""
+            Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As InformationBox In Application.OpenForms.OfType(Of InformationBox)().ToList()
+                                           heading = box.Text
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            Raise(f.LblTrigger, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LblTrigger.Links(0)))
+            timer.Dispose()
+            Assert.That(heading, [Is].EqualTo("Enhanced Service Claims?"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub FilesTickedCodesAndChosenDiagnosisOnSave()
+        Dim r = NewRecord()
+        Using f = Open(New FrmDepression)
+            f.RCCBT.Value = 1
+            Choose(f.RcCRecurring, 5)
+            f.ToolStripButton6.PerformClick()
+        End Using
+        Assert.That(Filed(r, "8G13."), Has.Length.EqualTo(1))
+        Assert.That(Filed(r, "E1160")(0)("RCtermID"), [Is].EqualTo("00kRx"))
+        Assert.That(Filed(r, "9N4Z."), [Is].Empty)
+    End Sub
+
+End Class
