@@ -225,7 +225,7 @@ Partial Class FrmDepression
         Me.RCOnES.RCtermID = ""
         Me.RCOnES.RCtermIDE = "000000"
         Me.RCOnES.ReadCode = "9k4.."
-        Me.RCOnES.Size = New System.Drawing.Size(280, 20)
+        Me.RCOnES.Size = New System.Drawing.Size(270, 20)
         Me.RCOnES.Visibility = True
 
         '
@@ -239,7 +239,7 @@ Partial Class FrmDepression
         Me.RCOffES.RCtermID = ""
         Me.RCOffES.RCtermIDE = "000000"
         Me.RCOffES.ReadCode = "9k40."
-        Me.RCOffES.Size = New System.Drawing.Size(280, 20)
+        Me.RCOffES.Size = New System.Drawing.Size(270, 20)
         Me.RCOffES.Visibility = True
 
         '
@@ -325,7 +325,7 @@ Partial Class FrmDepression
         Me.RCPHQ.RCtermID = ""
         Me.RCPHQ.RCtermIDE = "000000"
         Me.RCPHQ.ReadCode = "388f."
-        Me.RCPHQ.Size = New System.Drawing.Size(280, 20)
+        Me.RCPHQ.Size = New System.Drawing.Size(270, 20)
         Me.RCPHQ.vTextStatus = False
         Me.RCPHQ.Visibility = True
 
@@ -340,7 +340,7 @@ Partial Class FrmDepression
         Me.RCBPA.RCtermID = ""
         Me.RCBPA.RCtermIDE = "000000"
         Me.RCBPA.ReadCode = "38G5."
-        Me.RCBPA.Size = New System.Drawing.Size(280, 20)
+        Me.RCBPA.Size = New System.Drawing.Size(270, 20)
         Me.RCBPA.Visibility = True
 
         '
@@ -362,7 +362,7 @@ Partial Class FrmDepression
         Me.RCManPlan.RCtermID = ""
         Me.RCManPlan.RCtermIDE = "000000"
         Me.RCManPlan.ReadCode = "8BK0."
-        Me.RCManPlan.Size = New System.Drawing.Size(280, 20)
+        Me.RCManPlan.Size = New System.Drawing.Size(270, 20)
         Me.RCManPlan.Visibility = True
 
         '
@@ -422,7 +422,7 @@ Partial Class FrmDepression
         Me.RCDrugMisuse.RCtermID = "00kXV"
         Me.RCDrugMisuse.RCtermIDE = "000000"
         Me.RCDrugMisuse.ReadCode = "E25z."
-        Me.RCDrugMisuse.Size = New System.Drawing.Size(280, 20)
+        Me.RCDrugMisuse.Size = New System.Drawing.Size(270, 20)
         Me.RCDrugMisuse.Visibility = True
         '
         'RCRecDrug
@@ -435,7 +435,7 @@ Partial Class FrmDepression
         Me.RCRecDrug.RCtermID = ""
         Me.RCRecDrug.RCtermIDE = "000000"
         Me.RCRecDrug.ReadCode = "146E."
-        Me.RCRecDrug.Size = New System.Drawing.Size(280, 20)
+        Me.RCRecDrug.Size = New System.Drawing.Size(270, 20)
         Me.RCRecDrug.Visibility = True
         '
         'RCUnits
@@ -448,7 +448,7 @@ Partial Class FrmDepression
         Me.RCUnits.RCtermID = "00cF9"
         Me.RCUnits.RCtermIDE = "000000"
         Me.RCUnits.ReadCode = "136.."
-        Me.RCUnits.Size = New System.Drawing.Size(280, 20)
+        Me.RCUnits.Size = New System.Drawing.Size(270, 20)
         Me.RCUnits.Units = "U/week"
         Me.RCUnits.vTextStatus = False
         Me.RCUnits.Visibility = True
@@ -463,7 +463,7 @@ Partial Class FrmDepression
         Me.RCEdinburgh.RCtermID = ""
         Me.RCEdinburgh.RCtermIDE = "000000"
         Me.RCEdinburgh.ReadCode = "3885."
-        Me.RCEdinburgh.Size = New System.Drawing.Size(280, 20)
+        Me.RCEdinburgh.Size = New System.Drawing.Size(270, 20)
         Me.RCEdinburgh.Visibility = True
         '
         'RCPostNatal
@@ -476,7 +476,7 @@ Partial Class FrmDepression
         Me.RCPostNatal.RCtermID = ""
         Me.RCPostNatal.RCtermIDE = "000000"
         Me.RCPostNatal.ReadCode = "E204."
-        Me.RCPostNatal.Size = New System.Drawing.Size(280, 20)
+        Me.RCPostNatal.Size = New System.Drawing.Size(270, 20)
         Me.RCPostNatal.Visibility = True
         '
         'SubmitFrame5
@@ -507,7 +507,7 @@ Partial Class FrmDepression
         Me.RCBook.RCtermID = ""
         Me.RCBook.RCtermIDE = "000000"
         Me.RCBook.ReadCode = "8HHr."
-        Me.RCBook.Size = New System.Drawing.Size(280, 20)
+        Me.RCBook.Size = New System.Drawing.Size(270, 20)
         Me.RCBook.Visibility = True
         '
         'RCInfo
@@ -520,7 +520,7 @@ Partial Class FrmDepression
         Me.RCInfo.RCtermID = "00iSG"
         Me.RCInfo.RCtermIDE = "000000"
         Me.RCInfo.ReadCode = "9K..."
-        Me.RCInfo.Size = New System.Drawing.Size(280, 20)
+        Me.RCInfo.Size = New System.Drawing.Size(270, 20)
         Me.RCInfo.Visibility = True
         '
         'RCSelfHelp
@@ -533,7 +533,7 @@ Partial Class FrmDepression
         Me.RCSelfHelp.RCtermID = ""
         Me.RCSelfHelp.RCtermIDE = "000000"
         Me.RCSelfHelp.ReadCode = "8HHq."
-        Me.RCSelfHelp.Size = New System.Drawing.Size(280, 20)
+        Me.RCSelfHelp.Size = New System.Drawing.Size(270, 20)
         Me.RCSelfHelp.Visibility = True
         '
         'RCCBT
@@ -546,7 +546,7 @@ Partial Class FrmDepression
         Me.RCCBT.RCtermID = ""
         Me.RCCBT.RCtermIDE = "000000"
         Me.RCCBT.ReadCode = "8G13."
-        Me.RCCBT.Size = New System.Drawing.Size(280, 20)
+        Me.RCCBT.Size = New System.Drawing.Size(270, 20)
         Me.RCCBT.Visibility = True
         '
         'RCCounsellor
@@ -559,7 +559,7 @@ Partial Class FrmDepression
         Me.RCCounsellor.RCtermID = ""
         Me.RCCounsellor.RCtermIDE = "000000"
         Me.RCCounsellor.ReadCode = "8H7T."
-        Me.RCCounsellor.Size = New System.Drawing.Size(280, 20)
+        Me.RCCounsellor.Size = New System.Drawing.Size(270, 20)
         Me.RCCounsellor.Visibility = True
         '
         'RCPsychologist
@@ -572,7 +572,7 @@ Partial Class FrmDepression
         Me.RCPsychologist.RCtermID = ""
         Me.RCPsychologist.RCtermIDE = "000000"
         Me.RCPsychologist.ReadCode = "8H78."
-        Me.RCPsychologist.Size = New System.Drawing.Size(280, 20)
+        Me.RCPsychologist.Size = New System.Drawing.Size(270, 20)
         Me.RCPsychologist.Visibility = True
         '
         'RCPsychiatrist
@@ -585,7 +585,7 @@ Partial Class FrmDepression
         Me.RCPsychiatrist.RCtermID = ""
         Me.RCPsychiatrist.RCtermIDE = "000000"
         Me.RCPsychiatrist.ReadCode = "8H34."
-        Me.RCPsychiatrist.Size = New System.Drawing.Size(280, 20)
+        Me.RCPsychiatrist.Size = New System.Drawing.Size(270, 20)
         Me.RCPsychiatrist.Visibility = True
         '
         'RCCPN
@@ -598,7 +598,7 @@ Partial Class FrmDepression
         Me.RCCPN.RCtermID = "00i6T"
         Me.RCCPN.RCtermIDE = "000000"
         Me.RCCPN.ReadCode = "8H7B."
-        Me.RCCPN.Size = New System.Drawing.Size(280, 20)
+        Me.RCCPN.Size = New System.Drawing.Size(270, 20)
         Me.RCCPN.Visibility = True
         '
         'RCMHN
@@ -611,7 +611,7 @@ Partial Class FrmDepression
         Me.RCMHN.RCtermID = ""
         Me.RCMHN.RCtermIDE = "000000"
         Me.RCMHN.ReadCode = "8H71."
-        Me.RCMHN.Size = New System.Drawing.Size(280, 20)
+        Me.RCMHN.Size = New System.Drawing.Size(270, 20)
         Me.RCMHN.Visibility = True
         '
         'RCMHT
@@ -624,7 +624,7 @@ Partial Class FrmDepression
         Me.RCMHT.RCtermID = ""
         Me.RCMHT.RCtermIDE = "000000"
         Me.RCMHT.ReadCode = "8Hc0."
-        Me.RCMHT.Size = New System.Drawing.Size(280, 20)
+        Me.RCMHT.Size = New System.Drawing.Size(270, 20)
         Me.RCMHT.Visibility = True
         '
         'RCDayCare
@@ -637,7 +637,7 @@ Partial Class FrmDepression
         Me.RCDayCare.RCtermID = ""
         Me.RCDayCare.RCtermIDE = "000000"
         Me.RCDayCare.ReadCode = "8H49."
-        Me.RCDayCare.Size = New System.Drawing.Size(280, 20)
+        Me.RCDayCare.Size = New System.Drawing.Size(270, 20)
         Me.RCDayCare.Visibility = True
         '
         'TabPage4
