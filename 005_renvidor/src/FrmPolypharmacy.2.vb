@@ -75,6 +75,7 @@ Partial Public Class FrmPolypharmacy
         TreeView1.Nodes.Add("Root", "Summary")
         TreeView1.Nodes.Find("Root", True)(0).Nodes.Add("CareHome", "Older Patients in Care Homes")
         TreeView1.Nodes.Find("Root", True)(0).Nodes.Add("Review", "Polypharmacy")
+        TreeView1.Nodes.Find("Root", True)(0).Nodes.Add("ACPA", "Anticipatory Care")
         TreeView1.Nodes.Find("Root", True)(0).Nodes.Add("History", "History")
         TreeView1.Nodes.Find("Root", True)(0).Nodes.Add("Docs", "Documentation/Links")
 
@@ -167,6 +168,11 @@ Partial Public Class FrmPolypharmacy
                 TabControl1.Controls.Add(TabPage2)
                 RTFnotes.Rtf = ""
                 Exit Sub
+            Case "Summary\Anticipatory Care"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage4)
+                RTFnotes.Rtf = ""
+                Exit Sub
             Case "Summary\History"
                 TabControl1.TabPages.Clear()
                 TabControl1.Controls.Add(TabPage5)
@@ -229,10 +235,7 @@ Partial Public Class FrmPolypharmacy
 
     End Sub
 
-    ''' <summary>
-    ''' This has no Handles clause, so it runs only when attached with AddHandler.
-    ''' </summary>
-    Private Sub HistGridO_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HistGridO_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HistGridO.CellContentClick
         Select Case e.RowIndex
             Case 0
                 TabControl1.TabPages.Clear()

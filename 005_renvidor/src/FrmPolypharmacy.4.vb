@@ -394,7 +394,7 @@ Partial Public Class FrmPolypharmacy
         RCOther.Value = 1
         RCOther.Extension = TxtOther.Text
     End Sub
-    Private Sub RCAlert_ValueChange()
+    Private Sub RCAlert_ValueChange() Handles RCAlert.ValueChange
         If FormLoaded = True Then
             If RCAlert.Value = 1 Then
                 GetStatus(RCAlert, LblDefault)
@@ -442,7 +442,7 @@ Partial Public Class FrmPolypharmacy
         End If
     End Sub
 
-    Private Sub RCCareHome_ValueChange()
+    Private Sub RCCareHome_ValueChange() Handles RCCareHome.ValueChange
         If FormLoaded = True Then
             If RCCareHome.Value = 1 Then
                 GetStatus(RCCareHome, LblDefault)
@@ -464,7 +464,7 @@ Partial Public Class FrmPolypharmacy
         End If
     End Sub
 
-    Private Sub RCGMedReview_ValueChange()
+    Private Sub RCGMedReview_ValueChange() Handles RCGMedReview.ValueChange
         If FormLoaded = True Then
             If RCGMedReview.Value = 1 Then
                 GetStatus(RCGMedReview, LblDefault)
@@ -476,7 +476,7 @@ Partial Public Class FrmPolypharmacy
         End If
     End Sub
 
-    Private Sub RCAssessment_ValueChange()
+    Private Sub RCAssessment_ValueChange() Handles RCAssessment.ValueChange
         If FormLoaded = True Then
             If RCAssessment.Value = 1 Then
                 GetStatus(RCAssessment, LblDefault)
@@ -488,7 +488,7 @@ Partial Public Class FrmPolypharmacy
         End If
     End Sub
 
-    Private Sub RCEnhancedAssessment_ValueChange()
+    Private Sub RCEnhancedAssessment_ValueChange() Handles RCEnhancedAssessment.ValueChange
         If FormLoaded = True Then
             If RCEnhancedAssessment.Value = 1 Then
                 GetStatus(RCEnhancedAssessment, LblDefault)
@@ -500,7 +500,7 @@ Partial Public Class FrmPolypharmacy
         End If
     End Sub
 
-    Private Sub RCPCReg_ValueChange()
+    Private Sub RCPCReg_ValueChange() Handles RCPCReg.ValueChange
         If FormLoaded = True Then
             If RCPCReg.Value = 1 Then
                 GetStatus(RCPCReg, LblDefault)
@@ -515,7 +515,7 @@ Partial Public Class FrmPolypharmacy
         End If
     End Sub
 
-    Private Sub RRCPCPlan_ValueChange()
+    Private Sub RRCPCPlan_ValueChange() Handles RCPCPlan.ValueChange
         If FormLoaded = True Then
             If RCPCPlan.Value = 1 Then
                 GetStatus(RCPCPlan, LblDefault)

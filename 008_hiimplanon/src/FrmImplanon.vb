@@ -68,6 +68,7 @@ Public Class FrmImplanon
         GridArray3(2, 0) = "Consent"
         GridArray3(3, 0) = "Subcut Contraceptive insertion"
         GridArray3(4, 0) = "Subcut Contraceptive removal"
+        GridArray3(5, 0) = "Subcut Contraceptive check"
 
         History.Show()
 
@@ -109,7 +110,7 @@ Public Class FrmImplanon
     End Sub
 
     ''' <summary>
-    ''' Row indexes match the GridArray3 rows. Row 0 (headers) opens the summary; rows 1 to 4 open
+    ''' Row indexes match the GridArray3 rows. Row 0 (headers) opens the summary; rows 1 to 5 open
     ''' the data-entry tab.
     ''' </summary>
     Private Sub HistGridx_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HistGridX.CellContentClick
@@ -130,7 +131,7 @@ Public Class FrmImplanon
                 TabControl1.TabPages.Clear()
                 TabControl1.Controls.Add(TabPage2)
                 RTFnotes.Rtf = My.Resources.StrRtfConsent
-            Case 4
+            Case 4, 5
                 TabControl1.TabPages.Clear()
                 TabControl1.Controls.Add(TabPage2)
                 RTFnotes.Rtf = My.Resources.StrRtfConsent
@@ -237,14 +238,14 @@ Public Class FrmImplanon
         RCChecks()
 
         Dim i As Int16
-        ' Rows 0 to 4 mirror GridArray3 rows 0 to 4. Row 0 holds the headers.
-        For i = 0 To 4
+        ' Rows 0 to 5 mirror GridArray3 rows 0 to 5. Row 0 holds the headers.
+        For i = 0 To 5
             HistGridX.Rows.Add()
         Next
 
         ' Row 0 is recoloured on every pass to style it as a header row. Values are written
         ' through CurrentCell because the grid is set to EditProgrammatically.
-        For i = 0 To 4
+        For i = 0 To 5
             With HistGridX
                 .CurrentCell = .Rows(0).Cells(0)
                 .CurrentCell.Style.BackColor = Color.LightSteelBlue
