@@ -78,4 +78,42 @@ Public Module Support
         Return Reread(r).History.Select("ReadCode = '" & code & "'")
     End Function
 
+    ''' <summary>Clicks the tree node of that key, as the TreeView raises the click.</summary>
+    Public Sub ClickNode(ByVal tree As TreeView, ByVal key As String)
+        Raise(tree, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(tree.Nodes.Find(key, True)(0), MouseButtons.Left, 1, 0, 0))
+    End Sub
+
+    ''' <summary>Clicks a grid cell's content, as the DataGridView raises the click.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer)
+        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(column, row))
+    End Sub
+
+    Private Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>The item's status mark as ChangeStatus names it: "Pass" (green), "Fail" (red), "Unknown" (gold); "" when it has none.</summary>
+    Public Function Mark(ByVal rc As RCvalue) As String
+        If rc.LblStatus.Image Is Nothing Then Return ""
+        Select Case CType(rc.LblStatus.Image, Bitmap).GetPixel(6, 6).ToArgb()
+            Case Color.Green.ToArgb() : Return "Pass"
+            Case Color.Red.ToArgb() : Return "Fail"
+            Case Color.Gold.ToArgb() : Return "Unknown"
+        End Select
+        Return "other"
+    End Function
+
+    ''' <summary>Runs the action with the stand-in browser as BROWSER and returns what it was asked to open.</summary>
+    Public Function Browsed(ByVal action As Action) As String
+        Dim log As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
+        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+        action()
+        Dim until As Date = Now.AddSeconds(10)
+        Do While New IO.FileInfo(log).Length = 0 AndAlso Now < until
+            Thread.Sleep(50)
+        Loop
+        Return IO.File.ReadAllText(log)
+    End Function
+
 End Module
