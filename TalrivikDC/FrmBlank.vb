@@ -180,6 +180,15 @@ Public Class FrmBlank
     Public Overridable Sub TabControl1_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
     End Sub
 
+    ''' <summary>
+    ''' The templates change page from controls on the page itself (TabPages.Clear, then add one page).
+    ''' Mono then moves the focus off the removed page through the emptied tab control and throws, so
+    ''' the focus goes to the tree first.
+    ''' </summary>
+    Private Sub TabControl1_ControlRemoved(ByVal sender As Object, ByVal e As ControlEventArgs) Handles TabControl1.ControlRemoved
+        If e.Control.ContainsFocus Then TreeView1.Focus()
+    End Sub
+
     ''' <summary>Save: files the ticked entries, once, and closes.</summary>
     Public Overridable Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs)
         If Not Main.AbortFlag AndAlso Not Filed Then FileEntries()
