@@ -31,6 +31,7 @@ Public Class T008Implanon
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
             ClickNode(f.TreeView1, "Root")
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage1))
+            f.HistGridX.Focus()
             ClickCell(f.HistGridX, 5, 1)
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage2))
             Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "Consent")), Does.Contain("/documentation/hi_consent.pdf"))
