@@ -14,7 +14,7 @@ Imports System.ComponentModel
 
 Partial Public Class FrmMinorInjury
     Inherits EscroDC.FrmBlank
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs)
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
         'Load form to display selected node
         Dim myproc As New Process()
         Dim strDefaultbrowser As String
@@ -178,14 +178,14 @@ Partial Public Class FrmMinorInjury
             If trecPopHist.ReadCode.Substring(0, 5) = "S8z.." Or trecPopHist.ReadCode.Substring(0, 5) = "SAz.." Or trecPopHist.ReadCode.Substring(0, 5) = "SA..." Or trecPopHist.ReadCode.Substring(0, 5) = "S8z.." Or
                    trecPopHist.ReadCode.Substring(0, 5) = "7G2D5" Or trecPopHist.ReadCode.Substring(0, 5) = "S8..." Or trecPopHist.ReadCode.Substring(0, 5) = "81Hy." Or trecPopHist.ReadCode.Substring(0, 5) = "S9..." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             ' These tests are separate If statements, not ElseIf, so each history row is checked
-            ' against every list and can be passed to PopHist more than once.
+            ' against every list; no code is in two lists, so a row is passed to PopHist once.
             If trecPopHist.ReadCode.Substring(0, 5) = "SE01." Or trecPopHist.ReadCode.Substring(0, 5) = "SE05." Or trecPopHist.ReadCode.Substring(0, 5) = "SE231" Or trecPopHist.ReadCode.Substring(0, 5) = "SE23z" Or
                    trecPopHist.ReadCode.Substring(0, 5) = "SE4z." Or trecPopHist.ReadCode.Substring(0, 5) = "SE..." Or trecPopHist.ReadCode.Substring(0, 5) = "SE3.." Or trecPopHist.ReadCode.Substring(0, 5) = "SE20." Or
                    trecPopHist.ReadCode.Substring(0, 5) = "SE4.." Or trecPopHist.ReadCode.Substring(0, 5) = "SE21." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             If trecPopHist.ReadCode.Substring(0, 5) = "S4420" Or trecPopHist.ReadCode.Substring(0, 5) = "7K6G6" Or trecPopHist.ReadCode.Substring(0, 5) = "7K6G7" Or trecPopHist.ReadCode.Substring(0, 5) = "S441z" Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             If trecPopHist.ReadCode.Substring(0, 5) = "7247z" Or trecPopHist.ReadCode.Substring(0, 5) = "72432" Or trecPopHist.ReadCode.Substring(0, 5) = "SG0z." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             If trecPopHist.ReadCode.Substring(0, 5) = "SK1z." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
-            If trecPopHist.ReadCode.Substring(0, 5) = "7G21z" Or trecPopHist.ReadCode.Substring(0, 5) = "7G20z" Or trecPopHist.ReadCode.Substring(0, 5) = "7G223" Or trecPopHist.ReadCode.Substring(0, 5) = "7G2D5" Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
+            If trecPopHist.ReadCode.Substring(0, 5) = "7G21z" Or trecPopHist.ReadCode.Substring(0, 5) = "7G20z" Or trecPopHist.ReadCode.Substring(0, 5) = "7G223" Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             If trecPopHist.ReadCode.Substring(0, 5) = "8CAP." Or trecPopHist.ReadCode.Substring(0, 5) = "S646." Or trecPopHist.ReadCode.Substring(0, 5) = "S6401" Or trecPopHist.ReadCode.Substring(0, 5) = "S60.." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             If trecPopHist.ReadCode.Substring(0, 5) = "SD8.." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)
             If trecPopHist.ReadCode.Substring(0, 5) = "SH9.." Or trecPopHist.ReadCode.Substring(0, 5) = "SH92." Or trecPopHist.ReadCode.Substring(0, 5) = "81H2." Then PopHist(FullHist, trecPopHist.StartDate, trecPopHist.ReadCodeDescription, trecPopHist.ReadCodeMeaningExtension)

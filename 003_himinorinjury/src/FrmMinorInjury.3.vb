@@ -34,7 +34,7 @@ Partial Public Class FrmMinorInjury
         End While
     End Sub
 
-    Private Sub BtnHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHistory.Click
         Dim i As New FrmHistGrid
         ' FullHist stays in HistArray only while the dialog is open.
         HistArray.Add(FullHist)
@@ -46,7 +46,7 @@ Partial Public Class FrmMinorInjury
         exiting = True
         If Not saved Then
             ' The prompt only appears when neither RCES nor RCMIFollowup is set and some code in
-            ' RcCollection has value 1. Answering No asks again for each further code set to 1.
+            ' RcCollection has value 1. It is asked once, however many codes are set to 1.
             If RCES.Value = 0 And RCMIFollowup.Value = 0 Then
                 For Each thisrc As RCvalue In RcCollection
                     If thisrc.Value = 1 Then
@@ -58,7 +58,7 @@ Partial Public Class FrmMinorInjury
                             TabControl1.Controls.Add(TabPage1)
                             Exit Sub
                         End If
-
+                        Exit For
                     End If
 
                 Next
@@ -75,7 +75,7 @@ Partial Public Class FrmMinorInjury
         myFVI.FilePrivatePart
 
     End Function
-    Private Sub RCES_ValueChange()
+    Private Sub RCES_ValueChange() Handles RCES.ValueChange
         ' Status is left untouched until the form has loaded.
         If FormLoaded Then
             If RCES.Value = 1 Then

@@ -150,7 +150,7 @@ Partial Public Class FrmMinorInjury
     '****************************************************************************
 
 
-    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         ' The "/" in the pattern is the current culture's date separator, so the stored text
         ' follows the machine's regional settings. Day and month are always two digits, the year
         ' is four, and the time of day is dropped: day 5 of month 3 gives "05/03/" plus the year.
