@@ -128,4 +128,51 @@ Partial Public Class FrmDrugMisuse
         History.Show()
     End Sub
 
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
+        ' FullPath joins the node texts added in Load with the default "\" separator. The
+        ' Documentation node itself shows no page; its entries show the page that records them.
+        Select Case e.Node.FullPath
+            Case "Summary"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage1)
+                RTFnotes.Rtf = My.Resources.StrRtfSummary
+            Case "Summary\Diagnosis & Enhanced Service"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage2)
+                RTFnotes.Rtf = ""
+            Case "Summary\Lifestyle & Harm Reduction"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage4)
+                RTFnotes.Rtf = My.Resources.StrRtfHR
+            Case "Summary\Appts & Treatment Monitoring"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage5)
+                RTFnotes.Rtf = My.Resources.StrRtfChristo
+            Case "Summary\Dependent Children"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage6)
+                RTFnotes.Rtf = My.Resources.StrRtfChildren
+            Case "Summary\Blood Borne Virus Testing"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage7)
+                RTFnotes.Rtf = My.Resources.StrRtfBBV
+            Case "Summary\Hep A & B Immunisations"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage8)
+                RTFnotes.Rtf = My.Resources.StrRtfImm
+            Case "Summary\History"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage3)
+                RTFnotes.Rtf = ""
+            Case "Summary\Documentation\Treatment Agreement", "Summary\Documentation\Care Plan", "Summary\Documentation\Safe Storage of Methadone"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage5)
+                RTFnotes.Rtf = ""
+            Case "Summary\Documentation\Completion of SMR 25"
+                TabControl1.TabPages.Clear()
+                TabControl1.Controls.Add(TabPage2)
+                RTFnotes.Rtf = My.Resources.StrRtfSMR
+        End Select
+    End Sub
+
 End Class
