@@ -73,6 +73,12 @@ Public Module Support
         Return shown
     End Function
 
+    ''' <summary>Raises a control's event as the control itself does (its protected On<event>), for
+    ''' clicks that have no PerformClick, such as a tree node or a grid cell.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod("On" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()
         Return Reread(r).History.Select("ReadCode = '" & code & "'")
