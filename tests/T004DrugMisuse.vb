@@ -4,20 +4,11 @@ Imports hi_drugmisuse
 Public Class T004DrugMisuse
 
     <Test>
-    Public Sub OpensOnThePatientsRecord()
-        Dim r = NewRecord()
-        AddHistory(r, "9k5..", "Drug misuse enhanced service commenced", "", #3/2/2026#)
-        Using f = Open(New FrmDrugMisuse)
-            Assert.That(f.FormLoaded)
-            Assert.That(f.Text, Does.StartWith("(Drug Misuse) Alex Sample"))
-        End Using
-    End Sub
-
-    <Test>
     Public Sub OpensWithTheTreeTheCombosAndThePopupFromTheFlag()
         Dim r = NewRecord()
         r.SetFlag("DrugMisuseFlag", "1")
         Using f = Open(New FrmDrugMisuse)
+            Assert.That(f.Text, [Is].EqualTo("(Drug Misuse) Alex Sample - 0101701234"))
             Assert.That(f.TreeView1.Nodes(0).Nodes.Count, [Is].EqualTo(8))
             Assert.That({f.RcCHepA.rclist.Count, f.RcCHepB.rclist.Count, f.RcCHepAB.rclist.Count}, [Is].EqualTo({3, 6, 5}))
             Assert.That(f.BtnDisable.Visible AndAlso Not f.BtnEnable.Visible)

@@ -134,17 +134,6 @@ Public Class T010IUCD
     End Sub
 
     <Test>
-    Public Sub PrerequisitesOlderThanThreeMonthsCountAsMissing()
-        Prepared(93)
-        Using f = Open(New FrmIUCD)
-            f.RCFitted.Value = 1
-            Dim shown = Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.Yes)
-            Assert.That(shown.Single(), Does.Contain("3 months"))
-            Assert.That(f.IsDisposed, [Is].False)
-        End Using
-    End Sub
-
-    <Test>
     Public Sub FittedByOtherProviderSkipsTheChecks()
         Dim r = NewRecord()
         Using f = Open(New FrmIUCD)

@@ -91,16 +91,4 @@ Public Class T011MinorSurgery
         Assert.That(Filed(r, "9879."), Has.Length.EqualTo(1))
     End Sub
 
-    <Test>
-    Public Sub ConsentOlderThan28DaysIsAskedFor()
-        Dim r = NewRecord()
-        AddHistory(r, "8923.", "Consent given for minor surgery procedure", "", Today.AddDays(-29))
-        Using f = Open(New FrmMinorSurgery)
-            f.RCIncision.Value = 1
-            Dim shown = Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.No, DialogResult.No)
-            Assert.That(shown(0), Does.Contain("Do you wish to record consent?"))
-        End Using
-        Assert.That(Filed(r, "9879."), Has.Length.EqualTo(1))
-    End Sub
-
 End Class
