@@ -58,7 +58,6 @@ Public Class FrmBlank
     Public WithEvents Splitter1 As Splitter
     Public WithEvents ToolTip1 As ToolTip
     Public WithEvents BackgroundWorker1 As BackgroundWorker
-    Public WithEvents ToolStrip1 As ToolStrip
     Public WithEvents ToolStripButton6 As ToolStripButton
     Public WithEvents ToolStripButton7 As ToolStripButton
 
@@ -108,9 +107,9 @@ Public Class FrmBlank
         Bar.Controls.AddRange({CBoxClinician, CBoxConsult, DateTimePicker1, BtnEnable, BtnDisable, LblVersion})
         ToolStripButton6 = New ToolStripButton("Save")
         ToolStripButton7 = New ToolStripButton("Cancel")
-        ToolStrip1 = New ToolStrip
-        ToolStrip1.Items.AddRange({ToolStripButton6, ToolStripButton7})
-        Controls.AddRange({SplitContainer1, Bar, ToolStrip1})
+        Dim Toolbar As New ToolStrip
+        Toolbar.Items.AddRange({ToolStripButton6, ToolStripButton7})
+        Controls.AddRange({SplitContainer1, Bar, Toolbar})
         SplitContainer1.SplitterDistance = 210
 
         Combo1 = New PictureBox
