@@ -103,14 +103,11 @@ Public Module Support
         control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
     End Sub
 
-    ''' <summary>Runs the action; when it shows a form of type T (a dialog), reads it with read and closes
-    ''' it. Returns what was read, or Nothing when no such form showed.</summary>
+    ''' <summary>Runs the action; when it shows a form of type T, reads it with read and closes it.
+    ''' Returns what was read, or Nothing when no such form showed.</summary>
     Public Function Shown(Of T As Form, R)(ByVal action As Action, ByVal read As Func(Of T, R)) As R
         Dim result As R = Nothing
-        WithDialog(Of T)(action, Sub(f)
-                                     result = read(f)
-                                     f.Close()
-                                 End Sub)
+        WithDialog(Of T)(action, Sub(f) result = read(f))
         Return result
     End Function
 
@@ -148,15 +145,22 @@ Public Module Support
         Return "?"
     End Function
 
-    ''' <summary>Runs the action; the modal form of type T that it opens is handed to use, which closes it.</summary>
+    ''' <summary>Runs the action; the form of type T that it opens is handed to use, which acts in it
+    ''' as its user does; a form use leaves open is closed after, and a failure inside use is raised here.</summary>
     Public Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal use As Action(Of T))
-        Dim used As Boolean
+        Dim failure As Exception = Nothing, done As Boolean
         Watching(action, Sub()
-                             Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                             If used OrElse dialog Is Nothing Then Return
-                             used = True
-                             use(dialog)
+                             Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                             If done OrElse d Is Nothing Then Return
+                             done = True
+                             Try
+                                 use(d)
+                             Catch ex As Exception
+                                 failure = ex
+                             End Try
+                             If Not d.IsDisposed AndAlso d.DialogResult = DialogResult.None Then d.Close()
                          End Sub)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
 End Module

@@ -1,37 +1,7 @@
-Imports System.Drawing
-Imports System.Reflection
 Imports dormerix
 
 <TestFixture>
 Public Class T012Depression
-
-    ''' <summary>Raises a control's protected On… method, as the control does when the user clicks it.</summary>
-    Private Shared Sub Raise(ByVal c As Object, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
-    Private Shared Sub ClickNode(ByVal f As FrmDepression, ByVal key As String)
-        Raise(f.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes.Find(key, True)(0), MouseButtons.Left, 1, 0, 0))
-    End Sub
-
-    ''' <summary>The colour of an item's status mark; Empty when it has none.</summary>
-    Private Shared Function Mark(ByVal rc As RCvalue) As Color
-        If rc.LblStatus.Image Is Nothing Then Return Color.Empty
-        Return CType(rc.LblStatus.Image, Bitmap).GetPixel(6, 6)
-    End Function
-
-    Private Shared Sub Choose(ByVal combo As RcCombo, ByVal index As Integer)
-        combo.Controls.OfType(Of ComboBox)().First().SelectedIndex = index
-    End Sub
-
-    ''' <summary>The addresses the stand-in browser was asked to open, waiting for the last one.</summary>
-    Private Shared Function Opened(ByVal log As String, ByVal count As Integer) As String()
-        Dim until As Date = Now.AddSeconds(10)
-        Do While (Not IO.File.Exists(log) OrElse IO.File.ReadAllLines(log).Length < count) AndAlso Now < until
-            Threading.Thread.Sleep(50)
-        Loop
-        Return IO.File.ReadAllLines(log)
-    End Function
 
     <Test>
     Public Sub OpensWithTreeCombosPrintersAndPopupButtons()
@@ -68,11 +38,7 @@ Public Class T012Depression
             ' The first review of the episode is the plan grid's first row, under the header.
             Assert.That(f.DataGridView1.Rows(1).Cells(2).Value, [Is].EqualTo("Dose up"))
             Assert.That(f.PBoxPathways.Image, [Is].Not.Null)
-            Dim log As String = IO.Path.GetTempFileName()
-            Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
-            Environment.SetEnvironmentVariable("BROWSER_LOG", log)
-            Raise(f.PBoxPathways, "OnClick", EventArgs.Empty)
-            Assert.That(Opened(log, 1), [Is].EqualTo({"http://www.pathways.example/gen_docs/region/n_moderate.htm"}))
+            Assert.That(Browsed(Sub() Raise(f.PBoxPathways, "OnClick", EventArgs.Empty)), [Is].EqualTo("http://www.pathways.example/gen_docs/region/n_moderate.htm"))
         End Using
     End Sub
 
@@ -96,18 +62,18 @@ Public Class T012Depression
         AddHistory(r, "E1121", "Single major depression-mild", "", Today)
         Using f = Open(New FrmDepression)
             f.RCOnES.Value = 1
-            Assert.That(Mark(f.RCDiagnosis).ToArgb(), [Is].EqualTo(Color.Green.ToArgb()))
-            Assert.That(Mark(f.RCPHQ).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
-            Assert.That(Mark(f.RCBPA).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
-            Assert.That(Mark(f.RCManPlan).ToArgb(), [Is].EqualTo(Color.Red.ToArgb()))
+            Assert.That(Mark(f.RCDiagnosis), [Is].EqualTo("Pass"))
+            Assert.That(Mark(f.RCPHQ), [Is].EqualTo("Fail"))
+            Assert.That(Mark(f.RCBPA), [Is].EqualTo("Fail"))
+            Assert.That(Mark(f.RCManPlan), [Is].EqualTo("Fail"))
             Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("1"))
             Assert.That(f.BtnDisable.Visible And Not f.BtnEnable.Visible)
             f.RCBPA.Value = 1
-            Assert.That(Mark(f.RCBPA).ToArgb(), [Is].EqualTo(Color.Green.ToArgb()))
+            Assert.That(Mark(f.RCBPA), [Is].EqualTo("Pass"))
             Choose(f.RcCSingle, 0)
-            Assert.That(Mark(f.RCDiagnosis), [Is].EqualTo(Color.Empty))
+            Assert.That(Mark(f.RCDiagnosis), [Is].EqualTo(""))
             f.RCOnES.Value = 0
-            Assert.That(Mark(f.RCManPlan), [Is].EqualTo(Color.Empty))
+            Assert.That(Mark(f.RCManPlan), [Is].EqualTo(""))
             Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("0"))
             f.BtnEnable.PerformClick()
             Assert.That(Reread(r).GetFlag("DepressionFlag"), [Is].EqualTo("1"))
@@ -120,7 +86,7 @@ Public Class T012Depression
     Public Sub ScoresRecordsAndResetsThePHQ9()
         NewRecord()
         Using f = Open(New FrmDepression)
-            ClickNode(f, "ES")
+            ClickNode(f.TreeView1, "ES")
             f.BtnPHQ9.PerformClick()
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage4))
             f.RadioButton4.Checked = True  ' question 1: nearly every day
@@ -158,23 +124,9 @@ Public Class T012Depression
     Public Sub OpensDocumentsAndTellsWhatTheCodesDo()
         NewRecord()
         Using f = Open(New FrmDepression)
-            Dim log As String = IO.Path.GetTempFileName()
-            Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
-            Environment.SetEnvironmentVariable("BROWSER_LOG", log)
-            ClickNode(f, "PHQ9")
-            ClickNode(f, "SelfHelp")
-            Assert.That(Opened(log, 2), [Is].EqualTo({"http://docs.example/gen_docs/region/PHQ.pdf", "http://docs.example/Trusts/Region/documentation/hi_self_help.pdf"}))
-            Dim heading As String = ""
-            Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each box As InformationBox In Application.OpenForms.OfType(Of InformationBox)().ToList()
-                                           heading = box.Text
-                                           box.Close()
-                                       Next
-                                   End Sub
-            timer.Start()
-            Raise(f.LblTrigger, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LblTrigger.Links(0)))
-            timer.Dispose()
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "PHQ9")), [Is].EqualTo("http://docs.example/gen_docs/region/PHQ.pdf"))
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "SelfHelp")), [Is].EqualTo("http://docs.example/Trusts/Region/documentation/hi_self_help.pdf"))
+            Dim heading = Shown(Of InformationBox, String)(Sub() Raise(f.LblTrigger, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LblTrigger.Links(0))), Function(d) d.Text)
             Assert.That(heading, [Is].EqualTo("Enhanced Service Claims?"))
         End Using
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports nortavik
 
 <TestFixture>
@@ -15,48 +14,16 @@ Public Class T013Nortavik
         Return Open(Global.nortavik.My.MyProject.Forms.FrmDVT)
     End Function
 
-    ''' <summary>Presses the button that opens a dialog of type T and, once it shows, acts in it as its
-    ''' user does; the dialog is closed after, and a failure inside it is raised here.</summary>
-    Private Shared Sub InDialog(Of T As Form)(ByVal button As Button, ByVal act As Action(Of T))
-        Dim failure As Exception = Nothing, done As Boolean
-        Watching(AddressOf button.PerformClick, Sub()
-                                                    Dim d As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                                    If done OrElse d Is Nothing Then Return
-                                                    done = True
-                                                    Try
-                                                        act(d)
-                                                    Catch ex As Exception
-                                                        failure = ex
-                                                    End Try
-                                                    If Not d.IsDisposed Then d.Close()
-                                                End Sub)
-        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
-    End Sub
-
-    ''' <summary>Clicks the tree node with this key, as the control raises it.</summary>
-    Private Shared Sub ClickNode(ByVal f As FrmDVT, ByVal key As String)
-        Dim node As TreeNode = f.TreeView1.Nodes.Find(key, True)(0)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
-    End Sub
-
     ''' <summary>Records the Wells criteria with these numbers from the screening page.</summary>
     Private Shared Sub RecordWells(ByVal f As FrmDVT, ByVal ParamArray ticked() As Integer)
-        ClickNode(f, "Screening")
-        InDialog(Of FrmWells)(f.BtnWells, Sub(w)
+        ClickNode(f.TreeView1, "Screening")
+        WithDialog(Of FrmWells)(AddressOf f.BtnWells.PerformClick, Sub(w)
                                               For Each q As Integer In ticked
                                                   CType(w.Controls("ChkQ" & q), CheckBox).Checked = True
                                               Next
                                               w.BtnRecord.PerformClick()
                                           End Sub)
     End Sub
-
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Colour(ByVal rc As RCvalue) As Integer
-        Return If(rc.LblStatus.Image Is Nothing, 0, CType(rc.LblStatus.Image, Bitmap).GetPixel(6, 6).ToArgb())
-    End Function
 
     <Test>
     Public Sub OpensWithTitleTreeHistoryAndSummary()
@@ -86,7 +53,7 @@ Public Class T013Nortavik
             RecordWells(f, 1, 2, 4)
             RecordWells(f, 3)
             Dim answers As String = "", score As String = ""
-            InDialog(Of FrmReferral)(f.BtnReferral, Sub(d)
+            WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d)
                                                        answers = String.Join(",", Enumerable.Range(1, 10).Select(Function(i) d.Controls("LblA" & i).Text))
                                                        score = d.TxtScore.Text
                                                    End Sub)
@@ -100,9 +67,9 @@ Public Class T013Nortavik
         Using f = OpenDVT()
             RecordWells(f, 1, 2, 3, 10)
             Dim shown As Color, after As String = "", score As String = ""
-            InDialog(Of FrmReferral)(f.BtnReferral, Sub(d)
+            WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d)
                                                        shown = d.LblA10.BackColor
-                                                       Click(d.LblA10)
+                                                       Raise(d.LblA10, "OnClick", EventArgs.Empty)
                                                        after = d.LblA10.Text
                                                        score = d.TxtScore.Text
                                                    End Sub)
@@ -115,13 +82,13 @@ Public Class T013Nortavik
     <Test>
     Public Sub ScreeningResultsMarkTheDopplerItems()
         Using f = OpenDVT()
-            Assert.That(Colour(f.RCNormal), [Is].EqualTo(Color.Green.ToArgb()), "found in the history")
+            Assert.That(Mark(f.RCNormal), [Is].EqualTo("Pass"), "found in the history")
             f.RCES.Value = 1
-            Assert.That({Colour(f.RCNormal), Colour(f.RCAbnormal)}, [Is].EqualTo({Color.Red.ToArgb(), Color.Red.ToArgb()}))
+            Assert.That({Mark(f.RCNormal), Mark(f.RCAbnormal)}, [Is].EqualTo({"Fail", "Fail"}))
             f.RCES.Value = 0
-            Assert.That({Colour(f.RCNormal), Colour(f.RCAbnormal)}, [Is].EqualTo({Color.Green.ToArgb(), 0}))
+            Assert.That({Mark(f.RCNormal), Mark(f.RCAbnormal)}, [Is].EqualTo({"Pass", ""}))
             f.RCAbnormal.Value = 1
-            Assert.That({Colour(f.RCNormal), Colour(f.RCAbnormal)}, [Is].EqualTo({Color.Gold.ToArgb(), Color.Green.ToArgb()}))
+            Assert.That({Mark(f.RCNormal), Mark(f.RCAbnormal)}, [Is].EqualTo({"Unknown", "Pass"}))
         End Using
     End Sub
 
@@ -131,7 +98,7 @@ Public Class T013Nortavik
         Dim enabled As New List(Of Boolean), offered As List(Of String) = Nothing, shown As List(Of String) = Nothing
         Using f = OpenDVT()
             RecordWells(f, 1, 2, 4)
-            InDialog(Of FrmReferral)(f.BtnReferral, Sub(d)
+            WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d)
                                                        d.CmboPrinters.SelectedItem = "None"
                                                        enabled.Add(d.BtnSave.Enabled)
                                                        d.ChkSave.Checked = True
@@ -154,17 +121,9 @@ Public Class T013Nortavik
 
     <Test>
     Public Sub TheGuidelinesOpenInTheBrowser()
-        Dim log As String = IO.Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Root, "stubs", "browser", "browser"))
-        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
         Using f = OpenDVT()
-            ClickNode(f, "Guidelines")
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "Guidelines")), Does.Contain("http://www.clinicaldocs.example/documentation/dvt_guidelines.pdf"))
         End Using
-        Dim until As Date = Now.AddSeconds(5)
-        Do While IO.File.ReadAllText(log) = "" AndAlso Now < until
-            Threading.Thread.Sleep(50)
-        Loop
-        Assert.That(IO.File.ReadAllText(log), Does.Contain("http://www.clinicaldocs.example/documentation/dvt_guidelines.pdf"))
     End Sub
 
     <Test>
