@@ -90,21 +90,12 @@ Public Class T002NPT
         AddHistory(r, "414..", "Blood sent to lab", "FBC", #9/2/2025#)
         AddHistory(r, "2B72.", "O/E - Visual acuity L-eye =6/6", "", #9/3/2025#)
         AddHistory(r, "N040.", "Rheumatoid arthritis", "", #5/1/2025#)
-        Dim shown As New List(Of String)
-        Using f = Open(New FrmNPT), closer As New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler closer.Tick, Sub()
-                                        For Each g In Application.OpenForms.OfType(Of FrmHistGrid).ToList()
-                                            For Each row As DataGridViewRow In g.DataGridView1.Rows
-                                                shown.Add(CStr(row.Cells(1).Value))
-                                            Next
-                                            g.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
+        Dim listed As List(Of String)
+        Using f = Open(New FrmNPT)
             ClickNode(f.TreeView1, "Monitoring")
-            f.BtnMonitoring.PerformClick()
+            listed = Shown(Of FrmHistGrid, List(Of String))(AddressOf f.BtnMonitoring.PerformClick, Function(g) g.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(1).Value)).ToList())
         End Using
-        Assert.That(shown, [Is].EqualTo({"O/E - Visual acuity L-eye =6/6", "Blood sent to lab", "Urine blood test negative"}))
+        Assert.That(listed, [Is].EqualTo({"O/E - Visual acuity L-eye =6/6", "Blood sent to lab", "Urine blood test negative"}))
         Assert.That(FrmNPT.HistArray, [Is].Empty)
     End Sub
 

@@ -34,7 +34,7 @@ Public Class T003MinorInjury
         NewRecord()
         Using f = Open(New FrmMinorInjury)
             f.RCES.Value = 1
-            Assert.That(CType(f.RCES.LblStatus.Image, Bitmap).GetPixel(6, 6).ToArgb(), [Is].EqualTo(Color.Green.ToArgb()))
+            Assert.That(Mark(f.RCES), [Is].EqualTo("Pass"))
             f.RCES.Value = 0
             Assert.That(f.RCES.LblStatus.Image, [Is].Null)
         End Using
@@ -69,19 +69,9 @@ Public Class T003MinorInjury
         AddHistory(r, "9kB0.", "Minor injury enhanced service", "", #1/12/2026#)
         AddHistory(r, "7G2D5", "Suture of skin", "", #1/12/2026#)
         AddHistory(r, "E24..", "Drug dependence", "", #1/12/2026#)
-        Dim listed As New List(Of Object)
-        Using f = Open(New FrmMinorInjury), t As New Windows.Forms.Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   Dim grid = Application.OpenForms.OfType(Of cyreza.FrmHistGrid)().FirstOrDefault()
-                                   If grid Is Nothing OrElse Not grid.Visible Then Return
-                                   t.Stop()
-                                   For Each row As DataGridViewRow In grid.DataGridView1.Rows
-                                       listed.Add(row.Cells(1).Value)
-                                   Next
-                                   grid.Close()
-                               End Sub
-            t.Start()
-            f.BtnHistory.PerformClick()
+        Dim listed As List(Of Object)
+        Using f = Open(New FrmMinorInjury)
+            listed = Shown(Of cyreza.FrmHistGrid, List(Of Object))(AddressOf f.BtnHistory.PerformClick, Function(g) g.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.Cells(1).Value).ToList())
         End Using
         Assert.That(listed, [Is].EquivalentTo({"Minor injury enhanced service", "Suture of skin"}))
     End Sub

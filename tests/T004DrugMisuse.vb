@@ -48,23 +48,18 @@ Public Class T004DrugMisuse
         End Using
     End Sub
 
-    ''' <summary>The colour of the item's status mark, as ARGB; 0 for none.</summary>
-    Private Shared Function Mark(ByVal rc As RCvalue) As Integer
-        Return If(rc.LblStatus.Image Is Nothing, 0, CType(rc.LblStatus.Image, Bitmap).GetPixel(6, 6).ToArgb())
-    End Function
-
     <Test>
     Public Sub CommencingAndCompletingTheServiceMarkItsItemsAndSetTheFlag()
         Dim r = NewRecord()
         Using f = Open(New FrmDrugMisuse)
             f.RCOnES.Value = 1
-            Assert.That({Mark(f.RCOnES), Mark(f.RCManPlan), Mark(f.RCManPlanReview), Mark(f.RCHepB)}, [Is].EqualTo({Color.Green.ToArgb(), Color.Red.ToArgb(), Color.Red.ToArgb(), Color.Red.ToArgb()}))
+            Assert.That({Mark(f.RCOnES), Mark(f.RCManPlan), Mark(f.RCManPlanReview), Mark(f.RCHepB)}, [Is].EqualTo({"Pass", "Fail", "Fail", "Fail"}))
             Assert.That(Reread(r).GetFlag("DrugMisuseFlag") = "1" AndAlso f.BtnDisable.Visible)
             f.RCOffES.Value = 1
-            Assert.That(Mark(f.RCOffES), [Is].EqualTo(Color.Green.ToArgb()))
+            Assert.That(Mark(f.RCOffES), [Is].EqualTo("Pass"))
             Assert.That(Reread(r).GetFlag("DrugMisuseFlag") = "0" AndAlso f.BtnEnable.Visible)
             f.RCOnES.Value = 0
-            Assert.That({Mark(f.RCOnES), Mark(f.RCManPlan)}, [Is].EqualTo({0, 0}))
+            Assert.That({Mark(f.RCOnES), Mark(f.RCManPlan)}, [Is].EqualTo({"", ""}))
         End Using
     End Sub
 
@@ -100,7 +95,7 @@ Public Class T004DrugMisuse
             f.RCFullyImm.Value = 1
             f.RCImmOffered.Value = 1
             f.RCFullyImm.Value = 0
-            Assert.That(Mark(f.RCHepB), [Is].EqualTo(Color.Green.ToArgb()))
+            Assert.That(Mark(f.RCHepB), [Is].EqualTo("Pass"))
             f.RcCHepB.Controls.OfType(Of ComboBox)().First().SelectedIndex = 2
             f.RcCHepA.Controls.OfType(Of ComboBox)().First().SelectedIndex = 1
             f.RCOpiate.Value = 1
