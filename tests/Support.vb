@@ -127,6 +127,22 @@ Public Module Support
         Return If(IO.File.Exists(log), IO.File.ReadAllText(log).Trim(), "")
     End Function
 
+    ''' <summary>Runs the action and returns how many documents reached the printer named PDF (the
+    ''' CUPS-PDF printer that .ci/run sets up, which writes them to ~/PDF); inconclusive where this
+    ''' machine has no such printer.</summary>
+    Public Function Printed(ByVal action As Action) As Integer
+        Assume.That(Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String).Contains("PDF"), "no printer named PDF here")
+        Dim folder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim start As Date = Now.AddSeconds(-1)
+        Dim written As Func(Of Integer) = Function() If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Count(Function(f) IO.File.GetLastWriteTime(f) > start), 0)
+        action()
+        Dim until As Date = Now.AddSeconds(30)
+        Do While written() = 0 AndAlso Now < until
+            Thread.Sleep(100)
+        Loop
+        Return written()
+    End Function
+
     ''' <summary>The record's history rows of one code, as filed.</summary>
     Public Function Filed(ByVal r As NewGpass.Record, ByVal code As String) As DataRow()
         Return Reread(r).History.Select("ReadCode = '" & code & "'")

@@ -110,14 +110,15 @@ Public Class T012Depression
         Using f = Open(New FrmDepression)
             f.RadioButton3.Checked = True
             f.RadioButton33.Checked = True
-            ' As Load sets it up on a machine with this printer installed.
-            f.CmboPrinters.Items.Add("PHQ printer")
-            f.CmboPrinters.SelectedItem = "PHQ printer"
-            f.BtnPrint.Enabled = True
-            Dim shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)
+            ClickNode(f.TreeView1, "ES")
+            f.BtnPHQ9.PerformClick()
+            f.CmboPrinters.SelectedItem = "PDF"
+            Dim shown As List(Of String) = Nothing
+            Assert.That(Printed(Sub() shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)), [Is].EqualTo(1))
             Assert.That(shown, [Is].Empty)
             Assert.That(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "PHQ9.doc")), [Is].False)
         End Using
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Talrivik").DeleteValue("RegPrinter", False)
     End Sub
 
     <Test>

@@ -120,6 +120,24 @@ Public Class T013Nortavik
     End Sub
 
     <Test>
+    Public Sub TheReferralLetterPrintsOnTheChosenPrinterWhichIsRemembered()
+        Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Talrivik")
+        key.DeleteValue("RegPrinter", False)
+        Dim documents As Integer, remembered As String = ""
+        Using f = OpenDVT()
+            ClickNode(f.TreeView1, "Screening")
+            WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d)
+                                                                                d.CmboPrinters.SelectedItem = "PDF"
+                                                                                documents = Printed(Sub() d.BtnSave.PerformClick())
+                                                                            End Sub)
+            WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d) remembered = d.CmboPrinters.Text)
+        End Using
+        key.DeleteValue("RegPrinter", False)
+        Assert.That(documents, [Is].EqualTo(1))
+        Assert.That(remembered, [Is].EqualTo("PDF"))
+    End Sub
+
+    <Test>
     Public Sub TheGuidelinesOpenInTheBrowser()
         Using f = OpenDVT()
             Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "Guidelines")), Does.Contain("http://www.clinicaldocs.example/documentation/dvt_guidelines.pdf"))

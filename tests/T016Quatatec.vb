@@ -112,6 +112,23 @@ Public Class T016Quatatec
     End Sub
 
     <Test>
+    Public Sub TheLetterPrintsOnTheChosenPrinterWhichIsRemembered()
+        RememberPrinter("")
+        Try
+            Using f = OpenReferral()
+                f.CmboPrinters.SelectedItem = "PDF"
+                f.ChkReferral.Checked = True
+                Assert.That(Printed(Sub() f.BtnSaveForm.PerformClick()), [Is].EqualTo(1))
+            End Using
+            Using f = OpenReferral()
+                Assert.That(f.CmboPrinters.Text, [Is].EqualTo("PDF"))
+            End Using
+        Finally
+            RememberPrinter("")
+        End Try
+    End Sub
+
+    <Test>
     Public Sub NoDateOfBirthIsLeftOutOfTheLetter()
         Dim referral As String = TempDoc()
         Using f = OpenReferral(birthDate:=False)
