@@ -83,9 +83,9 @@ Public Class FrmBlank
         GroupBox17 = New GroupBox With {.Dock = DockStyle.Bottom, .Height = 40, .Visible = False}
         TreeView1 = New TreeView With {.Dock = DockStyle.Fill}
         RTFnotes = New RichTextBox With {.Dock = DockStyle.Bottom, .Height = 220, .ReadOnly = True}
-        TabControl1 = New TabControl With {.Dock = DockStyle.Fill}
+        TabControl1 = New Pages With {.Dock = DockStyle.Fill}
         LblDefault = New Label With {.AutoSize = True, .Location = New Point(4, 4)}
-        GroupBox6 = New GroupBox With {.Location = New Point(6, 6), .Size = New Size(200, 60)}
+        GroupBox6 = New GroupBox With {.Size = Size.Empty}
         TabPage1 = New TabPage("Summary")
         TabPage2 = New TabPage
         TabPage3 = New TabPage
@@ -124,6 +124,20 @@ Public Class FrmBlank
         AddHandler FormClosing, AddressOf FrmBlank_FormClosing
         AddHandler BackgroundWorker1.RunWorkerCompleted, AddressOf Loaded
     End Sub
+
+    ''' <summary>
+    ''' The templates are laid out in pixels for the font they were designed with. Mono measures that
+    ''' font smaller and would shrink every page by the difference, cutting off its lower controls, so
+    ''' a template keeps its designed size.
+    ''' </summary>
+    Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+    End Sub
+
+    Protected Overrides ReadOnly Property ScaleChildren As Boolean
+        Get
+            Return False
+        End Get
+    End Property
 
     ''' <summary>True once the history has loaded and the template has shown it.</summary>
     Public ReadOnly Property FormLoaded As Boolean
@@ -177,15 +191,6 @@ Public Class FrmBlank
     End Sub
 
     Public Overridable Sub TabControl1_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
-    End Sub
-
-    ''' <summary>
-    ''' The templates change page from controls on the page itself (TabPages.Clear, then add one page).
-    ''' Mono then moves the focus off the removed page through the emptied tab control and throws, so
-    ''' the focus goes to the tree first.
-    ''' </summary>
-    Private Sub TabControl1_ControlRemoved(ByVal sender As Object, ByVal e As ControlEventArgs) Handles TabControl1.ControlRemoved
-        If e.Control.ContainsFocus Then TreeView1.Focus()
     End Sub
 
     ''' <summary>Save: files the ticked entries, once, and closes.</summary>
@@ -382,4 +387,17 @@ Public Class FrmBlank
         Return ""
     End Function
 
+End Class
+
+''' <summary>
+''' FrmBlank's tab control. The templates change page from controls on the page itself (TabPages.Clear,
+''' then add one page); Mono then moves the active control onto the emptied tab control, whose Enter
+''' looks up a selected page that is gone and throws. With no page there is nothing to enter.
+''' </summary>
+Public Class Pages
+    Inherits TabControl
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        If TabCount > 0 Then MyBase.OnEnter(e)
+    End Sub
 End Class

@@ -52,6 +52,8 @@ Public Class T002NPT
     Public Sub RefusesATreatmentStartWithoutADrug()
         Dim r = NewRecord()
         Using f = Open(New FrmNPT)
+            ClickNode(f.TreeView1, "ES")
+            f.ActiveControl = f.RCStarted
             f.RCStarted.Value = 1
             Dim shown = Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.OK)
             Assert.That(shown(0), Does.Contain("without indicating a drug name"))

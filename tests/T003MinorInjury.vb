@@ -56,6 +56,8 @@ Public Class T003MinorInjury
     Public Sub YesToTheReminderKeepsTheFormOpenOnTheSummary()
         Dim r = NewRecord()
         Using f = Open(New FrmMinorInjury)
+            ClickNode(f.TreeView1, "Burns")
+            f.ActiveControl = f.RCBurn
             f.RCBurn.Value = 1
             Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.Yes)
             Assert.That(f.Visible AndAlso f.TabControl1.TabPages(0) Is f.TabPage1)
