@@ -342,7 +342,10 @@ Partial Public Class FrmPolypharmacy
     ''' handler leaves CurrentCell on column 4 of that row.
     ''' </summary>
     Private Sub DrugGrid_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DrugGrid.CellValueChanged
-        If FormLoaded = True Then
+        ' Moving CurrentCell commits the tick being edited, which raises this event again; that inner
+        ' call is left out, or the two would call each other until the stack ran out.
+        If FormLoaded = True And Not MovingCell Then
+            MovingCell = True
             Dim rowNumber As Integer = 0
             With DrugGrid
                 rowNumber = .CurrentCell.RowIndex
@@ -360,8 +363,10 @@ Partial Public Class FrmPolypharmacy
                 End If
 
             End With
+            MovingCell = False
         End If
     End Sub
+    Dim MovingCell As Boolean
 
     ''' <summary>
     ''' History is disposed after Show_History and SetHighlight, so both of those calls must stay
