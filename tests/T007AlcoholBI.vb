@@ -97,6 +97,7 @@ Public Class T007AlcoholBI
         Assert.That(Filed(r, "136..")(0)("Value"), [Is].EqualTo(20))
         Using f = Open(New FrmAlc_BI)
             Assert.That({f.GridArray3(4, 3), f.GridArray3(5, 3)}, [Is].EqualTo({"136X.", "136.."}))
+            Assert.That({f.GridArray3(4, 2), f.GridArray3(5, 2)}, [Is].EqualTo({"6 U/day", "20 U/week"}))
         End Using
     End Sub
 
