@@ -127,20 +127,26 @@ Public Module Support
         Return If(IO.File.Exists(log), IO.File.ReadAllText(log).Trim(), "")
     End Function
 
-    ''' <summary>Runs the action and returns how many documents reached the printer named PDF (the
-    ''' CUPS-PDF printer that .ci/run sets up, which writes them to ~/PDF); inconclusive where this
-    ''' machine has no such printer.</summary>
-    Public Function Printed(ByVal action As Action) As Integer
+    ''' <summary>Runs the action and returns the text of what reached the printer named PDF (the CUPS-PDF
+    ''' printer that .ci/run sets up, which writes to ~/PDF; read back with pdftotext), "" for nothing;
+    ''' inconclusive where this machine has no such printer.</summary>
+    Public Function Printed(ByVal action As Action) As String
         Assume.That(Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String).Contains("PDF"), "no printer named PDF here")
         Dim folder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim start As Date = Now.AddSeconds(-1)
-        Dim written As Func(Of Integer) = Function() If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Count(Function(f) IO.File.GetLastWriteTime(f) > start), 0)
+        Dim written As Func(Of String()) = Function() If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Where(Function(f) IO.File.GetLastWriteTime(f) > start).ToArray(), {})
         action()
         Dim until As Date = Now.AddSeconds(30)
-        Do While written() = 0 AndAlso Now < until
+        Do While written().Length = 0 AndAlso Now < until
             Thread.Sleep(100)
         Loop
-        Return written()
+        Thread.Sleep(500)
+        Printed = ""
+        For Each pdf As String In written()
+            Using reader As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Printed &= reader.StandardOutput.ReadToEnd()
+            End Using
+        Next
     End Function
 
     ''' <summary>The record's history rows of one code, as filed.</summary>

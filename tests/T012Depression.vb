@@ -114,7 +114,7 @@ Public Class T012Depression
             f.BtnPHQ9.PerformClick()
             f.CmboPrinters.SelectedItem = "PDF"
             Dim shown As List(Of String) = Nothing
-            Assert.That(Printed(Sub() shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)), [Is].EqualTo(1))
+            Assert.That(Printed(Sub() shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)), Does.Contain("Name: Alex Sample").And.Contain("( X )"))
             Assert.That(shown, [Is].Empty)
             Assert.That(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "PHQ9.doc")), [Is].False)
         End Using

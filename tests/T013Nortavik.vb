@@ -123,17 +123,17 @@ Public Class T013Nortavik
     Public Sub TheReferralLetterPrintsOnTheChosenPrinterWhichIsRemembered()
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Talrivik")
         key.DeleteValue("RegPrinter", False)
-        Dim documents As Integer, remembered As String = ""
+        Dim letter As String = "", remembered As String = ""
         Using f = OpenDVT()
             ClickNode(f.TreeView1, "Screening")
             WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d)
                                                                                 d.CmboPrinters.SelectedItem = "PDF"
-                                                                                documents = Printed(Sub() d.BtnSave.PerformClick())
+                                                                                letter = Printed(Sub() d.BtnSave.PerformClick())
                                                                             End Sub)
             WithDialog(Of FrmReferral)(AddressOf f.BtnReferral.PerformClick, Sub(d) remembered = d.CmboPrinters.Text)
         End Using
         key.DeleteValue("RegPrinter", False)
-        Assert.That(documents, [Is].EqualTo(1))
+        Assert.That(letter, Does.Contain("Surname: Sample").And.Contain("Address: 1 High Street, Kirkton, KT1 1AA"))
         Assert.That(remembered, [Is].EqualTo("PDF"))
     End Sub
 

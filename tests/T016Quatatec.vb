@@ -118,7 +118,7 @@ Public Class T016Quatatec
             Using f = OpenReferral()
                 f.CmboPrinters.SelectedItem = "PDF"
                 f.ChkReferral.Checked = True
-                Assert.That(Printed(Sub() f.BtnSaveForm.PerformClick()), [Is].EqualTo(1))
+                Assert.That(Printed(Sub() f.BtnSaveForm.PerformClick()), Does.Contain("Name: Alex Sample").And.Contain("Diagnosis: Chronic low back pain"))
             End Using
             Using f = OpenReferral()
                 Assert.That(f.CmboPrinters.Text, [Is].EqualTo("PDF"))
