@@ -326,21 +326,21 @@ Public Class FrmBlank
         SetDates()
     End Sub
 
-    ''' <summary>The latest history row of the item's code, as a balloon tooltip and a tick.</summary>
+    ''' <summary>The latest history row of the item's code, as a balloon tooltip and a tick where the item has no mark yet.</summary>
     Public Sub ToolTipText(ByVal rc As RCvalue, Optional ByVal row As Integer = 0, Optional ByVal col As Integer = 0, Optional ByVal lbl As Label = Nothing)
         Dim last As DataRow = Latest(rc.ReadCode)
         If last Is Nothing Then
             rc.SetToolTip = rc.Caption & " has not been recorded"
         Else
             rc.SetToolTip = last("ReadCodeDescription") & If(IsDBNull(last("Value")), "", " " & last("Value")) & " was last recorded " & Dated(last).ToShortDateString()
-            rc.LblStatus.Image = Mark(Color.Green)
+            If rc.LblStatus.Image Is Nothing Then rc.LblStatus.Image = Mark(Color.Green)
             rc.Visibility = True
         End If
         Balloon(rc, rc.SetToolTip)
         If lbl IsNot Nothing Then Balloon(lbl, rc.SetToolTip)
     End Sub
 
-    ''' <summary>The choice recorded last, as a balloon tooltip and a tick.</summary>
+    ''' <summary>The choice recorded last, as a balloon tooltip and a tick where the combo has no mark yet.</summary>
     Public Sub ToolTipText(ByVal combo As RcCombo)
         Dim chosen As rcclass = Nothing
         Dim chosenDate As Date
@@ -355,7 +355,7 @@ Public Class FrmBlank
             combo.SetToolTip = combo.Tag & " has not been recorded"
         Else
             combo.SetToolTip = chosen.Description & " was last recorded " & chosenDate.ToShortDateString()
-            combo.LblStatus.Image = Mark(Color.Green)
+            If combo.LblStatus.Image Is Nothing Then combo.LblStatus.Image = Mark(Color.Green)
         End If
         Balloon(combo, combo.SetToolTip)
     End Sub
@@ -391,13 +391,14 @@ End Class
 
 ''' <summary>
 ''' FrmBlank's tab control. The templates change page from controls on the page itself (TabPages.Clear,
-''' then add one page); Mono then moves the active control onto the emptied tab control, whose Enter
-''' looks up a selected page that is gone and throws. With no page there is nothing to enter.
+''' then add one page); while the pages are removed Mono moves the active control onto the tab control,
+''' whose Enter looks up the selected page, which may be gone, and throws. With no selected page
+''' still there, there is nothing to enter.
 ''' </summary>
 Public Class Pages
     Inherits TabControl
 
     Protected Overrides Sub OnEnter(ByVal e As EventArgs)
-        If TabCount > 0 Then MyBase.OnEnter(e)
+        If SelectedIndex >= 0 AndAlso SelectedIndex < TabCount Then MyBase.OnEnter(e)
     End Sub
 End Class

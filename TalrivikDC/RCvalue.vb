@@ -13,6 +13,7 @@ Public Class RCvalue
     Public ReadOnly vTextBox As New TextBox With {.Dock = DockStyle.Right, .Width = 60, .Visible = False}
     Private ReadOnly Box As New CheckBox With {.Dock = DockStyle.Fill}
     Private mValue As Short
+    Private Hidden As Boolean
 
     Public Property ReadCode As String
     Public Property RCtermID As String
@@ -38,6 +39,39 @@ Public Class RCvalue
         Controls.Add(vTextBox)
         Controls.Add(LblStatus)
         AddHandler Box.CheckedChanged, Sub() Value = If(Box.Checked, 1S, 0S)
+    End Sub
+
+    ''' <summary>
+    ''' An item its template hides (a holder of a group's status) still shows its mark, alone, at
+    ''' its own place in its parent. Visible also reads False on a page not shown, so the item goes
+    ''' by what was set on it.
+    ''' </summary>
+    Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+        MyBase.SetVisibleCore(value)
+        Hidden = Not value
+        PlaceMark()
+    End Sub
+
+    Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+        MyBase.OnParentChanged(e)
+        PlaceMark()
+    End Sub
+
+    Protected Overrides Sub OnLocationChanged(ByVal e As EventArgs)
+        MyBase.OnLocationChanged(e)
+        PlaceMark()
+    End Sub
+
+    Private Sub PlaceMark()
+        If Hidden AndAlso Parent IsNot Nothing Then
+            LblStatus.Dock = DockStyle.None
+            LblStatus.Bounds = New Drawing.Rectangle(Location, New Drawing.Size(16, Height))
+            Parent.Controls.Add(LblStatus)
+            LblStatus.BringToFront()
+        ElseIf LblStatus.Parent IsNot Me Then
+            LblStatus.Dock = DockStyle.Left
+            Controls.Add(LblStatus)
+        End If
     End Sub
 
     ''' <summary>0 unticked, 1 ticked; every change raises ValueChange.</summary>

@@ -167,6 +167,11 @@ Public Module Support
         Return "?"
     End Function
 
+    ''' <summary>The mark as the user sees it on the item's page, shown: as Mark, "" where it is hidden.</summary>
+    Public Function Seen(ByVal rc As RCvalue) As String
+        Return If(rc.LblStatus.Visible, Mark(rc), "")
+    End Function
+
     ''' <summary>Runs the action; the form of type T that it opens is handed to use, which acts in it
     ''' as its user does; a form use leaves open is closed after, and a failure inside use is raised here.</summary>
     Public Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal use As Action(Of T))

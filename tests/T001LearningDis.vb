@@ -45,9 +45,11 @@ Public Class T001LearningDis
             f.RCSevere.Value = 1
             f.RCTurners.Value = 1
             f.TabControl1.SelectedTab = f.TabPage3
+            f.BtnDiagnosis.Focus()
             f.BtnDiagnosis.PerformClick()
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage9))
             f.RCAsphyxia.Value = 1
+            f.BtnBack.Focus()
             f.BtnBack.PerformClick()
             Assert.That(f.TabControl1.TabPages(0), [Is].SameAs(f.TabPage3))
             f.RCHostel.Value = 1

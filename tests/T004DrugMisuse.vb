@@ -52,8 +52,9 @@ Public Class T004DrugMisuse
     Public Sub CommencingAndCompletingTheServiceMarkItsItemsAndSetTheFlag()
         Dim r = NewRecord()
         Using f = Open(New FrmDrugMisuse)
+            ClickNode(f.TreeView1, "BBV")
             f.RCOnES.Value = 1
-            Assert.That({Mark(f.RCOnES), Mark(f.RCManPlan), Mark(f.RCManPlanReview), Mark(f.RCHepB)}, [Is].EqualTo({"Pass", "Fail", "Fail", "Fail"}))
+            Assert.That({Mark(f.RCOnES), Mark(f.RCManPlan), Mark(f.RCManPlanReview), Seen(f.RCHepB)}, [Is].EqualTo({"Pass", "Fail", "Fail", "Fail"}))
             Assert.That(Reread(r).GetFlag("DrugMisuseFlag") = "1" AndAlso f.BtnDisable.Visible)
             f.RCOffES.Value = 1
             Assert.That(Mark(f.RCOffES), [Is].EqualTo("Pass"))
@@ -92,10 +93,11 @@ Public Class T004DrugMisuse
     Public Sub HepBStatusAndImmunisationsAreFiledWithTheTickedCodes()
         Dim r = NewRecord()
         Using f = Open(New FrmDrugMisuse)
+            ClickNode(f.TreeView1, "BBV")
             f.RCFullyImm.Value = 1
             f.RCImmOffered.Value = 1
             f.RCFullyImm.Value = 0
-            Assert.That(Mark(f.RCHepB), [Is].EqualTo("Pass"))
+            Assert.That(Seen(f.RCHepB), [Is].EqualTo("Pass"))
             f.RcCHepB.Controls.OfType(Of ComboBox)().First().SelectedIndex = 2
             f.RcCHepA.Controls.OfType(Of ComboBox)().First().SelectedIndex = 1
             f.RCOpiate.Value = 1

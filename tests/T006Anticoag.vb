@@ -49,7 +49,9 @@ Public Class T006Anticoag
         Dim r = NewRecord()
         AddHistory(r, "66Q6.", "Warfarin therapy started", "", #1/10/2026#)
         Using f = Open(New FrmAnticoag)
+            ClickNode(f.TreeView1, "ES")
             f.RCES.Value = 1
+            Assert.That(Seen(f.RCDiagnosis), [Is].EqualTo("Fail"))
             Assert.That(Mark(f.RCStarted), [Is].EqualTo("Pass"), "recorded before")
             Assert.That(Mark(f.RCDuration), [Is].EqualTo("Fail"))
             Assert.That(Reread(r).GetFlag("AnticoagFlag"), [Is].EqualTo("1"))

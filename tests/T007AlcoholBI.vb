@@ -22,7 +22,7 @@ Public Class T007AlcoholBI
             Assert.That(f.TreeView1.Nodes.Find("FASTG", True), Has.Length.EqualTo(1))
             Assert.That(f.Histgrid.Rows.Count, [Is].EqualTo(3))
             Assert.That(f.GridArray3(5, 3), [Is].EqualTo("136V."))
-            Assert.That({Mark(f.RCSign), Mark(f.RCScreening), Mark(f.RCBI)}, [Is].EqualTo({"Pass", "Pass", "Fail"}))
+            Assert.That({Mark(f.RCSign), Seen(f.RCScreening), Seen(f.RCBI)}, [Is].EqualTo({"Pass", "Pass", "Fail"}))
         End Using
     End Sub
 

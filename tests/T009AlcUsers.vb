@@ -48,6 +48,7 @@ Public Class T009AlcUsers
         Using f = Open(New AlcUsers)
             Assert.That(f.LblEpisodes.Text, Does.Contain("more than 12 months old"))
             Assert.That(f.RCOnES.Caption, [Is].EqualTo("Re-enter E.S commenced (to extend episode)"))
+            Assert.That(Mark(f.RCOnES), [Is].EqualTo("Fail"))
         End Using
     End Sub
 
@@ -58,6 +59,7 @@ Public Class T009AlcUsers
         Using f = Open(New AlcUsers)
             Assert.That(f.LblEpisodes.Text, Does.Contain("marked as inactive"))
             Assert.That(f.RCOnES.Enabled, [Is].False)
+            Assert.That(Mark(f.RCOffES), [Is].EqualTo("Fail"))
         End Using
     End Sub
 
@@ -65,8 +67,11 @@ Public Class T009AlcUsers
     Public Sub CommencingAfterACompletedEpisodeMarksWhatIsRequired()
         Dim r = Episode("9k1..", 100, "9k12.", 50)
         Using f = Open(New AlcUsers)
+            ClickNode(f.TreeView1, "ES")
             f.RCOnES.Value = 1
-            Assert.That({Mark(f.RCOnES), Mark(f.RCUnits), Mark(f.RCPlan), Mark(f.RCDiagnosis), Mark(f.RCDetox)}, [Is].EqualTo({"Pass", "Fail", "Fail", "Fail", "Fail"}))
+            Assert.That({Mark(f.RCOnES), Mark(f.RCUnits), Mark(f.RCPlan), Seen(f.RCDiagnosis)}, [Is].EqualTo({"Pass", "Fail", "Fail", "Fail"}))
+            ClickNode(f.TreeView1, "Management")
+            Assert.That(Seen(f.RCDetox), [Is].EqualTo("Fail"))
             Assert.That({Reread(r).GetFlag("AlcUserFlag"), f.BtnDisable.Visible}, [Is].EqualTo({"1", True}))
             f.RCUnits.Value = 1
             Assert.That(Mark(f.RCUnits), [Is].EqualTo("Pass"))

@@ -54,15 +54,16 @@ Public Class T010IUCD
     Public Sub TicksMarkTheirGroups()
         NewRecord()
         Using f = Open(New FrmIUCD)
+            ClickNode(f.TreeView1, "ES")
             f.RCCounselling.Value = 1
             Assert.That(Mark(f.RCCounselling), [Is].EqualTo("Pass"))
             ' A first prerequisite with no fitting today marks the claim and the fitting as missing.
             Assert.That(Mark(f.RCES), [Is].EqualTo("Fail"))
-            Assert.That(Mark(f.RCFitting), [Is].EqualTo("Fail"))
+            Assert.That(Seen(f.RCFitting), [Is].EqualTo("Fail"))
             f.RCMenorrhagia.Value = 1
             f.RCNotIndicated.Value = 1
-            Assert.That(Mark(f.RCIndication), [Is].EqualTo("Pass"))
-            Assert.That(Mark(f.RCScreening), [Is].EqualTo("Pass"))
+            Assert.That(Seen(f.RCIndication), [Is].EqualTo("Pass"))
+            Assert.That(Seen(f.RCScreening), [Is].EqualTo("Pass"))
             f.RCFitted.Value = 1
             f.RCES.Value = 1
             Assert.That(Mark(f.RCFitting), [Is].EqualTo("Pass"))

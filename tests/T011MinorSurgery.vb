@@ -44,14 +44,15 @@ Public Class T011MinorSurgery
     Public Sub TicksMarkTheProcedureAndClaim()
         NewRecord()
         Using f = Open(New FrmMinorSurgery)
+            ClickNode(f.TreeView1, "ES")
             f.RCConsent.Value = 1
             Assert.That(Mark(f.RCConsent), [Is].EqualTo("Pass"))
             ' Consent with no procedure ticked marks the procedure and the claim as missing.
-            Assert.That(Mark(f.RCProcedure), [Is].EqualTo("Fail"))
+            Assert.That(Seen(f.RCProcedure), [Is].EqualTo("Fail"))
             Assert.That(Mark(f.RCES), [Is].EqualTo("Fail"))
             f.RCInjection.Value = 1
             f.RCES.Value = 1
-            Assert.That(Mark(f.RCProcedure), [Is].EqualTo("Pass"))
+            Assert.That(Seen(f.RCProcedure), [Is].EqualTo("Pass"))
             Assert.That(Mark(f.RCES), [Is].EqualTo("Pass"))
             f.RCInjection.Value = 0
             f.RCES.Value = 0

@@ -61,8 +61,9 @@ Public Class T012Depression
         ' A diagnosis made today counts for the episode ticked today; the BPA is not on record.
         AddHistory(r, "E1121", "Single major depression-mild", "", Today)
         Using f = Open(New FrmDepression)
+            ClickNode(f.TreeView1, "ES")
             f.RCOnES.Value = 1
-            Assert.That(Mark(f.RCDiagnosis), [Is].EqualTo("Pass"))
+            Assert.That(Seen(f.RCDiagnosis), [Is].EqualTo("Pass"))
             Assert.That(Mark(f.RCPHQ), [Is].EqualTo("Fail"))
             Assert.That(Mark(f.RCBPA), [Is].EqualTo("Fail"))
             Assert.That(Mark(f.RCManPlan), [Is].EqualTo("Fail"))

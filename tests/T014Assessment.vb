@@ -35,6 +35,7 @@ Public Class T014Assessment
             Assert.That(shown.Where(Function(d) d = "Cervical smear advice").Count, [Is].EqualTo(1))
             Assert.That(f.RCHeight.SetToolTip, [Is].EqualTo("O/E - height 1.75 was last recorded 10/01/2026"))
             Assert.That(f.RCHeight.vTextBox.Text, [Is].EqualTo("1.75"))
+            Assert.That(Mark(f.RCHeight), [Is].EqualTo("Pass"))
             Assert.That(f.RCWeight.SetToolTip, [Is].EqualTo("Weight (kg) has not been recorded"))
         End Using
     End Sub
