@@ -275,7 +275,7 @@ Partial Class FrmDepression
         Me.RCDiagnosis.RCtermID = "000000"
         Me.RCDiagnosis.RCtermIDE = "000000"
         Me.RCDiagnosis.ReadCode = "9N4Z."
-        Me.RCDiagnosis.Size = New System.Drawing.Size(60, 20)
+        Me.RCDiagnosis.Size = New System.Drawing.Size(60, 46)
         Me.RCDiagnosis.Visible = False
         Me.RCDiagnosis.Visibility = True
 
@@ -283,13 +283,13 @@ Partial Class FrmDepression
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(8, 22)
+        Me.Label2.Location = New System.Drawing.Point(26, 22)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Single episode:"
         '
         'RcCSingle
         '
-        Me.RcCSingle.Location = New System.Drawing.Point(120, 18)
+        Me.RcCSingle.Location = New System.Drawing.Point(128, 18)
         Me.RcCSingle.Name = "RcCSingle"
         Me.RcCSingle.Size = New System.Drawing.Size(260, 22)
         Me.RcCSingle.Tag = "Single episode diagnosis"
@@ -297,13 +297,13 @@ Partial Class FrmDepression
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(8, 48)
+        Me.Label3.Location = New System.Drawing.Point(26, 48)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "Recurrent episode:"
         '
         'RcCRecurring
         '
-        Me.RcCRecurring.Location = New System.Drawing.Point(120, 44)
+        Me.RcCRecurring.Location = New System.Drawing.Point(128, 44)
         Me.RcCRecurring.Name = "RcCRecurring"
         Me.RcCRecurring.Size = New System.Drawing.Size(260, 22)
         Me.RcCRecurring.Tag = "Recurrent episode diagnosis"
