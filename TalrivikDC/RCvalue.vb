@@ -57,11 +57,6 @@ Public Class RCvalue
         PlaceMark()
     End Sub
 
-    Protected Overrides Sub OnLocationChanged(ByVal e As EventArgs)
-        MyBase.OnLocationChanged(e)
-        PlaceMark()
-    End Sub
-
     Private Sub PlaceMark()
         If Hidden AndAlso Parent IsNot Nothing Then
             LblStatus.Dock = DockStyle.None
