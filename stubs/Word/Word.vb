@@ -81,10 +81,17 @@ Namespace Microsoft.Office.Interop.Word
             Dim font As New Font("Arial", 10)
             Dim line As Integer = 0
             AddHandler doc.PrintPage, Sub(s, e)
-                                          Dim y As Single = e.MarginBounds.Top
-                                          While line < lines.Length AndAlso y + font.Height < e.MarginBounds.Bottom
-                                              e.Graphics.DrawString(lines(line).TrimEnd(vbCr), font, Brushes.Black, e.MarginBounds.Left, y)
-                                              y += font.Height
+                                          ' In points, as Mono places text in points whatever the page unit; the margins are in hundredths of an inch.
+                                          e.Graphics.PageUnit = GraphicsUnit.Point
+                                          Dim area As New RectangleF(e.MarginBounds.Left * 0.72F, e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+                                          Dim y As Single = area.Top
+                                          While line < lines.Length
+                                              ' A paragraph wraps within the margins (the space gives an empty one its height); one that does not fit on what is left of the page goes to the next.
+                                              Dim text As String = lines(line).TrimEnd(vbCr) & " "
+                                              Dim height As Single = e.Graphics.MeasureString(text, font, area.Width).Height
+                                              If y + height > area.Bottom AndAlso y > area.Top Then Exit While
+                                              e.Graphics.DrawString(text, font, Brushes.Black, New RectangleF(area.Left, y, area.Width, height))
+                                              y += height
                                               line += 1
                                           End While
                                           e.HasMorePages = line < lines.Length
