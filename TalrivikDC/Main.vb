@@ -142,3 +142,12 @@ Public Class PrescribingEvent
     Public Acute As Boolean
     Public Inactive As Boolean
 End Class
+
+''' <summary>Orders a history grid's rows newest first by the date in their first cell.</summary>
+Public Class NewestFirst
+    Implements IComparer
+
+    Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
+        Return Date.Compare(CDate(y.Cells(0).Value), CDate(x.Cells(0).Value))
+    End Function
+End Class

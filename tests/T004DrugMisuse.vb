@@ -23,13 +23,13 @@ Public Class T004DrugMisuse
         ' LocalAddHistoryRow copies an 8CA.. row's priority into an Integer column, so give it one.
         r.History.Rows(1)("Priority") = 2
         r.Data.WriteXml(r.File)
-        AddPrescription(r, "04100300", "Methadone 1mg/ml oral solution", #2/20/2026#)
+        AddPrescription(r, "04100300", "Methadone 1mg/ml oral solution", #9/15/2025#)
         AddPrescription(r, "02050000", "Ramipril 5mg capsules", #2/20/2026#)
         Using f = Open(New FrmDrugMisuse)
             Assert.That(f.HistGridX.Rows.Count, [Is].EqualTo(23))
             Assert.That({f.HistGridX.Rows(2).Cells(2).Value, f.HistGridX.Rows(16).Cells(2).Value}, [Is].EqualTo({"02/03/2026", "04/03/2026"}))
             Dim listed = f.Histgrid.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.Cells(1).Value)
-            Assert.That(listed, [Is].EquivalentTo({"Patient given advice", "Drug misuse enhanced service commenced", "Methadone 1mg/ml oral solution"}))
+            Assert.That(listed, [Is].EqualTo({"Patient given advice", "Drug misuse enhanced service commenced", "Methadone 1mg/ml oral solution"}))
         End Using
     End Sub
 
@@ -83,8 +83,9 @@ Public Class T004DrugMisuse
             f.RCSMR.Value = 0
             Assert.That(f.RCSMR.Value = 0 AndAlso f.DateTimePicker2.Value = Main.DateConsult)
             f.DateTimePicker2.Value = #1/20/2026#
+            f.DateTimePicker2.Value = #1/22/2026#
             f.ToolStripButton6.PerformClick()
-            Assert.That(Filed(r, "9G2..")(0)("StartDate"), [Is].EqualTo(#1/20/2026#))
+            Assert.That(Filed(r, "9G2..")(0)("StartDate"), [Is].EqualTo(#1/22/2026#))
         End Using
     End Sub
 

@@ -110,9 +110,11 @@ Public Class T005Polypharmacy
             Assert.That({Mark(f.RCAlert), Mark(f.RCID)}, [Is].EqualTo({"Pass", "Fail"}))
             f.TxtOther.Text = "Frequent admissions"
             Assert.That(Mark(f.RCID), [Is].EqualTo("Pass"))
+            f.RCResolved.Value = 1
             f.ToolStripButton6.PerformClick()
         End Using
         Assert.That(Filed(r, "8CMM."), Has.Length.EqualTo(1))
+        Assert.That(Filed(r, "9g2..")(0)("ReadCodeDescription"), [Is].EqualTo("Significant event resolved"))
         Assert.That(Filed(r, "388i.").Select(Function(e) e("ReadCodeMeaningExtension")), [Is].EqualTo({"Frequent admissions"}))
     End Sub
 

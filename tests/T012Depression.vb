@@ -106,7 +106,10 @@ Public Class T012Depression
 
     <Test>
     Public Sub PrintsThePHQ9ThroughWord()
-        NewRecord()
+        Dim r = NewRecord()
+        r.Data.Tables("Patient").Rows(0)("Forename") = "Morag"
+        r.Data.Tables("Patient").Rows(0)("Surname") = "Kerr-Dunlop"
+        r.Data.WriteXml(r.File)
         Using f = Open(New FrmDepression)
             f.RadioButton3.Checked = True
             f.RadioButton33.Checked = True
@@ -114,7 +117,7 @@ Public Class T012Depression
             f.BtnPHQ9.PerformClick()
             f.CmboPrinters.SelectedItem = "PDF"
             Dim shown As List(Of String) = Nothing
-            Assert.That(Printed(Sub() shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)), Does.Contain("Name: Alex Sample").And.Contain("( X )"))
+            Assert.That(Printed(Sub() shown = Answering(Sub() f.BtnPrint.PerformClick(), DialogResult.OK)), Does.Contain("Name: Morag Kerr-Dunlop").And.Contain("( X )"))
             Assert.That(shown, [Is].Empty)
             Assert.That(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "PHQ9.doc")), [Is].False)
         End Using
@@ -126,6 +129,7 @@ Public Class T012Depression
         NewRecord()
         Using f = Open(New FrmDepression)
             Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "PHQ9")), [Is].EqualTo("http://docs.example/gen_docs/region/PHQ.pdf"))
+            Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "PHQ9Guidelines")), [Is].EqualTo("http://docs.example/gen_docs/region/PHQ9%20interpretation.pdf"))
             Assert.That(Browsed(Sub() ClickNode(f.TreeView1, "SelfHelp")), [Is].EqualTo("http://docs.example/Trusts/Region/documentation/hi_self_help.pdf"))
             Dim heading = Shown(Of InformationBox, String)(Sub() Raise(f.LblTrigger, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.LblTrigger.Links(0))), Function(d) d.Text)
             Assert.That(heading, [Is].EqualTo("Enhanced Service Claims?"))

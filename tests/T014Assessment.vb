@@ -31,8 +31,7 @@ Public Class T014Assessment
         AddHistory(r, "6743.", "Cervical smear advice", "", #6/12/2025#)
         Using f = Open(New FrmAssessment)
             Dim shown = f.Histgrid.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(1).Value)).ToList()
-            Assert.That(shown, Has.Member("Keep Well health check invited").And.Member("Keep Well lifestyle history"))
-            Assert.That(shown.Where(Function(d) d = "Cervical smear advice").Count, [Is].EqualTo(1))
+            Assert.That(shown, [Is].EqualTo({"O/E - height", "Cervical smear advice", "Keep Well lifestyle history", "Keep Well health check invited"}))
             Assert.That(f.RCHeight.SetToolTip, [Is].EqualTo("O/E - height 1.75 was last recorded 10/01/2026"))
             Assert.That(f.RCHeight.vTextBox.Text, [Is].EqualTo("1.75"))
             Assert.That(f.RCWeight.SetToolTip, [Is].EqualTo("Weight (kg) has not been recorded"))
@@ -88,15 +87,17 @@ Public Class T014Assessment
         Dim r = NewRecord()
         Dim f = Open(New FrmAssessment)
         f.RCBP1.Value = 1
-        f.RCBP1.vTextBox.Text = "125/80"
+        f.RCBP1.vTextBox.Text = "125:80"
+        f.RCBP2.Value = 1
+        f.RCBP2.vTextBox.Text = "130/85"
         Dim told = Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.OK)
         Assert.That(told.Single(), Does.StartWith("Systolic and diastolic values should be separated by a colon"))
         Assert.That(f.IsDisposed, [Is].False)
-        f.RCBP1.vTextBox.Text = "125:80"
+        f.RCBP2.vTextBox.Text = "130:85"
         told = Answering(Sub() f.ToolStripButton6.PerformClick(), DialogResult.Yes)
         Assert.That(told.Single(), Does.StartWith("Data has been recorded on these screens"))
         Assert.That(f.IsDisposed)
-        Assert.That(Filed(r, "246..")(0)("ReadCodeMeaningExtension"), [Is].EqualTo("125:80:"))
+        Assert.That(Filed(r, "246..").Select(Function(e) e("ReadCodeMeaningExtension")), [Is].EquivalentTo({"125:80:", "130:85:"}))
         Assert.That(Filed(r, "8BAn.").Length, [Is].EqualTo(1))
     End Sub
 

@@ -253,9 +253,8 @@ Partial Public Class FrmDrugMisuse
         Next
 
         ' Rows are added in three passes (clinical codes, advice, prescriptions), so only this
-        ' sort puts them in one date order. Column 0 holds Date values, so the order is by date
-        ' rather than by text.
-        Histgrid.Sort(Histgrid.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        ' sort puts them in one date order, by date rather than by text.
+        Histgrid.Sort(New NewestFirst)
     End Sub
 
 End Class

@@ -975,7 +975,7 @@ Partial Class FrmPolypharmacy
         '
         Me.RCResolved.BackColor = System.Drawing.Color.Transparent
         Me.RCResolved.Caption = "Significant event resolved"
-        Me.RCResolved.Description = "Died"
+        Me.RCResolved.Description = "Significant event resolved"
         Me.RCResolved.EpisodeType = Nothing
         Me.RCResolved.EpisodeTypeFlag = False
         Me.RCResolved.Extension = ""

@@ -132,7 +132,7 @@ Public Class FrmMinorSurgery
         Dim x As Int16 = 0
         ' get data from ClinicalHistory datatable
         Dim ReadCodeFilteredRows() As DataRow = Main.ClinicalHistory.Select( _
-        "readcode in('8923.','9kC..','9879.','987A.','9877.','7G251','7G301','7G302','7G325','7G324','7Gz..','7G052','7G05z','7M0L0','7Hz..','7G0C1','7734.','7G245','7Lz..','22L2.','22L3.','SP25z','7K6Z5','7H496','7H495','85BE.','85B3.','7K6Z7','7L19C','7L191','7A68.','77352','SP331','8BB0.','8BB1.','8BB2.','8BB3.','4K12.','4K13.','4K14.')", _
+        "readcode in('8923.','9kC..','9879.','987A.','9877.','7G251','7G301','7G302','7G325','7G324','7Gz..','7G052','7G05z','7M0L0','7Hz..','7G0C1','7734.','7G245','7Lz..','22L2.','22L3.','SP25z','7K6Z5','7H496','7H495','85BE.','85B3.','85B3.11','7K6Z7','7L19C','7L191','7A68.','77352','SP331','8BB0.','8BB1.','8BB2.','8BB3.','4K12.','4K13.','4K14.')", _
         "startdate desc")
 
         Dim CodeDetail As New ReadCodeEvent

@@ -22,8 +22,8 @@ Partial Public Class FrmDepression
 
         Me.Text = "(Depression) " & PatientName
         PDOB = PatientAge
-        ' A name without "-" gives a one-element array.
-        PName = Split(Main.PatientName, "-")
+        ' A name without " - " gives a one-element array.
+        PName = Split(Main.PatientName, " - ")
 
         Dim i As Integer = 0
         Dim RegKey As Microsoft.Win32.RegistryKey
@@ -166,7 +166,7 @@ Partial Public Class FrmDepression
                 '-------------------------------------
             Case "Summary\Documentation\Guidance for PHQ9"
                 Try
-                    ProcessInfo.Arguments = "http://docs.example/gen_docs/region/PHQ9 interpretation.pdf"
+                    ProcessInfo.Arguments = "http://docs.example/gen_docs/region/PHQ9%20interpretation.pdf"
                     Process1.StartInfo = ProcessInfo
                     Process1.Start()
                     ' Waits for the browser to be ready so MainWindowHandle is set before raising

@@ -222,7 +222,7 @@ Partial Public Class FrmAssessment
         MyBase.RCChecks()
         ' Column 0 holds rce.StartDate, which may be DateRecorded after the fallback. The grid
         ' order can therefore differ from the Select order on raw startdate.
-        Histgrid.Sort(Histgrid.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        Histgrid.Sort(New NewestFirst)
     End Sub
 
 End Class

@@ -391,7 +391,6 @@ Partial Public Class FrmAssessment
 
             If RCBP1.Value = 1 And RCBP1.vTextBox.Text <> "" Then
                 If RCBP1.vTextBox.Text.Contains(":") Then
-                    RCBP1.Extension = RCBP1.vTextBox.Text & ": " & RCBP1.Extension
                     ' urgent keeps the last valid reading in the order BP1, BP2, BP3, so a BP3
                     ' reading wins over BP1.
                     urgent = RCBP1.vTextBox.Text
@@ -403,7 +402,6 @@ Partial Public Class FrmAssessment
             End If
             If RCBP2.Value = 1 And RCBP2.vTextBox.Text <> "" Then
                 If RCBP2.vTextBox.Text.Contains(":") Then
-                    RCBP2.Extension = RCBP2.vTextBox.Text & ": " & RCBP2.Extension
                     urgent = RCBP2.vTextBox.Text
                 Else
                     MessageBox.Show("Systolic and diastolic values should be separated by a colon i.e. 125:80." & vbCrLf & vbCrLf & "Please ammend BP values before exiting this form.")
@@ -413,7 +411,6 @@ Partial Public Class FrmAssessment
             End If
             If RCBP3.Value = 1 And RCBP3.vTextBox.Text <> "" Then
                 If RCBP3.vTextBox.Text.Contains(":") Then
-                    RCBP3.Extension = RCBP3.vTextBox.Text & ": " & RCBP3.Extension
                     urgent = RCBP3.vTextBox.Text
                 Else
                     MessageBox.Show("Systolic and diastolic values should be separated by a colon i.e. 125:80." & vbCrLf & vbCrLf & "Please ammend BP values before exiting this form.")
@@ -421,6 +418,9 @@ Partial Public Class FrmAssessment
                     Exit Sub
                 End If
             End If
+            For Each bp As TalrivikDC.RCvalue In {RCBP1, RCBP2, RCBP3}
+                If bp.Value = 1 And bp.vTextBox.Text <> "" Then bp.Extension = bp.vTextBox.Text & ": " & bp.Extension
+            Next
 
         End If
 
