@@ -418,7 +418,7 @@ Partial Public Class FrmAssessment
                     Exit Sub
                 End If
             End If
-            For Each bp As TalrivikDC.RCvalue In {RCBP1, RCBP2, RCBP3}
+            For Each bp As RCvalue In {RCBP1, RCBP2, RCBP3}
                 If bp.Value = 1 And bp.vTextBox.Text <> "" Then bp.Extension = bp.vTextBox.Text & ": " & bp.Extension
             Next
 
