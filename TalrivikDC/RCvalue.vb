@@ -9,7 +9,7 @@ Public Class RCvalue
 
     Public Event ValueChange()
 
-    Public ReadOnly LblStatus As New Label With {.Dock = DockStyle.Left, .Width = 16, .ImageAlign = Drawing.ContentAlignment.MiddleCenter}
+    Public ReadOnly LblStatus As New StatusMark With {.Dock = DockStyle.Left, .Width = 16, .ImageAlign = Drawing.ContentAlignment.MiddleCenter}
     Public ReadOnly vTextBox As New TextBox With {.Dock = DockStyle.Right, .Width = 60, .Visible = False}
     Private ReadOnly Box As New CheckBox With {.Dock = DockStyle.Fill}
     Private mValue As Short
@@ -43,7 +43,7 @@ Public Class RCvalue
 
     ''' <summary>
     ''' An item its template hides (a holder of a group's status) still shows its mark, alone, at
-    ''' its own place in its parent. Visible also reads False on a page not shown, so the item goes
+    ''' its own place in its parent, while it has one. Visible also reads False on a page not shown, so the item goes
     ''' by what was set on it.
     ''' </summary>
     Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
@@ -63,11 +63,28 @@ Public Class RCvalue
             LblStatus.Bounds = New Drawing.Rectangle(Location, New Drawing.Size(16, Height))
             Parent.Controls.Add(LblStatus)
             LblStatus.BringToFront()
+            LblStatus.Visible = LblStatus.Image IsNot Nothing
         ElseIf LblStatus.Parent IsNot Me Then
             LblStatus.Dock = DockStyle.Left
+            LblStatus.Visible = True
             Controls.Add(LblStatus)
         End If
     End Sub
+
+    ''' <summary>The status mark; placed alone, outside its item, it shows only while it holds an image.</summary>
+    Public Class StatusMark
+        Inherits Label
+
+        Public Shadows Property Image As Drawing.Image
+            Get
+                Return MyBase.Image
+            End Get
+            Set(ByVal v As Drawing.Image)
+                MyBase.Image = v
+                If Parent IsNot Nothing AndAlso Not TypeOf Parent Is RCvalue Then Visible = v IsNot Nothing
+            End Set
+        End Property
+    End Class
 
     ''' <summary>0 unticked, 1 ticked; every change raises ValueChange.</summary>
     Public Property Value As Short

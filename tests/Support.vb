@@ -167,9 +167,11 @@ Public Module Support
         Return "?"
     End Function
 
-    ''' <summary>The mark as the user sees it on the item's page, shown: as Mark, "" where it is hidden.</summary>
+    ''' <summary>The mark as the user sees it on the item's page, shown: as Mark, "" where it is hidden,
+    ''' "blank" where an empty mark stands.</summary>
     Public Function Seen(ByVal rc As RCvalue) As String
-        Return If(rc.LblStatus.Visible, Mark(rc), "")
+        If Not rc.LblStatus.Visible Then Return ""
+        Return If(Mark(rc) = "", "blank", Mark(rc))
     End Function
 
     ''' <summary>Runs the action; the form of type T that it opens is handed to use, which acts in it

@@ -46,6 +46,7 @@ Public Class T011MinorSurgery
         NewRecord()
         Using f = Open(New FrmMinorSurgery)
             ClickNode(f.TreeView1, "ES")
+            Assert.That(Seen(f.RCProcedure), [Is].Empty)
             f.RCConsent.Value = 1
             Assert.That(Mark(f.RCConsent), [Is].EqualTo("Pass"))
             ' Consent with no procedure ticked marks the procedure and the claim as missing.
@@ -58,7 +59,7 @@ Public Class T011MinorSurgery
             f.RCInjection.Value = 0
             f.RCES.Value = 0
             f.RCConsent.Value = 0
-            Assert.That({Mark(f.RCProcedure), Mark(f.RCES), Mark(f.RCConsent)}, [Is].All.EqualTo(""))
+            Assert.That({Seen(f.RCProcedure), Mark(f.RCES), Mark(f.RCConsent)}, [Is].All.EqualTo(""))
         End Using
     End Sub
 
