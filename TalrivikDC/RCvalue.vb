@@ -43,8 +43,8 @@ Public Class RCvalue
 
     ''' <summary>
     ''' An item its template hides (a holder of a group's status) still shows its mark, alone, at
-    ''' its own place in its parent, while it has one. Visible also reads False on a page not shown, so the item goes
-    ''' by what was set on it.
+    ''' its own place in its parent, while it has one. Visible also reads False on a page not shown,
+    ''' so the item goes by what was set on it.
     ''' </summary>
     Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
         MyBase.SetVisibleCore(value)
@@ -63,10 +63,8 @@ Public Class RCvalue
             LblStatus.Bounds = New Drawing.Rectangle(Location, New Drawing.Size(16, Height))
             Parent.Controls.Add(LblStatus)
             LblStatus.BringToFront()
-            LblStatus.Visible = LblStatus.Image IsNot Nothing
         ElseIf LblStatus.Parent IsNot Me Then
             LblStatus.Dock = DockStyle.Left
-            LblStatus.Visible = True
             Controls.Add(LblStatus)
         End If
     End Sub
@@ -81,9 +79,18 @@ Public Class RCvalue
             End Get
             Set(ByVal v As Drawing.Image)
                 MyBase.Image = v
-                If Parent IsNot Nothing AndAlso Not TypeOf Parent Is RCvalue Then Visible = v IsNot Nothing
+                ShowIfMarked()
             End Set
         End Property
+
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            ShowIfMarked()
+        End Sub
+
+        Private Sub ShowIfMarked()
+            Visible = TypeOf Parent Is RCvalue OrElse Image IsNot Nothing
+        End Sub
     End Class
 
     ''' <summary>0 unticked, 1 ticked; every change raises ValueChange.</summary>
