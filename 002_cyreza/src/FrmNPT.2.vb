@@ -10,7 +10,7 @@ Partial Public Class FrmNPT
         ' Only codes passing this filter reach the checks below. A code listed only in a check or
         ' a PopArray3 call never arrives. The 2B6/2B7 wildcards fetch more codes than the alcohol
         ' list below shows.
-        Dim HistRows As DataRow() = Main.ClinicalHistory.Select("readcode in('H5...', '66P5.','9kD..','F20..','J4101','J40..','C394.','H563.','7B00.','J6141','M161z','M160.','N040.','M111.','ZV421','N000z','N04z.','M162.','M161.','M16y.','B0...','B6z..','66P6.','9kD0.','4695.','4696.','4697.','4692.','4674.','4675.','4676.','4672.','4673.','414..','44MO.','44JB.','44D6.','424..','6612.','66c0.', '41B1.','8HZ..','9N2V.','8H52.')or readcode like '2B6%' or readcode like '2B7%'", "startdate desc")
+        Dim HistRows As DataRow() = Main.ClinicalHistory.Select("readcode in('H5...', '66P5.','9kD..','F20..','J4101','J40..','C394.','H563.','7B00.','J6141','M161z','M160.','N040.','M111.','ZV421','N000z','N04z.','M162.','M161.','M16y.','B0...','M1541','C3714','N0455','M154.','B937W','B6z..','66P6.','9kD0.','4695.','4696.','4697.','4692.','4674.','4675.','4676.','4672.','4673.','414..','44MO.','44JB.','44D6.','424..','6612.','66c0.', '41B1.','8HZ..','9N2V.','8H52.')or readcode like '2B6%' or readcode like '2B7%'", "startdate desc")
         Dim RCEvent As New TalrivikDC.ReadCodeEvent
 
         Dim HistRows2 As DataRow()
@@ -213,15 +213,15 @@ Partial Public Class FrmNPT
                 PEvent.DrugName = CStr(HistRows(j).Item("DrugName"))
             End If
 
-            ' Or evaluates every operand, so each BNFChapter reaching here needs at least six
-            ' characters or Substring throws.
-            If PEvent.BNFChapter.Substring(0, 4) = "0105" Or _
-                PEvent.BNFChapter.Substring(0, 6) = "080103" Or _
-                PEvent.BNFChapter.Substring(0, 6) = "080201" Or _
-                PEvent.BNFChapter.Substring(0, 6) = "080202" Or _
-                PEvent.BNFChapter.Substring(0, 6) = "080204" Or _
-                PEvent.BNFChapter.Substring(0, 6) = "090103" Or _
-                PEvent.BNFChapter.Substring(0, 6) = "100103" Then
+            ' Or evaluates every operand, so StartsWith is used and a short BNFChapter simply
+            ' fails to match.
+            If PEvent.BNFChapter.StartsWith("0105", StringComparison.Ordinal) Or _
+                PEvent.BNFChapter.StartsWith("080103", StringComparison.Ordinal) Or _
+                PEvent.BNFChapter.StartsWith("080201", StringComparison.Ordinal) Or _
+                PEvent.BNFChapter.StartsWith("080202", StringComparison.Ordinal) Or _
+                PEvent.BNFChapter.StartsWith("080204", StringComparison.Ordinal) Or _
+                PEvent.BNFChapter.StartsWith("090103", StringComparison.Ordinal) Or _
+                PEvent.BNFChapter.StartsWith("100103", StringComparison.Ordinal) Then
                 ' Only the first match is kept. Since rows are sorted by date descending, that is
                 ' the latest qualifying prescription.
                 If LastDrug = "" Then 'date ordered descending so most recent should be found first
@@ -261,13 +261,14 @@ Partial Public Class FrmNPT
         Dim LastStop As DateTime = Nothing
         Dim FirstStart As DateTime = Nothing
 
-        If HistRows2.Length > 0 Then LastStop = CDate(HistRows2(0).Item("startdate"))
+        If HistRows2.Length > 0 AndAlso IsDBNull(HistRows2(0).Item("startdate")) = False Then LastStop = CDate(HistRows2(0).Item("startdate"))
 
         ' Starts run newest first and the loop ends at the first start earlier than the newest
         ' stop. For example, with starts in March and January and a stop in February, only March
         ' counts: CurrentlyOn is True and FirstStart is March.
         For Each Row In HistRows1
-            ' Every 9kD.. row must carry a startdate here, since CDate of DBNull throws.
+            ' A 9kD.. row without a startdate is skipped, since CDate of DBNull throws.
+            If IsDBNull(Row.Item("startdate")) Then Continue For
             Dim ReadcodeDate As DateTime = CDate(Row.Item("startdate"))
 
             If ReadcodeDate < LastStop Then
