@@ -254,6 +254,7 @@ Partial Public Class FrmNPT
                 End Try
 
         End Select
+        Process.Dispose()
 
     End Sub
 
