@@ -40,6 +40,7 @@ Partial Public Class FrmMinorInjury
         HistArray.Add(FullHist)
         i.ShowDialog()
         HistArray.Clear()
+        i.Dispose()
     End Sub
 
     Overrides Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
