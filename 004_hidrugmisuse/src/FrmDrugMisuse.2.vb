@@ -68,8 +68,8 @@ Partial Public Class FrmDrugMisuse
             startyear = "#31/3/" & year - 1 & "#"
             endyear = "#1/4/" & year & "#"
         End If
-        startyeard = Date.Parse(startyear)
-        endyeard = Date.Parse(endyear)
+        startyeard = Date.ParseExact(startyear, "'#'d/M/yyyy'#'", System.Globalization.CultureInfo.InvariantCulture)
+        endyeard = Date.ParseExact(endyear, "'#'d/M/yyyy'#'", System.Globalization.CultureInfo.InvariantCulture)
 
         ' Any ClinicalSystem value other than 1 or 2 leaves the version label unchanged.
         If Main.ClinicalSystem = 1 Then
@@ -93,7 +93,7 @@ Partial Public Class FrmDrugMisuse
                 BtnEnable.Visible = False
                 BtnDisable.Visible = True
             End If
-            If gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = 0 Or gpasscode.GetPatientFlag(p, "DrugMisFlag") = "" Then
+            If gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = 0 Or gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = "" Then
                 BtnEnable.Visible = True
                 BtnDisable.Visible = False
             End If
