@@ -13,7 +13,7 @@ Partial Public Class FrmDrugMisuse
         Dim H As Short
 
         'Decide if patient has clinical notes 
-        Dim datarowpats() As DataRow = CType(Main.ClinicalHistory.Select("readcode in('9k5..', '9k50.', '9G2..', 'E24..','E25z.', 'E247z', '388..', '388k.', '44qB.', '136..', '137R.','8CAL.', '9HC2.','9HC3.','8BI..','9c07.','8CM..','13WZ.','13W..','62...','L183.','9k...','9K...','13Ir.','1545.','633Z.','64c..','8H73.','8H75.','8H7B.','8I3p.','43d5.','43C3.','43C2.','41C..','68N1.','68N3.','8I3r.','8I3v.','6829.','43X4.','43X3.','43h3.','65W5.','8I3v.','6829.','43X4.','43X3.','43h3.','8I3q.','8I3r.','68N6.','65F1.','65F2.','65F3.','65F4.','ZV647','65FA.','65FB.','65MD.','65ME.','65MF.','65MG.','43b..')", "startdate desc"), DataRow())
+        Dim datarowpats() As DataRow = CType(Main.ClinicalHistory.Select("readcode in('9k5..', '9k50.', '9G2..', 'E24..','E25z.', 'E247z', '388..', '388k.', '44qB.', '136..', '137R.','8CAL.', '9HC2.','9HC3.','8BI..','9c07.','8CM..','13WZ.','13W..','62...','L183.','9k...','9K...','13Ir.','1545.','633Z.','64c..','8H73.','8H75.','8H7B.','8I3p.','43d5.','43C3.','43C2.','41C..','68N1.','68N3.','8I3r.','8I3v.','6829.','43X4.','43X3.','43h3.','65W5.','8I3v.','6829.','43X4.','43X3.','43h3.','8I3q.','8I3r.','68N6.','65F1.','65F2.','65F3.','65F4.','65F6.','ZV647','65FA.','65FB.','65MD.','65ME.','65MF.','65MG.','43b..')", "startdate desc"), DataRow())
         Dim rc As New ReadCodeEvent
 
         For H = 0 To datarowpats.GetUpperBound(0)
@@ -174,7 +174,7 @@ Partial Public Class FrmDrugMisuse
             If IsDBNull(Scripts(I)("DrugName")) = False Then PE.DrugName = CStr(Scripts(I)("DrugName"))
             ' Only prescriptions with these chapter prefixes are listed, with the drug name in the
             ' description column and the third column blank.
-            If PE.BNFChapter.Substring(0, 6) = "040702" Or PE.BNFChapter.Substring(0, 4) = "0410" Or PE.BNFChapter.Substring(0, 6) = "040101" Then
+            If PE.BNFChapter.StartsWith("040702") OrElse PE.BNFChapter.StartsWith("0410") OrElse PE.BNFChapter.StartsWith("040101") Then
 
                 Histgrid.Rows.Add(PE.PDate, PE.DrugName, "")
 
@@ -199,12 +199,13 @@ Partial Public Class FrmDrugMisuse
         Dim Exdrugdate As Date = #12:00:00 AM#
         ' NN is sorted by start date descending, so NN(0) is the latest 9k50. record. With none,
         ' Detoxdate stays the minimum Date and every 9k5.. entry counts as after it.
-        If NN.Length > 0 Then Detoxdate = CDate(NN(0)("startdate"))
+        If NN.Length > 0 AndAlso IsDBNull(NN(0)("startdate")) = False Then Detoxdate = CDate(NN(0)("startdate"))
 
         ' 9k5.. rows come newest first, so the loop takes every entry after the latest 9k50. date
         ' and stops at the first one on or before it. Exdrugdate ends as the earliest of those
         ' later entries.
         For Each dr As DataRow In Exdrug
+            If IsDBNull(dr("startdate")) Then Continue For
             Dim thisdate As Date = CDate(dr("startdate"))
             If thisdate <= Detoxdate Then Exit For
             CurrentlyOn = True
