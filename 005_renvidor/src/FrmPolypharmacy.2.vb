@@ -95,11 +95,11 @@ Partial Public Class FrmPolypharmacy
         ' to March it is last year's. On 15 February 2025 it is 1 April 2024, and on 10 April 2025
         ' it is 1 April 2025.
         If Today.Month >= 4 Then
-            ' The text is converted to DateTime under the current culture, so it reads as 1 April
-            ' only where dates are written day first.
-            currentyear = "01/04/" & Today.Year
+            ' The text is converted to DateTime under the current culture, so it is written year
+            ' first, which reads as 1 April whatever the culture's day and month order.
+            currentyear = Today.Year & "-04-01"
         Else
-            currentyear = "01/04/" & Today.AddYears(-1).Year
+            currentyear = Today.AddYears(-1).Year & "-04-01"
         End If
 
         ' Only one tab page is shown at a time. Every page change clears the control and adds just
@@ -206,6 +206,7 @@ Partial Public Class FrmPolypharmacy
             Case Else
         End Select
 
+        WB.Dispose()
 
     End Sub
 
