@@ -367,7 +367,7 @@ Public Class FrmBlank
     End Function
 
     ''' <summary>A row's start date, or the date it was recorded when the start date is missing or before 1900.</summary>
-    Private Shared Function Dated(ByVal r As DataRow) As Date
+    Protected Shared Function Dated(ByVal r As DataRow) As Date
         If IsDBNull(r("StartDate")) OrElse r("StartDate") < #1/1/1900# Then Return If(IsDBNull(r("DateRecorded")), Nothing, r("DateRecorded"))
         Return r("StartDate")
     End Function

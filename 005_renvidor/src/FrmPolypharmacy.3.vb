@@ -210,12 +210,11 @@ Partial Public Class FrmPolypharmacy
         CH = Main.ClinicalHistory.Select("readcode = '8B36.'", "startdate desc")
         gridrows = Main.ClinicalHistory.Select("readcode = '8BId.'", "startdate desc")
         If gridrows.Length > 0 Then
-            ' A null startdate on the newest off-register row would fail this assignment.
-            offregdate = gridrows(0).Item("startdate")
+            offregdate = Dated(gridrows(0))
         End If
         For Each GridRow As DataRow In CH
-            ' CDate throws on a null startdate, so register rows need one.
-            Dim RowDate As Date = CDate(GridRow("startdate"))
+            ' A null startdate falls back to DateRecorded, as in the first loop.
+            Dim RowDate As Date = Dated(GridRow)
             ' Walking back stops at the first entry older than the last off-register date. For
             ' example, entries on days 100, 60 and 20 with an off-register on day 50 leave
             ' onregdate at day 60. An entry on the same day as the off-register still counts as
