@@ -337,36 +337,28 @@ Partial Public Class FrmPolypharmacy
     End Sub
 
     ''' <summary>
-    ''' Reads CurrentCell rather than e, so it acts on the row the user is on. A true value in
+    ''' Reads the changed cell from e, so it acts on the row whose value changed. A true value in
     ''' column 3 locks the reason cell in column 4, and a change in any other column unlocks it. The
-    ''' handler leaves CurrentCell on column 4 of that row.
+    ''' handler leaves CurrentCell where it is.
     ''' </summary>
     Private Sub DrugGrid_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DrugGrid.CellValueChanged
-        ' Moving CurrentCell commits the tick being edited, which raises this event again; that inner
-        ' call is left out, or the two would call each other until the stack ran out.
-        If FormLoaded = True And Not MovingCell Then
-            MovingCell = True
+        If FormLoaded = True Then
             Dim rowNumber As Integer = 0
             With DrugGrid
-                rowNumber = .CurrentCell.RowIndex
-                If .CurrentCell.ColumnIndex = 3 Then
-                    If .CurrentCell.Value.ToString = "True" Then
-                        .CurrentCell = .Rows(rowNumber).Cells(4)
-                        .CurrentCell.ReadOnly = True
+                rowNumber = e.RowIndex
+                If e.ColumnIndex = 3 Then
+                    If .Rows(rowNumber).Cells(3).Value.ToString = "True" Then
+                        .Rows(rowNumber).Cells(4).ReadOnly = True
                     Else
-                        .CurrentCell = .Rows(rowNumber).Cells(4)
-                        .CurrentCell.ReadOnly = False
+                        .Rows(rowNumber).Cells(4).ReadOnly = False
                     End If
                 Else
-                    .CurrentCell = .Rows(rowNumber).Cells(4)
-                    .CurrentCell.ReadOnly = False
+                    .Rows(rowNumber).Cells(4).ReadOnly = False
                 End If
 
             End With
-            MovingCell = False
         End If
     End Sub
-    Dim MovingCell As Boolean
 
     ''' <summary>
     ''' History is disposed after Show_History and SetHighlight, so both of those calls must stay
@@ -459,7 +451,7 @@ Partial Public Class FrmPolypharmacy
                 GetStatus(RCAssessment, LblDefault)
                 ChangeStatus("Fail", RCAssessment, LblDefault)
             End If
-            If RCCareHome.Value = 0 And CareHome = False Then
+            If RCCareHome.Value = 0 And CareHome = True Then
                 ChangeStatus("Back", RCCareHome, LblDefault)
                 CareHome = False
                 LblCareHome.Visible = False
@@ -551,6 +543,8 @@ Partial Public Class FrmPolypharmacy
             SetForegroundWindow(startAdastra.MainWindowHandle)
         Catch ex As Exception
 
+        Finally
+            startAdastra.Dispose()
         End Try
     End Sub
 
