@@ -106,7 +106,7 @@ Public Class AlcUsers
         If IsNothing(ClinicalHistory) Then Exit Sub
         ' Rows come newest first. PopPlanArray relies on this so that PlanArray row 0 holds the
         ' latest management plan.
-        dr = ClinicalHistory.Select("readcode in('9k1..', '9k12.', 'E2500', 'E0110','E01y.', 'E23..', 'E01y0','E010.','661M.','9NJ1.','8BA8.','9k10.','8H35.','136V.','136..','8H7p.','13Y8.','13Y..', '6715.','9c0B.')", "startdate desc")
+        dr = ClinicalHistory.Select("readcode in('9k1..', '9k12.', 'E2500', 'E0110','E01y.', 'E23..', 'E01y0','E010.','661M.','9NJ1.','8BA8.','9k10.','8H35.','136V.','136..','8H7p.','13Y8.','13Y..', '6782.', '6715.','9c0B.')", "startdate desc")
         Dim RcEvent As New ReadCodeEvent
         Dim Currentdate As Date
         For i = 0 To dr.GetUpperBound(0)
