@@ -413,9 +413,11 @@ Partial Public Class FrmDepression
                     Dim regKey As Microsoft.Win32.RegistryKey
                     regKey = Registry.CurrentUser
                     ' Creates the key first because OpenSubKey returns Nothing for a missing key.
-                    ' Without this, the SetValue call on the next line would fail on first use.
-                    regKey.CreateSubKey("Software\Talrivik")
-                    Registry.CurrentUser.OpenSubKey("Software\Talrivik", True).SetValue("RegPrinter", RegPrinter)
+                    ' Without this, the SetValue call below would fail on first use.
+                    regKey.CreateSubKey("Software\Talrivik").Close()
+                    Using subKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Talrivik", True)
+                        subKey.SetValue("RegPrinter", RegPrinter)
+                    End Using
                     regKey.Close()
                 Catch
                 End Try
