@@ -37,12 +37,11 @@ Partial Public Class FrmDepression
             If File.Exists(savelocation) Then File.Delete(savelocation)
 
             ' CreateNew throws if the file already exists, so any existing copy is deleted first.
-            Dim w As FileStream = New FileStream(savelocation, IO.FileMode.CreateNew)
-
-            For Each b As Byte In resource
-                w.WriteByte(b)
-            Next
-            w.Close()
+            Using w As FileStream = New FileStream(savelocation, IO.FileMode.CreateNew)
+                For Each b As Byte In resource
+                    w.WriteByte(b)
+                Next
+            End Using
 
         Catch
             ' Any failure, including a file that cannot be deleted, returns an empty string, so
