@@ -56,9 +56,8 @@ Public Class FrmDVT
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        ' Formatting to a day-first string and back drops the time of day. CDate parses that
-        ' string with the current culture.
-        TalrivikDC.Main.DateConsult = CDate(Format(DateTimePicker1.Value, "dd/MM/yyyy"))
+        ' Taking the Date part drops the time of day without depending on the current culture.
+        TalrivikDC.Main.DateConsult = DateTimePicker1.Value.Date
         SetDates()
     End Sub
 
