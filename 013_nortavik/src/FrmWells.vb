@@ -20,8 +20,8 @@ Public Class FrmWells
         TxtScore.Text = WellsScore
     End Sub
     Private Sub BtnRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRecord.Click
-        ' A zero total records nothing, but the dialog still closes.
-        If TxtScore.Text <> "" And TxtScore.Text <> "0" Then
+        ' An empty total records nothing, but the dialog still closes.
+        If TxtScore.Text <> "" Then
             FrmDVT.RCWells.Value = 1
             FrmDVT.RCWells.vText = TxtScore.Text
             FrmDVT.Score = TxtScore.Text
