@@ -767,12 +767,12 @@ Public Class FrmReferral
                 System.IO.File.Delete(path)
             End If
             'filestream to write it back to a file on disk
-            Dim oOutput As New System.IO.FileStream(path, System.IO.FileMode.CreateNew)
-            'write the bytes to the file
-            For Each b As Byte In resource
-                oOutput.WriteByte(b)
-            Next
-            oOutput.Close()
+            Using oOutput As New System.IO.FileStream(path, System.IO.FileMode.CreateNew)
+                'write the bytes to the file
+                For Each b As Byte In resource
+                    oOutput.WriteByte(b)
+                Next
+            End Using
         Catch
             Return ""
         End Try

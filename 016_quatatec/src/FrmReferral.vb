@@ -467,11 +467,11 @@ Public Class FrmReferral
 
             ' FileMode.CreateNew throws if the file already exists, which is why any leftover copy
             ' is deleted first.
-            Dim s As New System.IO.FileStream(outputfile, IO.FileMode.CreateNew)
-            For Each b As Byte In resource
-                s.WriteByte(b)
-            Next
-            s.Close()
+            Using s As New System.IO.FileStream(outputfile, IO.FileMode.CreateNew)
+                For Each b As Byte In resource
+                    s.WriteByte(b)
+                Next
+            End Using
         Catch
             Return ""
         End Try
