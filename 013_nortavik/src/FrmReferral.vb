@@ -533,9 +533,10 @@ Public Class FrmReferral
                 RegPrinter = w_printer
                 Try
                     Dim regPath As Microsoft.Win32.RegistryKey = CurrentUser
-                    regPath.CreateSubKey("Software\Talrivik")
+                    regPath.CreateSubKey("Software\Talrivik").Close()
                     Dim regkey As Microsoft.Win32.RegistryKey = CurrentUser.OpenSubKey("Software\Talrivik", True)
                     regkey.SetValue("RegPrinter", RegPrinter)
+                    regkey.Close()
                     regPath.Close()
                 Catch ex As Exception
                 End Try

@@ -369,11 +369,12 @@ Public Class FrmReferral
                     Try
                         Dim printReg As Microsoft.Win32.RegistryKey
                         printReg = Registry.CurrentUser
-                        printReg.CreateSubKey("Software\Talrivik")
+                        printReg.CreateSubKey("Software\Talrivik").Close()
                         ' OpenSubKey must be called with writable True, or SetValue would be
                         ' refused.
                         Dim subreg As Microsoft.Win32.RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Talrivik", True)
                         subreg.SetValue("RegPrinter", Me.RegPrinter)
+                        subreg.Close()
                         printReg.Close()
                     Catch ex As Exception
 
