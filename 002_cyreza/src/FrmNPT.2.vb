@@ -441,6 +441,7 @@ Partial Public Class FrmNPT
         HistArray.Add(MonitoringHist)
         HistForm.ShowDialog()
         HistArray.Clear()
+        HistForm.Dispose()
     End Sub
 
     ''' <summary>

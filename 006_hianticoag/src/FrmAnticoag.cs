@@ -2121,6 +2121,7 @@ namespace hi_anticoag
 			HistArray.Add(INRHist);
 			HistForm.ShowDialog();
 			HistArray.Clear();
+			HistForm.Dispose();
 		}
 
 

@@ -549,6 +549,7 @@ Public Class AlcUsers
                     & vbNewLine & vbNewLine & "Recording 9k12. (Enhanced service completed) will close an episode of care and remove the patient from your enhanced service claims at the end of the financial year."
         Dim MyBox As New InformationBox(Heading, Body)
         MyBox.ShowDialog()
+        MyBox.Dispose()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -809,6 +810,7 @@ Public Class AlcUsers
                     & "3 management plans recorded within a 12 month period"
         Dim MyBox As New InformationBox(Heading, Body)
         MyBox.ShowDialog()
+        MyBox.Dispose()
     End Sub
 
     Private Sub BtnEnable_Click(sender As System.Object, e As System.EventArgs) Handles BtnEnable.Click

@@ -272,11 +272,13 @@ Public Class FrmDVT
     Private Sub BtnWells_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnWells.Click
         Dim FrmWell As New FrmWells
         FrmWell.ShowDialog()
+        FrmWell.Dispose()
     End Sub
 
     Private Sub BtnReferral_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnReferral.Click
         Dim FrmRef As New FrmReferral
         FrmRef.ShowDialog()
+        FrmRef.Dispose()
     End Sub
 
     ''' <summary>

@@ -601,6 +601,7 @@ namespace garbevia
 			HistArray.Add(ScriptHist);
 			frmHistGrid.ShowDialog();
 			HistArray.Clear();
+			frmHistGrid.Dispose();
 		}
 
 		private void RCES_ValueChange()
