@@ -2556,6 +2556,7 @@ namespace hi_anticoag
 				Exception ex2 = ex;
 				ProjectData.ClearProjectError();
 			}
+			Process.Dispose();
 		}
 		#endregion
 		

@@ -101,6 +101,7 @@ Public Class FrmAlc_BI
                     'do nothing but dont crash
                 End Try
         End Select
+        p.Dispose()
     End Sub
 
     Private Sub Show_History() 'This sub populates the history grid
@@ -357,6 +358,7 @@ Public Class FrmAlc_BI
         Catch ex As Exception
             'do nothing but dont crash
         End Try
+        p.Dispose()
 
     End Sub
 

@@ -106,6 +106,7 @@ Public Class FrmImplanon
                 End Try
 
         End Select
+        MyProcess.Dispose()
 
     End Sub
 

@@ -537,6 +537,7 @@ Public Class AlcUsers
                 End Try
 
         End Select
+        myProcess.Dispose()
 
     End Sub
 

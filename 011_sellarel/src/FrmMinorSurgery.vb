@@ -97,6 +97,7 @@ Public Class FrmMinorSurgery
                 Catch ex As Exception
                 End Try
         End Select
+        prs.Dispose()
     End Sub
 
     Private Sub HistGridx_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HistGridX.CellContentClick

@@ -523,5 +523,6 @@ Partial Public Class FrmDepression
 
             End Try
         End If
+        newProcess.Dispose()
     End Sub
 End Class

@@ -217,6 +217,7 @@ Partial Public Class FrmDepression
                 TabControl1.Controls.Add(TabPage5)
                 RTFnotes.Rtf = ""
         End Select
+        Process1.Dispose()
     End Sub
 
 #End Region

@@ -123,6 +123,7 @@ Public Class FrmDVT
                 End Try
                 Exit Select
         End Select
+        p.Dispose()
     End Sub
 
     ''' <summary>

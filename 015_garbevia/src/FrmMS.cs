@@ -154,6 +154,7 @@ namespace garbevia
 					}
 					break;
 			}
+			reference.Dispose();
 		}
 
 		/// <summary>
