@@ -1909,7 +1909,7 @@ namespace hi_anticoag
 			// current.
 			if (row2.Length > 0)
 			{
-				stopDate = Convert.ToDateTime(row2[0]["startdate"]);
+				stopDate = Dated(row2[0]);
 			}
 			
 			// The loop stops at the first start dated before the latest stop. startDate ends as
@@ -1918,7 +1918,7 @@ namespace hi_anticoag
 			// because day 20 is before day 30.
 			foreach (DataRow dr in row)
 			{
-				DateTime time = Convert.ToDateTime(dr["startdate"]);
+				DateTime time = Dated(dr);
 				if (DateTime.Compare(time, stopDate) < 0)
 				{
 					break;

@@ -215,7 +215,7 @@ Public Class AlcUsers
 
         ' If there is no completed code, dateOff stays at Date.MinValue and no commenced code is
         ' cut off by the loop below.
-        If dr2.Length > 0 Then dateOff = CType(dr2(0)("startdate"), Date) 'update date of latest 9k12. encountered
+        If dr2.Length > 0 Then dateOff = Dated(dr2(0)) 'update date of latest 9k12. encountered
 
 
         ' Walks the commenced codes newest first and stops at the first one older than the latest
@@ -227,7 +227,7 @@ Public Class AlcUsers
             'end result is latest start date then variables set
             ' if starts after 9k12 then it is current
 
-            Currentdate = drow.Item("startdate")
+            Currentdate = Dated(drow)
 
             ' A commenced code on the same date as the latest completed code is not older than it,
             ' so it still counts as current.
