@@ -1889,7 +1889,7 @@ namespace hi_anticoag
 					myPrEvent.DrugName = Convert.ToString(row[indexer]["DrugName"]);
 				}
 				
-				if (myPrEvent.BNFChapter.Substring(0, 6) == "020802" && Strings.Len(warfEvent) == 0)
+				if (myPrEvent.BNFChapter.StartsWith("020802") && Strings.Len(warfEvent) == 0)
 				{
 					warfEvent = myPrEvent.DrugName;
 					lastPrescribed = myPrEvent.PDate;
