@@ -37,6 +37,18 @@ Public Class T002NPT
     End Sub
 
     <Test>
+    Public Sub ShowsEachListedDiagnosisPastAnUndatedStopAndAShortChapter()
+        Dim r = NewRecord()
+        AddHistory(r, "M1541", "Psoriatic arthropathy", "", #5/1/2025#)
+        r.History.Rows.Add(DBNull.Value, #6/1/2025#, "9kD0.", "NPT - enhanced service complete", "")
+        AddPrescription(r, "0105", "Prednisolone 5mg tablets", #6/3/2025#)
+        Using f = Open(New FrmNPT)
+            Assert.That(f.HistGridX.Rows(3).Cells(3).Value, [Is].EqualTo("Psoriatic arthropathy"))
+            Assert.That(f.HistGridX.Rows(4).Cells(3).Value, [Is].EqualTo("Prednisolone 5mg tablets"))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub NavigatesByTheTree()
         NewRecord()
         Using f = Open(New FrmNPT)

@@ -25,11 +25,25 @@ Public Class T004DrugMisuse
         r.Data.WriteXml(r.File)
         AddPrescription(r, "04100300", "Methadone 1mg/ml oral solution", #9/15/2025#)
         AddPrescription(r, "02050000", "Ramipril 5mg capsules", #2/20/2026#)
+        AddHistory(r, "65F6.", "Hepatitis B vaccination", "", #3/3/2026#)
         Using f = Open(New FrmDrugMisuse)
             Assert.That(f.HistGridX.Rows.Count, [Is].EqualTo(23))
-            Assert.That({f.HistGridX.Rows(2).Cells(2).Value, f.HistGridX.Rows(16).Cells(2).Value}, [Is].EqualTo({"02/03/2026", "04/03/2026"}))
+            Assert.That({f.HistGridX.Rows(2).Cells(2).Value, f.HistGridX.Rows(16).Cells(2).Value, f.HistGridX.Rows(21).Cells(2).Value}, [Is].EqualTo({"02/03/2026", "04/03/2026", "03/03/2026"}))
             Dim listed = f.Histgrid.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.Cells(1).Value)
             Assert.That(listed, [Is].EqualTo({"Patient given advice", "Drug misuse enhanced service commenced", "Methadone 1mg/ml oral solution"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub PassesOverAShortChapterAndAnUndatedCompletion()
+        Dim r = NewRecord()
+        AddPrescription(r, "0407", "Codeine 30mg tablets", #2/21/2026#)
+        r.History.Rows.Add(DBNull.Value, #3/1/2026#, "9k50.", "Drug misuse enhanced service completed", "")
+        AddHistory(r, "9k5..", "Drug misuse enhanced service commenced", "", #3/2/2026#)
+        Using f = Open(New FrmDrugMisuse)
+            Dim listed = f.Histgrid.Rows.Cast(Of DataGridViewRow).Select(Function(row) row.Cells(1).Value)
+            Assert.That(listed, [Is].EqualTo({"Drug misuse enhanced service commenced", "Drug misuse enhanced service completed"}))
+            Assert.That(f.HistGridX.Rows.Count, [Is].EqualTo(23))
         End Using
     End Sub
 

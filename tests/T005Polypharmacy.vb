@@ -125,6 +125,10 @@ Public Class T005Polypharmacy
             ClickNode(f.TreeView1, "CareHome")
             f.RCCareHome.Value = 1
             Assert.That({Mark(f.RCCareHome), Mark(f.RCGMedReview), Mark(f.RCAssessment)}, [Is].EqualTo({"Pass", "Fail", "Fail"}))
+            f.RCCareHome.Value = 0
+            Assert.That({Mark(f.RCCareHome), Mark(f.RCGMedReview), Mark(f.RCAssessment)}, [Is].All.Empty)
+            Assert.That(f.LblCareHome.Visible, [Is].False)
+            f.RCCareHome.Value = 1
             f.RCPCReg.Value = 1
             Assert.That({Mark(f.RCPCReg), Mark(f.RCPCPlan)}, [Is].EqualTo({"Pass", "Fail"}))
             For Each rc In {f.RCGMedReview, f.RCAssessment, f.RCEnhancedAssessment, f.RCPCPlan}

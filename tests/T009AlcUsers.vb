@@ -24,8 +24,9 @@ Public Class T009AlcUsers
 
     <Test>
     Public Sub CurrentEpisodeShowsItsPlansAndSummary()
-        Episode("9k1..", 60, "661M.", 30, "136..", 30)
+        Episode("9k1..", 60, "661M.", 30, "136..", 30, "6782.", 20)
         Using f = Open(New AlcUsers)
+            Assert.That(f.Histgrid.Rows(0).Cells(0).Value, [Is].EqualTo(Today.AddDays(-20)))
             Assert.That(f.LblEpisodes.Text, Does.StartWith("The following data should be recorded"))
             Assert.That(f.DataGridView1.Rows(2).Cells(2).Value, [Is].EqualTo("Plan 2"))
             Assert.That(f.HistGridX.Rows(3).Cells(2).Value, [Is].EqualTo(Today.AddDays(-30).ToShortDateString()))

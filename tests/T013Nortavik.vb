@@ -44,6 +44,8 @@ Public Class T013Nortavik
             RecordWells(f, 1, 2, 4, 10)
             Assert.That(f.RCWells.Value, [Is].EqualTo(1))
             Assert.That(f.RCWells.vText, [Is].EqualTo("1"))
+            RecordWells(f, 1, 2, 10)
+            Assert.That(f.RCWells.vText, [Is].EqualTo("0"))
         End Using
     End Sub
 
