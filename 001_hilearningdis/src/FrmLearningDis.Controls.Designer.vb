@@ -1,6 +1,57 @@
 Partial Class FrmLearningDis
     Inherits EscroDC.FrmBlank
 
+    Friend WithEvents HistGridX As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents Histgrid As System.Windows.Forms.DataGridView
+    Friend WithEvents StartDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Description As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Comments As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCNOK As EscroDC.RCvalue
+    Friend WithEvents ListNOK As System.Windows.Forms.ListBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LblNOKDet As System.Windows.Forms.Label
+    Friend WithEvents TxtNOK As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblCarer As System.Windows.Forms.Label
+    Friend WithEvents LblNOK As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCMild As EscroDC.RCvalue
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCRegister As EscroDC.RCvalue
+    Friend WithEvents RCProfound As EscroDC.RCvalue
+    Friend WithEvents RCModerate As EscroDC.RCvalue
+    Friend WithEvents RCSevere As EscroDC.RCvalue
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCCatch22 As EscroDC.RCvalue
+    Friend WithEvents RCPrader As EscroDC.RCvalue
+    Friend WithEvents RCFragileX As EscroDC.RCvalue
+    Friend WithEvents RCAmino As EscroDC.RCvalue
+    Friend WithEvents RCMucopoly As EscroDC.RCvalue
+    Friend WithEvents RCVonReckl As EscroDC.RCvalue
+    Friend WithEvents RCTurners As EscroDC.RCvalue
+    Friend WithEvents RCMuscularD As EscroDC.RCvalue
+    Friend WithEvents RCTuberous As EscroDC.RCvalue
+    Friend WithEvents RCPhenyl As EscroDC.RCvalue
+    Friend WithEvents RCDowns As EscroDC.RCvalue
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCMicrocephalus As EscroDC.RCvalue
+    Friend WithEvents RCToxo As EscroDC.RCvalue
+    Friend WithEvents RCValporate As EscroDC.RCvalue
+    Friend WithEvents RCCytomegalo As EscroDC.RCvalue
+    Friend WithEvents RCFetalAlcohol As EscroDC.RCvalue
+    Friend WithEvents RCRubella As EscroDC.RCvalue
+    Friend WithEvents BtnDiagnosis As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCRelatives As EscroDC.RCvalue
+    Friend WithEvents RCOther As EscroDC.RCvalue
     Friend WithEvents RCShelter As EscroDC.RCvalue
     Friend WithEvents RCRough As EscroDC.RCvalue
     Friend WithEvents RCBedsitter As EscroDC.RCvalue
