@@ -1,3 +1,0 @@
-Partial Public Class FrmNPT
-    Inherits EscroDC.FrmBlank
-End Class
