@@ -13,7 +13,7 @@ Partial Public Class FrmDrugMisuse
         Dim H As Short
 
         'Decide if patient has clinical notes 
-        Dim datarowpats() As DataRow = CType(Main.ClinicalHistory.Select("readcode in('9k5..', '9k50.', '9G2..', 'E24..','E25z.', 'E247z', '388..', '388k.', '44qB.', '136..', '137R.','8CAL.', '9HC2.','9HC3.','8BI..','9c07.','8CM..','13WZ.','13W..','62...','L183.','9k...','9K...','13Ir.','1545.','633Z.','64c..','8H73.','8H75.','8H7B.','8I3p.','43d5.','43C3.','43C2.','41C..','68N1.','68N3.','8I3r.','8I3v.','6829.','43X4.','43X3.','43h3.','65W5.','8I3v.','6829.','43X4.','43X3.','43h3.','8I3q.','8I3r.','68N6.','65F1.','65F2.','65F3.','65F4.','65F6.','ZV647','65FA.','65FB.','65MD.','65ME.','65MF.','65MG.','43b..')", "startdate desc"), DataRow())
+        Dim datarowpats() As DataRow = Main.ClinicalHistory.Select("readcode in('9k5..', '9k50.', '9G2..', 'E24..','E25z.', 'E247z', '388..', '388k.', '44qB.', '136..', '137R.','8CAL.', '9HC2.','9HC3.','8BI..','9c07.','8CM..','13WZ.','13W..','62...','L183.','9k...','9K...','13Ir.','1545.','633Z.','64c..','8H73.','8H75.','8H7B.','8I3p.','43d5.','43C3.','43C2.','41C..','68N1.','68N3.','8I3r.','8I3v.','6829.','43X4.','43X3.','43h3.','65W5.','8I3v.','6829.','43X4.','43X3.','43h3.','8I3q.','8I3r.','68N6.','65F1.','65F2.','65F3.','65F4.','65F6.','ZV647','65FA.','65FB.','65MD.','65ME.','65MF.','65MG.','43b..')", "startdate desc")
         Dim rc As New ReadCodeEvent
 
         For H = 0 To datarowpats.GetUpperBound(0)
@@ -129,7 +129,7 @@ Partial Public Class FrmDrugMisuse
 
         ' Advice records (8CA..) come from a separate query, are not in the first list, and are
         ' split by the text of their meaning extension.
-        datarowpats = CType(Main.ClinicalHistory.Select("readcode in('8CA..')", "startdate desc"), DataRow())
+        datarowpats = Main.ClinicalHistory.Select("readcode in('8CA..')", "startdate desc")
 
         For H = 0 To datarowpats.GetUpperBound(0)
 
@@ -161,7 +161,7 @@ Partial Public Class FrmDrugMisuse
         Next
 
         ' Prescribing 04 chapters
-        Dim Scripts() As DataRow = CType(Main.PrescribingHistory.Select("BNFChapter like '04%'", "date desc"), DataRow())
+        Dim Scripts() As DataRow = Main.PrescribingHistory.Select("BNFChapter like '04%'", "date desc")
         Dim PE As New PrescribingEvent
         Dim I As Integer
 
@@ -187,9 +187,9 @@ Partial Public Class FrmDrugMisuse
 
         'Exit drug misuse
 
-        Dim Exdrug() As DataRow = CType(Main.ClinicalHistory.Select("readcode = '9k5..'", "startdate desc"), DataRow())
+        Dim Exdrug() As DataRow = Main.ClinicalHistory.Select("readcode = '9k5..'", "startdate desc")
 
-        Dim NN() As DataRow = CType(Main.ClinicalHistory.Select("readcode = '9k50.'", "startdate desc"), DataRow())
+        Dim NN() As DataRow = Main.ClinicalHistory.Select("readcode = '9k50.'", "startdate desc")
 
         Exclude = False
         CurrentlyOn = False
