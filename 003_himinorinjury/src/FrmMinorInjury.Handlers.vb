@@ -35,12 +35,12 @@ Partial Public Class FrmMinorInjury
     End Sub
 
     Private Sub BtnHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHistory.Click
-        Dim i As New FrmHistGrid
+        Dim HistForm As New FrmHistGrid
         ' FullHist stays in HistArray only while the dialog is open.
         HistArray.Add(FullHist)
-        i.ShowDialog()
+        HistForm.ShowDialog()
         HistArray.Clear()
-        i.Dispose()
+        HistForm.Dispose()
     End Sub
 
     Overrides Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -189,7 +189,7 @@ Partial Public Class FrmDrugMisuse
 
         Dim Exdrug() As DataRow = Main.ClinicalHistory.Select("readcode = '9k5..'", "startdate desc")
 
-        Dim NN() As DataRow = Main.ClinicalHistory.Select("readcode = '9k50.'", "startdate desc")
+        Dim Completed() As DataRow = Main.ClinicalHistory.Select("readcode = '9k50.'", "startdate desc")
 
         Exclude = False
         CurrentlyOn = False
@@ -197,9 +197,9 @@ Partial Public Class FrmDrugMisuse
         Dim Detoxdate As Date = #12:00:00 AM#
 
         Dim Exdrugdate As Date = #12:00:00 AM#
-        ' NN is sorted by start date descending, so NN(0) is the latest 9k50. record. With none,
-        ' Detoxdate stays the minimum Date and every 9k5.. entry counts as after it.
-        If NN.Length > 0 AndAlso IsDBNull(NN(0)("startdate")) = False Then Detoxdate = CDate(NN(0)("startdate"))
+        ' Completed is sorted by start date descending, so Completed(0) is the latest 9k50. record.
+        ' With none, Detoxdate stays the minimum Date and every 9k5.. entry counts as after it.
+        If Completed.Length > 0 AndAlso IsDBNull(Completed(0)("startdate")) = False Then Detoxdate = CDate(Completed(0)("startdate"))
 
         ' 9k5.. rows come newest first, so the loop takes every entry after the latest 9k50. date
         ' and stops at the first one on or before it. Exdrugdate ends as the earliest of those
