@@ -2550,11 +2550,8 @@ namespace hi_anticoag
 				Process.WaitForInputIdle();
 				SetForegroundWindow(Process.MainWindowHandle);
 			}
-			catch (Exception ex)
+			catch
 			{
-				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
-				ProjectData.ClearProjectError();
 			}
 			Process.Dispose();
 		}

@@ -116,27 +116,27 @@ namespace garbevia
 			// full chain from "Summary" down.
 			switch (full_node_path)
 			{
-				case var @case when @case == "Summary": 
+				case "Summary":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage1);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfSummary;
 					break;
-				case var case1 when case1 == "Summary\\Diagnosis and Investigations": 
+				case "Summary\\Diagnosis and Investigations":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage4);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfDiagnosis;
 					break;
-				case var case2 when case2 == "Summary\\Enhanced Service": 
+				case "Summary\\Enhanced Service":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage2);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfES;
 					break;
-				case var case3 when case3 == "Summary\\Related Care and Liaisons": 
+				case "Summary\\Related Care and Liaisons":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage3);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfAssessment;
 					break;
-				case var case4 when case4 == "Summary\\Documentation\\Depression Screening Info": 
+				case "Summary\\Documentation\\Depression Screening Info":
 					// A failure to start the browser, or in WaitForInputIdle, is swallowed, so the
 					// click then does nothing.
 					try
@@ -147,10 +147,8 @@ namespace garbevia
 						reference.WaitForInputIdle();
 						TalrivikDC.FrmBlank.SetForegroundWindow(reference.MainWindowHandle);
 					}
-					catch (Exception exep)
+					catch
 					{
-						ProjectData.SetProjectError(exep);
-						ProjectData.ClearProjectError();
 					}
 					break;
 			}
@@ -226,8 +224,8 @@ namespace garbevia
 			{
 				// Each field is reset to a fixed default before reading, so a DBNull column never
 				// carries over a value from the previous row.
-				RepRow.StartDate = DateTime.FromBinary(567709344000000000L);
-				RepRow.DateRecorded = DateTime.FromBinary(567709344000000000L);
+				RepRow.StartDate = new DateTime(1800, 1, 1);
+				RepRow.DateRecorded = new DateTime(1800, 1, 1);
 				RepRow.ReadCode = "";
 				RepRow.ReadCodeDescription = "";
 				RepRow.ReadCodeMeaningExtension = "";
@@ -245,7 +243,7 @@ namespace garbevia
 
 				// A start date earlier than the fixed cutoff is taken as not set, and the recorded
 				// date is used in its place.
-				if (DateTime.Compare(RepRow.StartDate, DateTime.FromBinary(599266080000000000L)) < 0)
+				if (DateTime.Compare(RepRow.StartDate, new DateTime(1900, 1, 1)) < 0)
 				{
 					RepRow.StartDate = RepRow.DateRecorded;
 				}
@@ -261,49 +259,49 @@ namespace garbevia
 				// the tabs.
 				switch (RepRow.ReadCode.Substring(0, 5))
 				{
-					case var @case when @case == "9kG..":
+					case "9kG..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case1 when case1 == "F20..":
+					case "F20..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case2 when case2 == "6896." | case2 == "3122." | case2 == "1B75." | case2 == "1B7Z." | case2 == "8B3V." | case2 == "8CS1." | case2 == "8H8..":
+					case "6896.": case "3122.": case "1B75.": case "1B7Z.": case "8B3V.": case "8CS1.": case "8H8..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
 					// Only the first three characters are compared, which catches the whole 2B6
 					// and 2B7 families taken in by the LIKE filters.
-					case var case3 when case3.Substring(0, 3) == "2B6" | case3.Substring(0, 3) == "2B7":
+					case var code when code.Substring(0, 3) == "2B6" | code.Substring(0, 3) == "2B7":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case4 when case4 == "7047." | case4 == "70653" | case4 == "567.." | case4 == "569..":
+					case "7047.": case "70653": case "567..": case "569..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case5 when case5 == "1B35." | case5 == "1B37." | case5 == "1D13." | case5 == "1B3Z." | case5 == "1B46." | case5 == "1B4Z." | case5 == "1A23." | case5 == "1A2Z." | case5 == "19E3." | case5 == "1B9Z." | case5 == "1B5Z." | case5 == "1B64." | case5 == "168..":
+					case "1B35.": case "1B37.": case "1D13.": case "1B3Z.": case "1B46.": case "1B4Z.": case "1A23.": case "1A2Z.": case "19E3.": case "1B9Z.": case "1B5Z.": case "1B64.": case "168..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case6 when case6 == "3876.":
+					case "3876.":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case7 when case7 == "6719." | case7 == "671A." | case7 == "8CL.." | case7 == "671D." | case7 == "671E." | case7 == "8H75." | case7 == "6612.":
+					case "6719.": case "671A.": case "8CL..": case "671D.": case "671E.": case "8H75.": case "6612.":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case8 when case8 == "14P2." | case8 == "8B311" | case8 == "7L103":
+					case "14P2.": case "8B311": case "7L103":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
@@ -453,7 +451,7 @@ namespace garbevia
 			var loopTo1 = CHILD_ARRAY.GetUpperBound(0);
 			for (int i = 0; i <= loopTo1; i++)
 			{
-				PresRow.PDate = DateTime.FromBinary(567709344000000000L);
+				PresRow.PDate = new DateTime(1800, 1, 1);
 				PresRow.BNFChapter = "";
 				PresRow.DrugName = "";
 
@@ -684,14 +682,13 @@ namespace garbevia
 								BtnDisable.Visible = true;
 							}
 						}
-						catch (Exception exep)
+						catch
 						{
-							ProjectData.SetProjectError(exep);
 							Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-							ProjectData.ClearProjectError();
 						}
 					}
-				}; if (RCES.Value == 0)
+				}
+				if (RCES.Value == 0)
 				{
 					ChangeStatus("Back", RCES, LblDefault);
 					ChangeStatus("Back", RCMS, LblDefault);
@@ -710,11 +707,9 @@ namespace garbevia
 								BtnDisable.Visible = false;
 							}
 						}
-						catch (Exception exep)
+						catch
 						{
-							ProjectData.SetProjectError(exep);
 							Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-							ProjectData.ClearProjectError();
 						}
 					}
 				}
@@ -731,11 +726,9 @@ namespace garbevia
 					BtnDisable.Visible = true;
 				}
 			}
-			catch (Exception exep)
+			catch
 			{
-				ProjectData.SetProjectError(exep);
 				Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-				ProjectData.ClearProjectError();
 			}
 		}
 
@@ -749,11 +742,9 @@ namespace garbevia
 					BtnDisable.Visible = false;
 				}
 			}
-			catch (Exception exep)
+			catch
 			{
-				ProjectData.SetProjectError(exep);
 				Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-				ProjectData.ClearProjectError();
 			}
 		}
 
