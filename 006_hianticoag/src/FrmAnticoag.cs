@@ -2044,7 +2044,7 @@ namespace hi_anticoag
 				}
 				saved = true;
 			}
-			base.ToolStripButton6_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton6_Click(sender, e);
 		}
 		#endregion
 
@@ -2073,7 +2073,7 @@ namespace hi_anticoag
 				}
 				saved = true;
 			}
-			base.ToolStripButton7_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton7_Click(sender, e);
 		}
 		#endregion
 
@@ -2104,7 +2104,7 @@ namespace hi_anticoag
 				}
 				saved = true;
 			}
-			base.FrmBlank_FormClosing(RuntimeHelpers.GetObjectValue(sender), e);
+			base.FrmBlank_FormClosing(sender, e);
 		}
 		#endregion
 

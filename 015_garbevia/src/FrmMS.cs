@@ -3,7 +3,6 @@ namespace garbevia
 	using System;
 	using System.Diagnostics;
 	using System.Drawing;
-	using System.Runtime.CompilerServices;
 	using System.Windows.Forms;
 	using Microsoft.VisualBasic;
 	using Microsoft.VisualBasic.CompilerServices;
@@ -529,7 +528,7 @@ namespace garbevia
 		{
 			for (int i = 0; i <= 40; i++)
 			{
-				if (Operators.ConditionalCompareObjectEqual(RuntimeHelpers.GetObjectValue(NewLateBinding.LateIndexGet(Name, new object[] { i, 0 }, null)), "", false))
+				if (Operators.ConditionalCompareObjectEqual(NewLateBinding.LateIndexGet(Name, new object[] { i, 0 }, null), "", false))
 				{
 					NewLateBinding.LateIndexSet(Name, new object[] { i, 0, rcdate }, null);
 					NewLateBinding.LateIndexSet(Name, new object[] { i, 1, rcdescription }, null);
@@ -560,7 +559,7 @@ namespace garbevia
 
 				saved = true;
 			}
-			base.ToolStripButton6_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton6_Click(sender, e);
 		}
 
 		public override void ToolStripButton7_Click(object sender, EventArgs e)
@@ -574,7 +573,7 @@ namespace garbevia
 
 				saved = true;
 			}
-			base.ToolStripButton7_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton7_Click(sender, e);
 		}
 
 		public override void FrmBlank_FormClosing(object sender, FormClosingEventArgs e)
@@ -588,7 +587,7 @@ namespace garbevia
 
 				saved = true;
 			}
-			base.FrmBlank_FormClosing(RuntimeHelpers.GetObjectValue(sender), e);
+			base.FrmBlank_FormClosing(sender, e);
 		}
 
 		private void BtnScripts_Click(object sender, EventArgs e)
