@@ -61,7 +61,8 @@ namespace garbevia
 			if (TalrivikDC.Main.ClinicalSystem == 1)
 			{
 				LblVersion.Text = "Version " + TalrivikDC.FrmBlank.HiGVersion;
-			}; if (TalrivikDC.Main.ClinicalSystem == 2)
+			}
+			if (TalrivikDC.Main.ClinicalSystem == 2)
 			{
 				LblVersion.Text = "Version " + TalrivikDC.FrmBlank.HiVVersion;
 			}
@@ -81,7 +82,8 @@ namespace garbevia
 				{
 					BtnEnable.Visible = false;
 					BtnDisable.Visible = true;
-				}; if (Microsoft.VisualBasic.Conversion.Val(TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag")) == 0.0 | TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag") == "")
+				}
+				if (Microsoft.VisualBasic.Conversion.Val(TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag")) == 0.0 | TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag") == "")
 				{
 					BtnEnable.Visible = true;
 					BtnDisable.Visible = false;
@@ -470,19 +472,24 @@ namespace garbevia
 			if (GridArray3[2, 1] != "")
 			{
 				Diagnosis = Conversions.ToDate(GridArray3[2, 1]);
-			}; if (GridArray3[3, 1] != "")
+			}
+			if (GridArray3[3, 1] != "")
 			{
 				Screening = Conversions.ToDate(GridArray3[3, 1]);
-			}; if (GridArray3[4, 1] != "")
+			}
+			if (GridArray3[4, 1] != "")
 			{
 				VisTest = Conversions.ToDate(GridArray3[4, 1]);
-			}; if (GridArray3[5, 1] != "")
+			}
+			if (GridArray3[5, 1] != "")
 			{
 				CarePlan = Conversions.ToDate(GridArray3[5, 1]);
-			}; if (GridArray3[6, 1] != "")
+			}
+			if (GridArray3[6, 1] != "")
 			{
 				FollowUp = Conversions.ToDate(GridArray3[6, 1]);
-			}; if (GridArray3[7, 1] != "")
+			}
+			if (GridArray3[7, 1] != "")
 			{
 				MedReview = Conversions.ToDate(GridArray3[7, 1]);
 			}
@@ -622,7 +629,8 @@ namespace garbevia
 					{
 						GetStatus(RCMS, LblDefault);
 						ChangeStatus("Pass", RCMS, LblDefault);
-					}; if (RCDepScreening.Value == 0 & (GridArray3[3, 1] == "" | DateTime.Compare(Screening, Year) < 0))
+					}
+					if (RCDepScreening.Value == 0 & (GridArray3[3, 1] == "" | DateTime.Compare(Screening, Year) < 0))
 					{
 						GetStatus(RCDepScreening, LblDefault);
 						ChangeStatus("Fail", RCDepScreening, LblDefault);
@@ -631,7 +639,8 @@ namespace garbevia
 					{
 						GetStatus(RCDepScreening, LblDefault);
 						ChangeStatus("Pass", RCDepScreening, LblDefault);
-					}; if (RCVisTest.Value == 0 & (GridArray3[4, 1] == "" | DateTime.Compare(VisTest, Year) < 0))
+					}
+					if (RCVisTest.Value == 0 & (GridArray3[4, 1] == "" | DateTime.Compare(VisTest, Year) < 0))
 					{
 						GetStatus(RCVisTest, LblDefault);
 						ChangeStatus("Fail", RCVisTest, LblDefault);
@@ -640,7 +649,8 @@ namespace garbevia
 					{
 						GetStatus(RCVisTest, LblDefault);
 						ChangeStatus("Pass", RCVisTest, LblDefault);
-					}; if (RCCarePlan.Value == 0 & (GridArray3[5, 1] == "" | DateTime.Compare(CarePlan, Year) < 0))
+					}
+					if (RCCarePlan.Value == 0 & (GridArray3[5, 1] == "" | DateTime.Compare(CarePlan, Year) < 0))
 					{
 						GetStatus(RCCarePlan, LblDefault);
 						ChangeStatus("Fail", RCCarePlan, LblDefault);
@@ -662,7 +672,8 @@ namespace garbevia
 					{
 						GetStatus(RCFollowup, LblDefault);
 						ChangeStatus("Pass", RCFollowup, LblDefault);
-					}; if (RCMedReview.Value == 0 & (GridArray3[7, 1] == "" | DateTime.Compare(MedReview, Year) < 0))
+					}
+					if (RCMedReview.Value == 0 & (GridArray3[7, 1] == "" | DateTime.Compare(MedReview, Year) < 0))
 					{
 						GetStatus(RCMedReview, LblDefault);
 						ChangeStatus("Fail", RCMedReview, LblDefault);
@@ -671,7 +682,8 @@ namespace garbevia
 					{
 						GetStatus(RCMedReview, LblDefault);
 						ChangeStatus("Pass", RCMedReview, LblDefault);
-					}; if (TalrivikDC.Main.ClinicalSystem == 1)
+					}
+					if (TalrivikDC.Main.ClinicalSystem == 1)
 					{
 						try
 						{
@@ -788,7 +800,8 @@ namespace garbevia
 				{
 					GetStatus(RCDepScreening, LblDefault);
 					ChangeStatus("pass", RCDepScreening, LblDefault);
-				}; if (RCDepScreening.Value == 0)
+				}
+				if (RCDepScreening.Value == 0)
 				{
 					ChangeStatus("back", RCDepScreening, LblDefault);
 				}
@@ -803,7 +816,8 @@ namespace garbevia
 				{
 					GetStatus(RCMS, LblDefault);
 					ChangeStatus("pass", RCMS, LblDefault);
-				}; if (RCMS.Value == 0)
+				}
+				if (RCMS.Value == 0)
 				{
 					ChangeStatus("back", RCMS, LblDefault);
 				}
@@ -818,7 +832,8 @@ namespace garbevia
 				{
 					GetStatus(RCCarePlan, LblDefault);
 					ChangeStatus("pass", RCCarePlan, LblDefault);
-				}; if (RCCarePlan.Value == 0)
+				}
+				if (RCCarePlan.Value == 0)
 				{
 					ChangeStatus("back", RCCarePlan, LblDefault);
 				}
@@ -833,7 +848,8 @@ namespace garbevia
 				{
 					GetStatus(RCFollowup, LblDefault);
 					ChangeStatus("pass", RCFollowup, LblDefault);
-				}; if (RCFollowup.Value == 0)
+				}
+				if (RCFollowup.Value == 0)
 				{
 					ChangeStatus("back", RCFollowup, LblDefault);
 				}
@@ -848,7 +864,8 @@ namespace garbevia
 				{
 					GetStatus(RCMedReview, LblDefault);
 					ChangeStatus("pass", RCMedReview, LblDefault);
-				}; if (RCMedReview.Value == 0)
+				}
+				if (RCMedReview.Value == 0)
 				{
 					ChangeStatus("back", RCMedReview, LblDefault);
 				}
@@ -863,7 +880,8 @@ namespace garbevia
 				{
 					GetStatus(RCVisTest, LblDefault);
 					ChangeStatus("pass", RCVisTest, LblDefault);
-				}; if (RCVisTest.Value == 0)
+				}
+				if (RCVisTest.Value == 0)
 				{
 					ChangeStatus("back", RCVisTest, LblDefault);
 				}
