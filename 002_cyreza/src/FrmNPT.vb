@@ -164,11 +164,11 @@ Partial Public Class FrmNPT
 
         ' Only ClinicalSystem values 1 and 2 set the version label; any other value leaves it as
         ' designed.
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = Clinical.GPASS Then
             LblVersion.Text = "Version " & HiGVersion
         End If
 
-        If ClinicalSystem = 2 Then
+        If ClinicalSystem = Clinical.Vision Then
             LblVersion.Text = "Version " & HiVVersion
         End If
 
@@ -180,7 +180,7 @@ Partial Public Class FrmNPT
 
         ' The patient flag is read only for ClinicalSystem 1. Otherwise the enable and disable
         ' buttons keep their designer visibility.
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = Clinical.GPASS Then
             ' AndAlso skips the comparison with 1 when the flag is empty. This matters because
             ' comparing "" with a number under late binding throws InvalidCastException.
             If gpasscode.GetPatientFlag(p, "NPTFlag") <> "" AndAlso gpasscode.GetPatientFlag(p, "NPTFlag") = 1 Then

@@ -114,10 +114,10 @@ Partial Public Class FrmMinorInjury
 
         'Show clinical version number
 
-        If ClinicalSystem = 1 Then LblVersion.Text = "Version " & HiGVersion
+        If ClinicalSystem = Clinical.GPASS Then LblVersion.Text = "Version " & HiGVersion
         ' The two checks are independent. If ClinicalSystem is neither 1 nor 2, LblVersion keeps
         ' the text it had before.
-        If ClinicalSystem = 2 Then LblVersion.Text = "Version " & HiVVersion
+        If ClinicalSystem = Clinical.Vision Then LblVersion.Text = "Version " & HiVVersion
 
         '======================================================================
         '     Turns off unwanted tabs

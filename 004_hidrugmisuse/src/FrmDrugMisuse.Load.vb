@@ -72,10 +72,10 @@ Partial Public Class FrmDrugMisuse
         endyeard = Date.ParseExact(endyear, "'#'d/M/yyyy'#'", System.Globalization.CultureInfo.InvariantCulture)
 
         ' Any ClinicalSystem value other than 1 or 2 leaves the version label unchanged.
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = Clinical.GPASS Then
             LblVersion.Text = "Version " & HiGVersion
         End If
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = Clinical.Vision Then
             LblVersion.Text = "Version " & HiVVersion
         End If
 
@@ -88,7 +88,7 @@ Partial Public Class FrmDrugMisuse
 
         ' The flag buttons are only set for ClinicalSystem 1. Otherwise they keep their designer
         ' visibility.
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = Clinical.GPASS Then
             If gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = 1 Then
                 BtnEnable.Visible = False
                 BtnDisable.Visible = True

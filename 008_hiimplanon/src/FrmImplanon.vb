@@ -51,8 +51,8 @@ Public Class FrmImplanon
         TreeView1.Nodes.Find("Docs", True)(0).Nodes.Add("Consent", "Consent Form")
         TreeView1.ExpandAll()
 
-        If Main.ClinicalSystem = 1 Then LblVersion.Text = "Version " & FrmBlank.HiGVersion
-        If Main.ClinicalSystem = 2 Then LblVersion.Text = "Version " & FrmBlank.HiVVersion
+        If Main.ClinicalSystem = Clinical.GPASS Then LblVersion.Text = "Version " & FrmBlank.HiGVersion
+        If Main.ClinicalSystem = Clinical.Vision Then LblVersion.Text = "Version " & FrmBlank.HiVVersion
 
         ' Only one tab page is shown at a time. The tree view and the history grid swap pages.
         TabControl1.TabPages.Clear()

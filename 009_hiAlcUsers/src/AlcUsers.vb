@@ -45,14 +45,14 @@ Public Class AlcUsers
         Me.TreeView1.Nodes.Find("Docs", True)(0).Nodes.Add("Counselling", "In-house Counselling")
         Me.TreeView1.ExpandAll()
         Me.RTFnotes.Rtf = My.Resources.StrRtfSummary
-        If ClinicalSystem = 1 Then Me.LblVersion.Text = "Version " & HiGVersion
-        If ClinicalSystem = 2 Then Me.LblVersion.Text = "Version " & HiVVersion
+        If ClinicalSystem = Clinical.GPASS Then Me.LblVersion.Text = "Version " & HiGVersion
+        If ClinicalSystem = Clinical.Vision Then Me.LblVersion.Text = "Version " & HiVVersion
         ' Only the summary tab stays. Tree and grid clicks clear the pages and add back the one
         ' they need.
         TabControl1.Controls.Remove(TabPage2)
         TabControl1.Controls.Remove(TabPage3)
         TabControl1.Controls.Remove(TabPage4)
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = Clinical.GPASS Then
             'if patient is alcohol then show disable button
             If Val(GetPatientFlag(p, "AlcUserFlag")) = 1 Then
                 Me.BtnEnable.Visible = False
@@ -581,7 +581,7 @@ Public Class AlcUsers
                 'sets the value of Regime Flag to 1 for popup monitoring
                 Dim answer As Boolean
 
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Clinical.GPASS Then
                     Try
                         answer = SetPatientFlag(p, "AlcUserFlag", "1")
                         ' SetPatientFlag returning False leaves the buttons as they were. An
@@ -655,7 +655,7 @@ Public Class AlcUsers
 
                     'sets the value of Regime Flag to 0 for popup monitoring
                     Dim answer As Boolean
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Clinical.GPASS Then
 
                         Try
                             answer = SetPatientFlag(p, "AlcUserFlag", "0")
@@ -692,7 +692,7 @@ Public Class AlcUsers
 
                 'sets the value of Regime Flag to 0 for popup monitoring
                 Dim answer As Boolean
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Clinical.GPASS Then
                     Try
                         answer = SetPatientFlag(p, "AlcUserFlag", "0")
                         If answer = True Then
@@ -717,7 +717,7 @@ Public Class AlcUsers
                 If GridArray3(1, 1) <> "" And Exclude = False Then
                     'sets the value of Regime Flag to 1 for popup monitoring
                     Dim answer As Boolean
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Clinical.GPASS Then
                         Try
                             answer = SetPatientFlag(p, "AlcUserFlag", "1")
                             If answer = True Then

@@ -71,8 +71,8 @@ Public Class FrmIUCD
         TreeView1.ExpandAll()
 
         ' Any other ClinicalSystem value leaves the version label unchanged.
-        If ClinicalSystem = 1 Then LblVersion.Text = "Version " & HiGVersion
-        If ClinicalSystem = 2 Then LblVersion.Text = "Version " & HiVVersion
+        If ClinicalSystem = Clinical.GPASS Then LblVersion.Text = "Version " & HiGVersion
+        If ClinicalSystem = Clinical.Vision Then LblVersion.Text = "Version " & HiVVersion
 
 
         ' Only one tab page is shown at a time; pages are cleared and the chosen one is re-added.

@@ -246,7 +246,7 @@ Partial Public Class FrmDepression
                     ChangeStatus("pass", RCManPlan, LblDefault)
                 End If
 
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Clinical.GPASS Then
                     'Display defaults popups
                     Try
                         ' The patient flag is written only when ClinicalSystem is 1. The buttons
@@ -272,7 +272,7 @@ Partial Public Class FrmDepression
                 ChangeStatus("Back", RCManPlan, LblDefault)
                 ' Unticking the episode clears the flag only when CurrentlyOn is False.
                 ' RCOffES_ValueChange uses the opposite test when restoring it.
-                If ClinicalSystem = 1 And Not CurrentlyOn Then
+                If ClinicalSystem = Clinical.GPASS And Not CurrentlyOn Then
                     'Send command to set popup
                     Try
                         If gpasscode.SetPatientFlag(p, "DepressionFlag", "0") Then
@@ -293,7 +293,7 @@ Partial Public Class FrmDepression
             If RCOffES.Value = CheckState.Checked Then
                 GetStatus(RCOffES, LblDefault)
                 ChangeStatus("Pass", RCOffES, LblDefault)
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Clinical.GPASS Then
                     'Display defaults popup
                     Try
                         If gpasscode.SetPatientFlag(p, "DepressionFlag", "0") Then
@@ -311,7 +311,7 @@ Partial Public Class FrmDepression
                 ChangeStatus("Back", RCOffES, LblDefault)
                 ' Unticking RCOffES puts the flag back to "1" only when CurrentlyOn is True,
                 ' mirroring the clear done when RCOffES was ticked.
-                If ClinicalSystem = 1 And CurrentlyOn Then
+                If ClinicalSystem = Clinical.GPASS And CurrentlyOn Then
                     'Send command to set popup
                     Try
                         If gpasscode.SetPatientFlag(p, "DepressionFlag", "1") Then

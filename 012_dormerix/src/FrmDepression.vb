@@ -92,10 +92,10 @@ Partial Public Class FrmDepression
         TreeView1.ExpandAll()
 
         ' Any ClinicalSystem other than 1 or 2 leaves the version label unchanged.
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = Clinical.GPASS Then
             LblVersion.Text = "Version " & HiGVersion
         End If
-        If ClinicalSystem = 2 Then
+        If ClinicalSystem = Clinical.Vision Then
             LblVersion.Text = "Version " & HiVVersion
         End If
 
@@ -105,7 +105,7 @@ Partial Public Class FrmDepression
         TabControl1.TabPages.Clear()
         TabControl1.Controls.Add(TabPage1)
         RTFnotes.Rtf = My.Resources.StrRtfSummary
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = Clinical.GPASS Then
             ' AndAlso skips the numeric compare when the flag is empty. Any value other than
             ' empty, 0 or 1 matches neither check and leaves both buttons as the designer set
             ' them.

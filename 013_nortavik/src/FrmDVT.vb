@@ -30,8 +30,8 @@ Public Class FrmDVT
         TreeView1.Nodes.Find("Docs", True)(0).Nodes.Add("Hosp_DVT", "Discharge adv - attend hosp")
         TreeView1.ExpandAll()
         ' Any ClinicalSystem value other than 1 or 2 leaves LblVersion unchanged.
-        If TalrivikDC.Main.ClinicalSystem = 1 Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiGVersion
-        If TalrivikDC.Main.ClinicalSystem = 2 Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiVVersion
+        If TalrivikDC.Main.ClinicalSystem = Clinical.GPASS Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiGVersion
+        If TalrivikDC.Main.ClinicalSystem = Clinical.Vision Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiVVersion
 
         ' Only one tab page is shown at a time; the click handlers repeat this clear-then-add
         ' pattern.
