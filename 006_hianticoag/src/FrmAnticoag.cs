@@ -1889,7 +1889,7 @@ namespace hi_anticoag
 					myPrEvent.DrugName = Convert.ToString(row[indexer]["DrugName"]);
 				}
 				
-				if (myPrEvent.BNFChapter.Substring(0, 6) == "020802" && Strings.Len(warfEvent) == 0)
+				if (myPrEvent.BNFChapter.StartsWith("020802") && Strings.Len(warfEvent) == 0)
 				{
 					warfEvent = myPrEvent.DrugName;
 					lastPrescribed = myPrEvent.PDate;
@@ -1909,7 +1909,7 @@ namespace hi_anticoag
 			// current.
 			if (row2.Length > 0)
 			{
-				stopDate = Convert.ToDateTime(row2[0]["startdate"]);
+				stopDate = Dated(row2[0]);
 			}
 			
 			// The loop stops at the first start dated before the latest stop. startDate ends as
@@ -1918,7 +1918,7 @@ namespace hi_anticoag
 			// because day 20 is before day 30.
 			foreach (DataRow dr in row)
 			{
-				DateTime time = Convert.ToDateTime(dr["startdate"]);
+				DateTime time = Dated(dr);
 				if (DateTime.Compare(time, stopDate) < 0)
 				{
 					break;
@@ -2044,7 +2044,7 @@ namespace hi_anticoag
 				}
 				saved = true;
 			}
-			base.ToolStripButton6_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton6_Click(sender, e);
 		}
 		#endregion
 
@@ -2073,7 +2073,7 @@ namespace hi_anticoag
 				}
 				saved = true;
 			}
-			base.ToolStripButton7_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton7_Click(sender, e);
 		}
 		#endregion
 
@@ -2104,7 +2104,7 @@ namespace hi_anticoag
 				}
 				saved = true;
 			}
-			base.FrmBlank_FormClosing(RuntimeHelpers.GetObjectValue(sender), e);
+			base.FrmBlank_FormClosing(sender, e);
 		}
 		#endregion
 
@@ -2121,6 +2121,7 @@ namespace hi_anticoag
 			HistArray.Add(INRHist);
 			HistForm.ShowDialog();
 			HistArray.Clear();
+			HistForm.Dispose();
 		}
 
 
@@ -2549,12 +2550,10 @@ namespace hi_anticoag
 				Process.WaitForInputIdle();
 				SetForegroundWindow(Process.MainWindowHandle);
 			}
-			catch (Exception ex)
+			catch
 			{
-				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
-				ProjectData.ClearProjectError();
 			}
+			Process.Dispose();
 		}
 		#endregion
 		

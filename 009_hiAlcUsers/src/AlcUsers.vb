@@ -45,14 +45,14 @@ Public Class AlcUsers
         Me.TreeView1.Nodes.Find("Docs", True)(0).Nodes.Add("Counselling", "In-house Counselling")
         Me.TreeView1.ExpandAll()
         Me.RTFnotes.Rtf = My.Resources.StrRtfSummary
-        If ClinicalSystem = 1 Then Me.LblVersion.Text = "Version " & HiGVersion
-        If ClinicalSystem = 2 Then Me.LblVersion.Text = "Version " & HiVVersion
+        If ClinicalSystem = Clinical.GPASS Then Me.LblVersion.Text = "Version " & HiGVersion
+        If ClinicalSystem = Clinical.Vision Then Me.LblVersion.Text = "Version " & HiVVersion
         ' Only the summary tab stays. Tree and grid clicks clear the pages and add back the one
         ' they need.
         TabControl1.Controls.Remove(TabPage2)
         TabControl1.Controls.Remove(TabPage3)
         TabControl1.Controls.Remove(TabPage4)
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = Clinical.GPASS Then
             'if patient is alcohol then show disable button
             If Val(GetPatientFlag(p, "AlcUserFlag")) = 1 Then
                 Me.BtnEnable.Visible = False
@@ -106,7 +106,7 @@ Public Class AlcUsers
         If IsNothing(ClinicalHistory) Then Exit Sub
         ' Rows come newest first. PopPlanArray relies on this so that PlanArray row 0 holds the
         ' latest management plan.
-        dr = ClinicalHistory.Select("readcode in('9k1..', '9k12.', 'E2500', 'E0110','E01y.', 'E23..', 'E01y0','E010.','661M.','9NJ1.','8BA8.','9k10.','8H35.','136V.','136..','8H7p.','13Y8.','13Y..', '6715.','9c0B.')", "startdate desc")
+        dr = ClinicalHistory.Select("readcode in('9k1..', '9k12.', 'E2500', 'E0110','E01y.', 'E23..', 'E01y0','E010.','661M.','9NJ1.','8BA8.','9k10.','8H35.','136V.','136..','8H7p.','13Y8.','13Y..', '6782.', '6715.','9c0B.')", "startdate desc")
         Dim RcEvent As New ReadCodeEvent
         Dim Currentdate As Date
         For i = 0 To dr.GetUpperBound(0)
@@ -215,7 +215,7 @@ Public Class AlcUsers
 
         ' If there is no completed code, dateOff stays at Date.MinValue and no commenced code is
         ' cut off by the loop below.
-        If dr2.Length > 0 Then dateOff = CType(dr2(0)("startdate"), Date) 'update date of latest 9k12. encountered
+        If dr2.Length > 0 Then dateOff = Dated(dr2(0)) 'update date of latest 9k12. encountered
 
 
         ' Walks the commenced codes newest first and stops at the first one older than the latest
@@ -227,7 +227,7 @@ Public Class AlcUsers
             'end result is latest start date then variables set
             ' if starts after 9k12 then it is current
 
-            Currentdate = drow.Item("startdate")
+            Currentdate = Dated(drow)
 
             ' A commenced code on the same date as the latest completed code is not older than it,
             ' so it still counts as current.
@@ -537,6 +537,7 @@ Public Class AlcUsers
                 End Try
 
         End Select
+        myProcess.Dispose()
 
     End Sub
 
@@ -549,6 +550,7 @@ Public Class AlcUsers
                     & vbNewLine & vbNewLine & "Recording 9k12. (Enhanced service completed) will close an episode of care and remove the patient from your enhanced service claims at the end of the financial year."
         Dim MyBox As New InformationBox(Heading, Body)
         MyBox.ShowDialog()
+        MyBox.Dispose()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -579,7 +581,7 @@ Public Class AlcUsers
                 'sets the value of Regime Flag to 1 for popup monitoring
                 Dim answer As Boolean
 
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Clinical.GPASS Then
                     Try
                         answer = SetPatientFlag(p, "AlcUserFlag", "1")
                         ' SetPatientFlag returning False leaves the buttons as they were. An
@@ -653,7 +655,7 @@ Public Class AlcUsers
 
                     'sets the value of Regime Flag to 0 for popup monitoring
                     Dim answer As Boolean
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Clinical.GPASS Then
 
                         Try
                             answer = SetPatientFlag(p, "AlcUserFlag", "0")
@@ -690,7 +692,7 @@ Public Class AlcUsers
 
                 'sets the value of Regime Flag to 0 for popup monitoring
                 Dim answer As Boolean
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Clinical.GPASS Then
                     Try
                         answer = SetPatientFlag(p, "AlcUserFlag", "0")
                         If answer = True Then
@@ -715,7 +717,7 @@ Public Class AlcUsers
                 If GridArray3(1, 1) <> "" And Exclude = False Then
                     'sets the value of Regime Flag to 1 for popup monitoring
                     Dim answer As Boolean
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Clinical.GPASS Then
                         Try
                             answer = SetPatientFlag(p, "AlcUserFlag", "1")
                             If answer = True Then
@@ -809,6 +811,7 @@ Public Class AlcUsers
                     & "3 management plans recorded within a 12 month period"
         Dim MyBox As New InformationBox(Heading, Body)
         MyBox.ShowDialog()
+        MyBox.Dispose()
     End Sub
 
     Private Sub BtnEnable_Click(sender As System.Object, e As System.EventArgs) Handles BtnEnable.Click

@@ -30,8 +30,8 @@ Public Class FrmDVT
         TreeView1.Nodes.Find("Docs", True)(0).Nodes.Add("Hosp_DVT", "Discharge adv - attend hosp")
         TreeView1.ExpandAll()
         ' Any ClinicalSystem value other than 1 or 2 leaves LblVersion unchanged.
-        If TalrivikDC.Main.ClinicalSystem = 1 Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiGVersion
-        If TalrivikDC.Main.ClinicalSystem = 2 Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiVVersion
+        If TalrivikDC.Main.ClinicalSystem = Clinical.GPASS Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiGVersion
+        If TalrivikDC.Main.ClinicalSystem = Clinical.Vision Then LblVersion.Text = "Version" & " " & TalrivikDC.FrmBlank.HiVVersion
 
         ' Only one tab page is shown at a time; the click handlers repeat this clear-then-add
         ' pattern.
@@ -56,9 +56,8 @@ Public Class FrmDVT
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        ' Formatting to a day-first string and back drops the time of day. CDate parses that
-        ' string with the current culture.
-        TalrivikDC.Main.DateConsult = CDate(Format(DateTimePicker1.Value, "dd/MM/yyyy"))
+        ' Taking the Date part drops the time of day without depending on the current culture.
+        TalrivikDC.Main.DateConsult = DateTimePicker1.Value.Date
         SetDates()
     End Sub
 
@@ -124,6 +123,7 @@ Public Class FrmDVT
                 End Try
                 Exit Select
         End Select
+        p.Dispose()
     End Sub
 
     ''' <summary>
@@ -273,11 +273,13 @@ Public Class FrmDVT
     Private Sub BtnWells_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnWells.Click
         Dim FrmWell As New FrmWells
         FrmWell.ShowDialog()
+        FrmWell.Dispose()
     End Sub
 
     Private Sub BtnReferral_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnReferral.Click
         Dim FrmRef As New FrmReferral
         FrmRef.ShowDialog()
+        FrmRef.Dispose()
     End Sub
 
     ''' <summary>

@@ -533,9 +533,10 @@ Public Class FrmReferral
                 RegPrinter = w_printer
                 Try
                     Dim regPath As Microsoft.Win32.RegistryKey = CurrentUser
-                    regPath.CreateSubKey("Software\Talrivik")
+                    regPath.CreateSubKey("Software\Talrivik").Close()
                     Dim regkey As Microsoft.Win32.RegistryKey = CurrentUser.OpenSubKey("Software\Talrivik", True)
                     regkey.SetValue("RegPrinter", RegPrinter)
+                    regkey.Close()
                     regPath.Close()
                 Catch ex As Exception
                 End Try
@@ -767,12 +768,12 @@ Public Class FrmReferral
                 System.IO.File.Delete(path)
             End If
             'filestream to write it back to a file on disk
-            Dim oOutput As New System.IO.FileStream(path, System.IO.FileMode.CreateNew)
-            'write the bytes to the file
-            For Each b As Byte In resource
-                oOutput.WriteByte(b)
-            Next
-            oOutput.Close()
+            Using oOutput As New System.IO.FileStream(path, System.IO.FileMode.CreateNew)
+                'write the bytes to the file
+                For Each b As Byte In resource
+                    oOutput.WriteByte(b)
+                Next
+            End Using
         Catch
             Return ""
         End Try

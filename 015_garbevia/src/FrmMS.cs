@@ -3,7 +3,6 @@ namespace garbevia
 	using System;
 	using System.Diagnostics;
 	using System.Drawing;
-	using System.Runtime.CompilerServices;
 	using System.Windows.Forms;
 	using Microsoft.VisualBasic;
 	using Microsoft.VisualBasic.CompilerServices;
@@ -62,7 +61,8 @@ namespace garbevia
 			if (TalrivikDC.Main.ClinicalSystem == 1)
 			{
 				LblVersion.Text = "Version " + TalrivikDC.FrmBlank.HiGVersion;
-			}; if (TalrivikDC.Main.ClinicalSystem == 2)
+			}
+			if (TalrivikDC.Main.ClinicalSystem == 2)
 			{
 				LblVersion.Text = "Version " + TalrivikDC.FrmBlank.HiVVersion;
 			}
@@ -82,7 +82,8 @@ namespace garbevia
 				{
 					BtnEnable.Visible = false;
 					BtnDisable.Visible = true;
-				}; if (Microsoft.VisualBasic.Conversion.Val(TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag")) == 0.0 | TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag") == "")
+				}
+				if (Microsoft.VisualBasic.Conversion.Val(TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag")) == 0.0 | TalrivikDC.gpasscode.GetPatientFlag(TalrivikDC.FrmBlank.p, "MSFlag") == "")
 				{
 					BtnEnable.Visible = true;
 					BtnDisable.Visible = false;
@@ -116,27 +117,27 @@ namespace garbevia
 			// full chain from "Summary" down.
 			switch (full_node_path)
 			{
-				case var @case when @case == "Summary": 
+				case "Summary":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage1);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfSummary;
 					break;
-				case var case1 when case1 == "Summary\\Diagnosis and Investigations": 
+				case "Summary\\Diagnosis and Investigations":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage4);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfDiagnosis;
 					break;
-				case var case2 when case2 == "Summary\\Enhanced Service": 
+				case "Summary\\Enhanced Service":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage2);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfES;
 					break;
-				case var case3 when case3 == "Summary\\Related Care and Liaisons": 
+				case "Summary\\Related Care and Liaisons":
 					TabControl1.TabPages.Clear();
 					TabControl1.Controls.Add(TabPage3);
 					RTFnotes.Rtf = garbevia.My.Resources.Resources.StrRtfAssessment;
 					break;
-				case var case4 when case4 == "Summary\\Documentation\\Depression Screening Info": 
+				case "Summary\\Documentation\\Depression Screening Info":
 					// A failure to start the browser, or in WaitForInputIdle, is swallowed, so the
 					// click then does nothing.
 					try
@@ -147,13 +148,12 @@ namespace garbevia
 						reference.WaitForInputIdle();
 						TalrivikDC.FrmBlank.SetForegroundWindow(reference.MainWindowHandle);
 					}
-					catch (Exception exep)
+					catch
 					{
-						ProjectData.SetProjectError(exep);
-						ProjectData.ClearProjectError();
 					}
 					break;
 			}
+			reference.Dispose();
 		}
 
 		/// <summary>
@@ -225,8 +225,8 @@ namespace garbevia
 			{
 				// Each field is reset to a fixed default before reading, so a DBNull column never
 				// carries over a value from the previous row.
-				RepRow.StartDate = DateTime.FromBinary(567709344000000000L);
-				RepRow.DateRecorded = DateTime.FromBinary(567709344000000000L);
+				RepRow.StartDate = new DateTime(1800, 1, 1);
+				RepRow.DateRecorded = new DateTime(1800, 1, 1);
 				RepRow.ReadCode = "";
 				RepRow.ReadCodeDescription = "";
 				RepRow.ReadCodeMeaningExtension = "";
@@ -244,7 +244,7 @@ namespace garbevia
 
 				// A start date earlier than the fixed cutoff is taken as not set, and the recorded
 				// date is used in its place.
-				if (DateTime.Compare(RepRow.StartDate, DateTime.FromBinary(599266080000000000L)) < 0)
+				if (DateTime.Compare(RepRow.StartDate, new DateTime(1900, 1, 1)) < 0)
 				{
 					RepRow.StartDate = RepRow.DateRecorded;
 				}
@@ -260,49 +260,49 @@ namespace garbevia
 				// the tabs.
 				switch (RepRow.ReadCode.Substring(0, 5))
 				{
-					case var @case when @case == "9kG..":
+					case "9kG..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case1 when case1 == "F20..":
+					case "F20..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case2 when case2 == "6896." | case2 == "3122." | case2 == "1B75." | case2 == "1B7Z." | case2 == "8B3V." | case2 == "8CS1." | case2 == "8H8..":
+					case "6896.": case "3122.": case "1B75.": case "1B7Z.": case "8B3V.": case "8CS1.": case "8H8..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
 					// Only the first three characters are compared, which catches the whole 2B6
 					// and 2B7 families taken in by the LIKE filters.
-					case var case3 when case3.Substring(0, 3) == "2B6" | case3.Substring(0, 3) == "2B7":
+					case var code when code.Substring(0, 3) == "2B6" | code.Substring(0, 3) == "2B7":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case4 when case4 == "7047." | case4 == "70653" | case4 == "567.." | case4 == "569..":
+					case "7047.": case "70653": case "567..": case "569..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case5 when case5 == "1B35." | case5 == "1B37." | case5 == "1D13." | case5 == "1B3Z." | case5 == "1B46." | case5 == "1B4Z." | case5 == "1A23." | case5 == "1A2Z." | case5 == "19E3." | case5 == "1B9Z." | case5 == "1B5Z." | case5 == "1B64." | case5 == "168..":
+					case "1B35.": case "1B37.": case "1D13.": case "1B3Z.": case "1B46.": case "1B4Z.": case "1A23.": case "1A2Z.": case "19E3.": case "1B9Z.": case "1B5Z.": case "1B64.": case "168..":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case6 when case6 == "3876.":
+					case "3876.":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case7 when case7 == "6719." | case7 == "671A." | case7 == "8CL.." | case7 == "671D." | case7 == "671E." | case7 == "8H75." | case7 == "6612.":
+					case "6719.": case "671A.": case "8CL..": case "671D.": case "671E.": case "8H75.": case "6612.":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
 						}
-					case var case8 when case8 == "14P2." | case8 == "8B311" | case8 == "7L103":
+					case "14P2.": case "8B311": case "7L103":
 						{
 							Histgrid.Rows.Add(RepRow.StartDate, RepRow.ReadCodeDescription, RepRow.ReadCodeMeaningExtension);
 							break;
@@ -452,7 +452,7 @@ namespace garbevia
 			var loopTo1 = CHILD_ARRAY.GetUpperBound(0);
 			for (int i = 0; i <= loopTo1; i++)
 			{
-				PresRow.PDate = DateTime.FromBinary(567709344000000000L);
+				PresRow.PDate = new DateTime(1800, 1, 1);
 				PresRow.BNFChapter = "";
 				PresRow.DrugName = "";
 
@@ -472,19 +472,24 @@ namespace garbevia
 			if (GridArray3[2, 1] != "")
 			{
 				Diagnosis = Conversions.ToDate(GridArray3[2, 1]);
-			}; if (GridArray3[3, 1] != "")
+			}
+			if (GridArray3[3, 1] != "")
 			{
 				Screening = Conversions.ToDate(GridArray3[3, 1]);
-			}; if (GridArray3[4, 1] != "")
+			}
+			if (GridArray3[4, 1] != "")
 			{
 				VisTest = Conversions.ToDate(GridArray3[4, 1]);
-			}; if (GridArray3[5, 1] != "")
+			}
+			if (GridArray3[5, 1] != "")
 			{
 				CarePlan = Conversions.ToDate(GridArray3[5, 1]);
-			}; if (GridArray3[6, 1] != "")
+			}
+			if (GridArray3[6, 1] != "")
 			{
 				FollowUp = Conversions.ToDate(GridArray3[6, 1]);
-			}; if (GridArray3[7, 1] != "")
+			}
+			if (GridArray3[7, 1] != "")
 			{
 				MedReview = Conversions.ToDate(GridArray3[7, 1]);
 			}
@@ -530,7 +535,7 @@ namespace garbevia
 		{
 			for (int i = 0; i <= 40; i++)
 			{
-				if (Operators.ConditionalCompareObjectEqual(RuntimeHelpers.GetObjectValue(NewLateBinding.LateIndexGet(Name, new object[] { i, 0 }, null)), "", false))
+				if (Operators.ConditionalCompareObjectEqual(NewLateBinding.LateIndexGet(Name, new object[] { i, 0 }, null), "", false))
 				{
 					NewLateBinding.LateIndexSet(Name, new object[] { i, 0, rcdate }, null);
 					NewLateBinding.LateIndexSet(Name, new object[] { i, 1, rcdescription }, null);
@@ -561,7 +566,7 @@ namespace garbevia
 
 				saved = true;
 			}
-			base.ToolStripButton6_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton6_Click(sender, e);
 		}
 
 		public override void ToolStripButton7_Click(object sender, EventArgs e)
@@ -575,7 +580,7 @@ namespace garbevia
 
 				saved = true;
 			}
-			base.ToolStripButton7_Click(RuntimeHelpers.GetObjectValue(sender), e);
+			base.ToolStripButton7_Click(sender, e);
 		}
 
 		public override void FrmBlank_FormClosing(object sender, FormClosingEventArgs e)
@@ -589,7 +594,7 @@ namespace garbevia
 
 				saved = true;
 			}
-			base.FrmBlank_FormClosing(RuntimeHelpers.GetObjectValue(sender), e);
+			base.FrmBlank_FormClosing(sender, e);
 		}
 
 		private void BtnScripts_Click(object sender, EventArgs e)
@@ -601,6 +606,7 @@ namespace garbevia
 			HistArray.Add(ScriptHist);
 			frmHistGrid.ShowDialog();
 			HistArray.Clear();
+			frmHistGrid.Dispose();
 		}
 
 		private void RCES_ValueChange()
@@ -623,7 +629,8 @@ namespace garbevia
 					{
 						GetStatus(RCMS, LblDefault);
 						ChangeStatus("Pass", RCMS, LblDefault);
-					}; if (RCDepScreening.Value == 0 & (GridArray3[3, 1] == "" | DateTime.Compare(Screening, Year) < 0))
+					}
+					if (RCDepScreening.Value == 0 & (GridArray3[3, 1] == "" | DateTime.Compare(Screening, Year) < 0))
 					{
 						GetStatus(RCDepScreening, LblDefault);
 						ChangeStatus("Fail", RCDepScreening, LblDefault);
@@ -632,7 +639,8 @@ namespace garbevia
 					{
 						GetStatus(RCDepScreening, LblDefault);
 						ChangeStatus("Pass", RCDepScreening, LblDefault);
-					}; if (RCVisTest.Value == 0 & (GridArray3[4, 1] == "" | DateTime.Compare(VisTest, Year) < 0))
+					}
+					if (RCVisTest.Value == 0 & (GridArray3[4, 1] == "" | DateTime.Compare(VisTest, Year) < 0))
 					{
 						GetStatus(RCVisTest, LblDefault);
 						ChangeStatus("Fail", RCVisTest, LblDefault);
@@ -641,7 +649,8 @@ namespace garbevia
 					{
 						GetStatus(RCVisTest, LblDefault);
 						ChangeStatus("Pass", RCVisTest, LblDefault);
-					}; if (RCCarePlan.Value == 0 & (GridArray3[5, 1] == "" | DateTime.Compare(CarePlan, Year) < 0))
+					}
+					if (RCCarePlan.Value == 0 & (GridArray3[5, 1] == "" | DateTime.Compare(CarePlan, Year) < 0))
 					{
 						GetStatus(RCCarePlan, LblDefault);
 						ChangeStatus("Fail", RCCarePlan, LblDefault);
@@ -663,7 +672,8 @@ namespace garbevia
 					{
 						GetStatus(RCFollowup, LblDefault);
 						ChangeStatus("Pass", RCFollowup, LblDefault);
-					}; if (RCMedReview.Value == 0 & (GridArray3[7, 1] == "" | DateTime.Compare(MedReview, Year) < 0))
+					}
+					if (RCMedReview.Value == 0 & (GridArray3[7, 1] == "" | DateTime.Compare(MedReview, Year) < 0))
 					{
 						GetStatus(RCMedReview, LblDefault);
 						ChangeStatus("Fail", RCMedReview, LblDefault);
@@ -672,7 +682,8 @@ namespace garbevia
 					{
 						GetStatus(RCMedReview, LblDefault);
 						ChangeStatus("Pass", RCMedReview, LblDefault);
-					}; if (TalrivikDC.Main.ClinicalSystem == 1)
+					}
+					if (TalrivikDC.Main.ClinicalSystem == 1)
 					{
 						try
 						{
@@ -682,14 +693,13 @@ namespace garbevia
 								BtnDisable.Visible = true;
 							}
 						}
-						catch (Exception exep)
+						catch
 						{
-							ProjectData.SetProjectError(exep);
 							Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-							ProjectData.ClearProjectError();
 						}
 					}
-				}; if (RCES.Value == 0)
+				}
+				if (RCES.Value == 0)
 				{
 					ChangeStatus("Back", RCES, LblDefault);
 					ChangeStatus("Back", RCMS, LblDefault);
@@ -708,11 +718,9 @@ namespace garbevia
 								BtnDisable.Visible = false;
 							}
 						}
-						catch (Exception exep)
+						catch
 						{
-							ProjectData.SetProjectError(exep);
 							Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-							ProjectData.ClearProjectError();
 						}
 					}
 				}
@@ -729,11 +737,9 @@ namespace garbevia
 					BtnDisable.Visible = true;
 				}
 			}
-			catch (Exception exep)
+			catch
 			{
-				ProjectData.SetProjectError(exep);
 				Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-				ProjectData.ClearProjectError();
 			}
 		}
 
@@ -747,11 +753,9 @@ namespace garbevia
 					BtnDisable.Visible = false;
 				}
 			}
-			catch (Exception exep)
+			catch
 			{
-				ProjectData.SetProjectError(exep);
 				Interaction.MsgBox("Unable to set popup", MsgBoxStyle.OkOnly);
-				ProjectData.ClearProjectError();
 			}
 		}
 
@@ -796,7 +800,8 @@ namespace garbevia
 				{
 					GetStatus(RCDepScreening, LblDefault);
 					ChangeStatus("pass", RCDepScreening, LblDefault);
-				}; if (RCDepScreening.Value == 0)
+				}
+				if (RCDepScreening.Value == 0)
 				{
 					ChangeStatus("back", RCDepScreening, LblDefault);
 				}
@@ -811,7 +816,8 @@ namespace garbevia
 				{
 					GetStatus(RCMS, LblDefault);
 					ChangeStatus("pass", RCMS, LblDefault);
-				}; if (RCMS.Value == 0)
+				}
+				if (RCMS.Value == 0)
 				{
 					ChangeStatus("back", RCMS, LblDefault);
 				}
@@ -826,7 +832,8 @@ namespace garbevia
 				{
 					GetStatus(RCCarePlan, LblDefault);
 					ChangeStatus("pass", RCCarePlan, LblDefault);
-				}; if (RCCarePlan.Value == 0)
+				}
+				if (RCCarePlan.Value == 0)
 				{
 					ChangeStatus("back", RCCarePlan, LblDefault);
 				}
@@ -841,7 +848,8 @@ namespace garbevia
 				{
 					GetStatus(RCFollowup, LblDefault);
 					ChangeStatus("pass", RCFollowup, LblDefault);
-				}; if (RCFollowup.Value == 0)
+				}
+				if (RCFollowup.Value == 0)
 				{
 					ChangeStatus("back", RCFollowup, LblDefault);
 				}
@@ -856,7 +864,8 @@ namespace garbevia
 				{
 					GetStatus(RCMedReview, LblDefault);
 					ChangeStatus("pass", RCMedReview, LblDefault);
-				}; if (RCMedReview.Value == 0)
+				}
+				if (RCMedReview.Value == 0)
 				{
 					ChangeStatus("back", RCMedReview, LblDefault);
 				}
@@ -871,7 +880,8 @@ namespace garbevia
 				{
 					GetStatus(RCVisTest, LblDefault);
 					ChangeStatus("pass", RCVisTest, LblDefault);
-				}; if (RCVisTest.Value == 0)
+				}
+				if (RCVisTest.Value == 0)
 				{
 					ChangeStatus("back", RCVisTest, LblDefault);
 				}

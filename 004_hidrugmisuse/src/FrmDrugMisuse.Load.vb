@@ -68,14 +68,14 @@ Partial Public Class FrmDrugMisuse
             startyear = "#31/3/" & year - 1 & "#"
             endyear = "#1/4/" & year & "#"
         End If
-        startyeard = Date.Parse(startyear)
-        endyeard = Date.Parse(endyear)
+        startyeard = Date.ParseExact(startyear, "'#'d/M/yyyy'#'", System.Globalization.CultureInfo.InvariantCulture)
+        endyeard = Date.ParseExact(endyear, "'#'d/M/yyyy'#'", System.Globalization.CultureInfo.InvariantCulture)
 
         ' Any ClinicalSystem value other than 1 or 2 leaves the version label unchanged.
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = Clinical.GPASS Then
             LblVersion.Text = "Version " & HiGVersion
         End If
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = Clinical.Vision Then
             LblVersion.Text = "Version " & HiVVersion
         End If
 
@@ -88,12 +88,12 @@ Partial Public Class FrmDrugMisuse
 
         ' The flag buttons are only set for ClinicalSystem 1. Otherwise they keep their designer
         ' visibility.
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = Clinical.GPASS Then
             If gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = 1 Then
                 BtnEnable.Visible = False
                 BtnDisable.Visible = True
             End If
-            If gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = 0 Or gpasscode.GetPatientFlag(p, "DrugMisFlag") = "" Then
+            If gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = 0 Or gpasscode.GetPatientFlag(p, "DrugMisuseFlag") = "" Then
                 BtnEnable.Visible = True
                 BtnDisable.Visible = False
             End If
